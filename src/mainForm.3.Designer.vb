@@ -1,0 +1,50 @@
+Partial Class mainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblAspectRatioType As ReaLTaiizor.Controls.DungeonLabel
+    Friend WithEvents btnLiveTV As ReaLTaiizor.Controls.HopePictureBox
+    Friend WithEvents btnSeries As PictureBox
+    Friend WithEvents btnMovies As PictureBox
+    Friend WithEvents btnEPG As PictureBox
+    Friend WithEvents btnSearch As PictureBox
+    Friend WithEvents btnChannelManager As PictureBox
+    Friend WithEvents flpMenu As FlowLayoutPanel
+    Friend WithEvents btnRecordingManager As PictureBox
+    Friend WithEvents SpaceSeparatorHorizontal1 As ReaLTaiizor.Controls.SpaceSeparatorHorizontal
+    Friend WithEvents btnSettings As PictureBox
+    Friend WithEvents btnHelp As PictureBox
+    Friend WithEvents SpaceSeparatorHorizontal2 As ReaLTaiizor.Controls.SpaceSeparatorHorizontal
+    Friend WithEvents btnRefresh As PictureBox
+    Friend WithEvents btnExit As PictureBox
+    Friend WithEvents ttGeneric As ToolTip
+    Friend WithEvents lvCategory As ReaLTaiizor.Controls.MaterialListView
+    Friend WithEvents ColumnHeader2 As ColumnHeader
+    Friend WithEvents lvStream As ReaLTaiizor.Controls.MaterialListView
+    Friend WithEvents ColumnHeader3 As ColumnHeader
+    Friend WithEvents imgBookmark As ReaLTaiizor.Controls.HopePictureBox
+    Friend WithEvents imgRecordings As ReaLTaiizor.Controls.HopePictureBox
+    Friend WithEvents cmsRightClick As ContextMenuStrip
+    Friend WithEvents tsmLocateStream As ToolStripMenuItem
+    Friend WithEvents tsmRecordStream As ToolStripMenuItem
+    Friend WithEvents tmrRecordingTimer As Timer
+    Friend WithEvents lblRecordingNow As ReaLTaiizor.Controls.DungeonLabel
+    Friend WithEvents lblQueued As ReaLTaiizor.Controls.DungeonLabel
+    Friend WithEvents FlowLayoutPanel4 As FlowLayoutPanel
+    Friend WithEvents tbQueuedSchedule As ReaLTaiizor.Controls.DungeonTextBox
+    Friend WithEvents tbRecordingNow As ReaLTaiizor.Controls.DungeonTextBox
+    Friend WithEvents DungeonLabel12 As ReaLTaiizor.Controls.DungeonLabel
+    Friend WithEvents FlowLayoutPanel5 As FlowLayoutPanel
+    Friend WithEvents lblLocalTime As ReaLTaiizor.Controls.DungeonLabel
+    Friend WithEvents tbLocalTime As ReaLTaiizor.Controls.DungeonTextBox
+    Friend WithEvents lblUKTime As ReaLTaiizor.Controls.DungeonLabel
+    Friend WithEvents tbUKTime As ReaLTaiizor.Controls.DungeonTextBox
+    Friend WithEvents btnBookmark As PictureBox
+    Friend WithEvents imgUpdate As ReaLTaiizor.Controls.HopePictureBox
+    Friend WithEvents lblExpiryWarn As ReaLTaiizor.Controls.DungeonLabel
+    Friend WithEvents imgCastable As ReaLTaiizor.Controls.HopePictureBox
+    Friend WithEvents btnCast As PictureBox
+    Friend WithEvents tmrCastingTimer As Timer
+    Friend WithEvents tmrTaskTimer As Timer
+    Friend WithEvents DungeonLabel13 As ReaLTaiizor.Controls.DungeonLabel
+    Friend WithEvents DungeonLabel14 As ReaLTaiizor.Controls.DungeonLabel
+End Class
