@@ -23,8 +23,8 @@ Public Class SplashScreen
         End If
 
         Update()    'Update any internal references....im being optimistic.
-        Array.Clear(mainForm.arrNextSchedule)
-        Array.Clear(mainForm.arrCurrRecord)
+        Array.Clear(mainForm.arrNextSchedule, 0, mainForm.arrNextSchedule.Length)
+        Array.Clear(mainForm.arrCurrRecord, 0, mainForm.arrCurrRecord.Length)
 
         'Fresh App - or pesky user has cleared the data.
         writeToLog("INFO", "Getting Server Details...", 0)
@@ -104,7 +104,7 @@ Public Class SplashScreen
 
         If My.Settings.username <> "" Then
             writeToLog("INFO", "Checking for Playlist entries...", 1)
-            If getPlaylist(False) = True Then
+            If playlist.getPlaylist(False) = True Then
                 mainForm.imgPlaylist.Visible = True
             Else
                 mainForm.imgPlaylist.Visible = False

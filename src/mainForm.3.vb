@@ -320,7 +320,7 @@ Partial Public Class mainForm
 
         AddHandler tmrPlayingTimer.Elapsed, AddressOf CrntTimeTimer_Tick
         AddHandler tmrFullscreenTimer.Elapsed, AddressOf FullScreenTimer_Tick
-        AddHandler Player.Playing, AddressOf mediaChanged
+        AddHandler Player.Playing, AddressOf Player_Playing
 
         tmrRecordingTimer.Stop()
         btnRecording.BackColor = Color.Transparent

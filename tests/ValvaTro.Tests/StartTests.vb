@@ -1,0 +1,31 @@
+Imports System.Reflection
+Imports ValvaTro.My
+
+Public Class StartTests
+    <Fact>
+    Public Sub StartCreatesSplashScreenAndMainFormAndPinChecksAPin()
+        OnUi(Sub()
+                 Dim app As New MyApplication()
+                 GetType(MyApplication).GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
+                 Dim startForm = GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app)
+                 Assert.Same(MyProject.Forms.SplashScreen, startForm)
+                 Assert.NotNull(MyProject.Forms.SplashScreen.tbStartupText)
+                 Assert.NotNull(MyProject.Forms.mainForm.VideoView)
+                 Assert.NotNull(MyProject.Forms.mainForm.bdgAlerts)
+
+                 MyProject.Forms.mainForm.strPIN = "4321"
+                 Dim dialog = MyProject.Forms.pin
+                 dialog.lblPinText.Text = "Enter your PIN"
+                 dialog.tbPin.Text = "1234"
+                 dialog.checkPin()
+                 Assert.False(dialog.pinValid)
+                 dialog.tbPin.Text = "4321"
+                 dialog.checkPin()
+                 Assert.True(dialog.pinValid)
+                 dialog.lblPinText.Text = "Enter NEW PIN"
+                 dialog.tbPin.Text = "9999"
+                 dialog.checkPin()
+                 Assert.True(dialog.pinValid)
+             End Sub)
+    End Sub
+End Class

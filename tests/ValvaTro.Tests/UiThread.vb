@@ -1,0 +1,72 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the tests' calls on one UI thread with a message loop, as the program runs on its own, so
+''' the default form instances are the program's. Message boxes are recorded and closed.
+''' </summary>
+Public Module UiThread
+    Private uiForm As Form
+    Private ReadOnly startLock As New Object
+    Public ReadOnly Messages As New List(Of String)
+
+    Private Sub StartThread()
+        Dim ready As New ManualResetEvent(False)
+        Dim t As New Thread(Sub()
+                                uiForm = New Form()
+                                Dim h = uiForm.Handle
+                                Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
+                                AddHandler closer.Tick, AddressOf CloseMessageBoxes
+                                closer.Start()
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                SyncLock Messages
+                    Messages.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & f.Text)
+                End SyncLock
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub OnUi(action As Action)
+        SyncLock startLock
+            If uiForm Is Nothing Then StartThread()
+        End SyncLock
+        Dim failure As Exception = Nothing
+        uiForm.Invoke(Sub()
+                          Try
+                              action()
+                          Catch ex As Exception
+                              failure = ex
+                          End Try
+                      End Sub)
+        If failure IsNot Nothing Then Throw New Exception("On the UI thread: " & failure.ToString(), failure)
+    End Sub
+
+    Public Function OnUi(Of T)(func As Func(Of T)) As T
+        Dim result As T
+        OnUi(Sub() result = func())
+        Return result
+    End Function
+
+    ''' <summary>Waits, with the UI thread running, until the condition holds on it.</summary>
+    Public Function WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
+        Dim until As Date = Now.AddSeconds(seconds)
+        Do
+            If OnUi(condition) Then Return True
+            Thread.Sleep(100)
+        Loop While Now < until
+        Return False
+    End Function
+End Module
