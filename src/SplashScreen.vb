@@ -228,6 +228,7 @@ Public Class SplashScreen
             'Shutdown splash screen and let the other forms start.....
             mainForm.Show()
             Me.Close()
+            Exit Sub
         End If
         ' The label is set before the zero check, so 0 is shown on the closing tick. With the
         ' timer at 1000 ms and a start of 9, the form closes about ten seconds after the timer

@@ -26,12 +26,7 @@ Module alerting
     End Function
 
     Public Sub getAlertNumber()
-        Dim intUnread As Integer = 0
-        For Each alert In getAlerts()
-            If alert.SelectToken("alertread").ToString = "0" Then
-                intUnread = intUnread + 1
-            End If
-        Next
+        Dim intUnread As Integer = Val(getWebRequest(mainForm.strSitePath & "/silkworm/php/getalertnumber.php?username=" & My.Settings.username))
         mainForm.bdgAlerts.Value = intUnread
         mainForm.bdgAlerts.Visible = intUnread > 0
     End Sub

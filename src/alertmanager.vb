@@ -6,7 +6,7 @@ Public Class alertmanager
             lvAlerts.Items.Add(New ListViewItem({alert.SelectToken("created").ToString, strText}))
         Next
         'Shown now, so no longer unread.
-        getWebRequest(mainForm.strSitePath & "/silkworm/php/setalertsread.php?username=" & My.Settings.username)
+        getWebRequest(mainForm.strSitePath & "/silkworm/php/readallalerts.php?username=" & My.Settings.username)
     End Sub
 
     Private Sub alertmanager_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

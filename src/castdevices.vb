@@ -41,7 +41,7 @@ Public Class castdevices
     End Sub
 
     Public Sub getCastable()
-        Dim rendererDiscoverer As New RendererDiscoverer(mainForm.libVLC, Nothing)
+        Dim rendererDiscoverer As New RendererDiscoverer(mainForm.libVLC, mainForm.libVLC.RendererList(0).Name)
 
         _rendererItems.Clear()
 

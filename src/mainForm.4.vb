@@ -514,9 +514,9 @@ Partial Public Class mainForm
 
                 strFilename = getRecordingFilename(strChannel, strProgramme)
 
-                ' Make sure the Recording Folder ends in a \
+                ' Make sure the Recording Folder ends in a directory separator (\ on Windows)
 
-                strRecPath = My.Settings.recordingfolder & "\"
+                strRecPath = My.Settings.recordingfolder & Path.DirectorySeparatorChar
 
                 If strRecPath.Substring(0, 2) = "\\" Then
                     strRecPath = strRecPath.Replace("\", "/")
@@ -707,8 +707,8 @@ Partial Public Class mainForm
 
             strFilename = getRecordingFilename(convertFromFriendly(strChannel), strProgramme)
 
-            ' Make sure the Recording Folder ends in a \
-            strRecPath = My.Settings.recordingfolder & "\"
+            ' Make sure the Recording Folder ends in a directory separator (\ on Windows)
+            strRecPath = My.Settings.recordingfolder & Path.DirectorySeparatorChar
 
             If strRecPath.Substring(0, 2) = "\\" Then
                 strRecPath = strRecPath.Replace("\", "/")

@@ -1,6 +1,13 @@
 # Sourced by ./start, tests/run and .ci/run: the environment ValvaTro runs in under Mono on Linux,
-# with an X display (Xvfb :99 where there is none).
+# with an X display (Xvfb :99 where there is none), the stand-ins of stubs/ and their settings.
+stubs=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
 export MONO_IOMAP=all
+# LibVLC's threads block signals, so Mono's default signal-based GC suspend waits for ever once
+# one of them has called into the program (the cast scan's ItemAdded): cooperative suspend.
+export MONO_THREADS_SUSPEND=coop
+export TZDIR="$stubs/zoneinfo"
+export PATH="$stubs/bin:$PATH"
+export VALVATRO_STUB_LOG="${VALVATRO_STUB_LOG:-/tmp/valvatro-stubs.log}"
 if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:99
   if [ ! -e /tmp/.X11-unix/X99 ]; then
@@ -8,3 +15,4 @@ if [ -z "${DISPLAY:-}" ]; then
     for i in $(seq 50); do [ -e /tmp/.X11-unix/X99 ] && break; sleep 0.1; done
   fi
 fi
+sh "$stubs/cast-device.sh" start >/dev/null

@@ -1,6 +1,5 @@
 Namespace My
     ' The user-scoped settings the program reads; Save keeps them per user.
-    <Global.System.Configuration.SettingsProviderAttribute(GetType(Global.System.Configuration.LocalFileSettingsProvider))>
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 

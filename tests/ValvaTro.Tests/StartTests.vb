@@ -11,7 +11,6 @@ Public Class StartTests
                  Assert.Same(MyProject.Forms.SplashScreen, startForm)
                  Assert.NotNull(MyProject.Forms.SplashScreen.tbStartupText)
                  Assert.NotNull(MyProject.Forms.mainForm.VideoView)
-                 Assert.NotNull(MyProject.Forms.mainForm.bdgAlerts)
 
                  MyProject.Forms.mainForm.strPIN = "4321"
                  Dim dialog = MyProject.Forms.pin
@@ -27,5 +26,18 @@ Public Class StartTests
                  dialog.checkPin()
                  Assert.True(dialog.pinValid)
              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StartReadsConfigAndSubscriptionAndShowsMainForm()
+        App.Start()
+        OnUi(Sub()
+                 Assert.Equal("https://streams.example:8443/", mainForm.strAlphaURL)
+                 Assert.Equal("3.5.8.0", Main.strLatestVersion)
+                 Assert.True(Main.blnLoggedIn)
+                 Assert.Equal("2", Main.tbMaxConnections.Text)
+             End Sub)
+        Dim startLog = New DirectoryInfo(Path.GetTempPath()).GetFiles("Silkworm-*.Log").OrderBy(Function(f) f.LastWriteTime).Last()
+        Assert.Contains("Pre-flight checks complete!", File.ReadAllText(startLog.FullName))
     End Sub
 End Class

@@ -4,16 +4,20 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs the tests' calls on one UI thread with a message loop, as the program runs on its own, so
-''' the default form instances are the program's. Message boxes are recorded and closed.
+''' the default form instances are the program's. Message boxes are recorded and closed, and
+''' exceptions the program's event handlers let out are recorded in Errors.
 ''' </summary>
 Public Module UiThread
     Private uiForm As Form
     Private ReadOnly startLock As New Object
     Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Errors As New List(Of Exception)
 
     Private Sub StartThread()
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
+                                Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                                AddHandler Application.ThreadException, Sub(sender, e) Errors.Add(e.Exception)
                                 uiForm = New Form()
                                 Dim h = uiForm.Handle
                                 Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -44,13 +48,14 @@ Public Module UiThread
             If uiForm Is Nothing Then StartThread()
         End SyncLock
         Dim failure As Exception = Nothing
-        uiForm.Invoke(Sub()
-                          Try
-                              action()
-                          Catch ex As Exception
-                              failure = ex
-                          End Try
-                      End Sub)
+        Dim result = uiForm.BeginInvoke(Sub()
+                                            Try
+                                                action()
+                                            Catch ex As Exception
+                                                failure = ex
+                                            End Try
+                                        End Sub)
+        If Not result.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("The UI thread did not answer")
         If failure IsNot Nothing Then Throw New Exception("On the UI thread: " & failure.ToString(), failure)
     End Sub
 

@@ -1,0 +1,31 @@
+Imports ValvaTro.My
+
+''' <summary>
+''' Starts the program once for the tests, as its own start does: SplashScreen runs the pre-flight
+''' checks against the stand-ins and shows mainForm. The user is the stand-in's account alice.
+''' </summary>
+Public Module App
+    Public ReadOnly RecordingFolder As String = Path.Combine(Path.GetTempPath(), "valvatro-recordings")
+    Public ReadOnly StubLog As String = Environment.GetEnvironmentVariable("VALVATRO_STUB_LOG")
+    Private started As Boolean
+
+    Public ReadOnly Property Main As mainForm
+        Get
+            Return MyProject.Forms.mainForm
+        End Get
+    End Property
+
+    Public Sub Start()
+        If started Then Return
+        started = True
+        Directory.CreateDirectory(RecordingFolder)
+        OnUi(Sub()
+                 MySettings.Default.username = "alice"
+                 MySettings.Default.password = "alice-pass"
+                 MySettings.Default.recordingfolder = RecordingFolder
+                 MySettings.Default.Save()
+                 MyProject.Forms.SplashScreen.Show()
+             End Sub)
+        Assert.True(WaitFor(Function() MyProject.Forms.mainForm.Visible, 120), "mainForm was not shown")
+    End Sub
+End Module
