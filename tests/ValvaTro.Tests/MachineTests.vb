@@ -1,0 +1,58 @@
+Imports ValvaTro.My
+
+''' <summary>The Windows-only calls of the recording, clock, cast and file jobs, run under Mono.</summary>
+Public Class MachineTests
+    Public Sub New()
+        App.Start()
+    End Sub
+
+    <Fact>
+    Public Sub RecordingLandsInTheRecordingFolderAndIsRenamedOnStop()
+        For Each f In Directory.GetFiles(RecordingFolder)
+            File.Delete(f)
+        Next
+        OnUi(Sub() Main.unattendedRecording("https://streams.example:8443/live/alice/alice-pass/101.ts", "News_One_HD", "Morning News"))
+        Dim expected = $"{Now:yyyyMMdd HHmm} - News One HD (Morning News).ts"
+        Assert.True(WaitFor(Function() File.Exists(Path.Combine(RecordingFolder, expected)) AndAlso New FileInfo(Path.Combine(RecordingFolder, expected)).Length > 0, 30), "no recording in the folder")
+        Assert.Empty(Directory.GetFiles(Path.GetDirectoryName(RecordingFolder), "valvatro-recordings*"))
+        OnUi(Sub()
+                 Main.stopRecording("TEST", "0")
+                 Main.renameRecordingFile(expected)
+             End Sub)
+        Dim renamed = Directory.GetFiles(RecordingFolder).Single()
+        Assert.Matches("\(Morning News\)\[Stopped at \d\d-\d\d-\d\d\]\.ts$", renamed)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRecordingFilesDeletesTheSelectedFilesAndEnds()
+        For Each name In {"20260101 1000 - A.ts", "20260101 1100 - B.mp4"}
+            File.WriteAllText(Path.Combine(RecordingFolder, name), "x")
+        Next
+        OnUi(Sub()
+                 Dim manager = MyProject.Forms.recordingmanager
+                 manager.Show()
+                 manager.populateFileList()
+                 For Each item As ListViewItem In manager.lvRecordings.Items
+                     item.Selected = item.Text.StartsWith("20260101")
+                 Next
+                 manager.deleteRecordingFiles()
+                 manager.Hide()
+             End Sub)
+        Assert.False(File.Exists(Path.Combine(RecordingFolder, "20260101 1000 - A.ts")))
+        Assert.False(File.Exists(Path.Combine(RecordingFolder, "20260101 1100 - B.mp4")))
+    End Sub
+
+    <Fact>
+    Public Sub CastScanFindsTheStandInDevice()
+        OnUi(Sub() MyProject.Forms.castdevices.getCastable())
+        Assert.True(WaitFor(Function() castdevices._rendererItems.Count > 0, 15), "no cast device found")
+        Assert.Equal("ValvaTro Cast", OnUi(Function() castdevices._rendererItems(0).Name))
+    End Sub
+
+    <Fact>
+    Public Sub ClockTickFillsUkTime()
+        Assert.True(WaitFor(Function() Main.tbUKTime.Text <> "", 5))
+        Dim uk = TimeZoneInfo.ConvertTimeBySystemTimeZoneId(DateTime.UtcNow, "GMT Standard Time")
+        Assert.InRange(CDate(OnUi(Function() Main.tbUKTime.Text)), uk.AddSeconds(-5), uk.AddSeconds(1))
+    End Sub
+End Class
