@@ -40,4 +40,17 @@ Public Class StartTests
         Dim startLog = New DirectoryInfo(Path.GetTempPath()).GetFiles("Silkworm-*.Log").OrderBy(Function(f) f.LastWriteTime).Last()
         Assert.Contains("Pre-flight checks complete!", File.ReadAllText(startLog.FullName))
     End Sub
+
+    <Fact>
+    Public Sub WrongPasswordIsRefusedAndTheRightOneLogsInAgain()
+        App.Start()
+        Try
+            OnUi(Sub() Main.GetSubInfo("alice", "wrong", "MAIN"))
+            Assert.False(OnUi(Function() Main.blnLoggedIn))
+            Assert.Equal(0, OnUi(Function() MyProject.Forms.Diagnostics.imgConnectAlpha.Tag))
+        Finally
+            OnUi(Sub() Main.GetSubInfo("alice", "alice-pass", "MAIN"))
+        End Try
+        Assert.True(OnUi(Function() Main.blnLoggedIn))
+    End Sub
 End Class

@@ -4,13 +4,12 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs the tests' calls on one UI thread with a message loop, as the program runs on its own, so
-''' the default form instances are the program's. Message boxes are recorded and closed, and
+''' the default form instances are the program's. Message boxes are closed, and
 ''' exceptions the program's event handlers let out are recorded in Errors.
 ''' </summary>
 Public Module UiThread
     Private uiForm As Form
     Private ReadOnly startLock As New Object
-    Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Errors As New List(Of Exception)
 
     Private Sub StartThread()
@@ -35,9 +34,6 @@ Public Module UiThread
     Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" Then
-                SyncLock Messages
-                    Messages.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & f.Text)
-                End SyncLock
                 f.Close()
             End If
         Next
