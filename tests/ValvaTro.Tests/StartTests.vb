@@ -39,6 +39,7 @@ Public Class StartTests
              End Sub)
         Dim startLog = New DirectoryInfo(Path.GetTempPath()).GetFiles("Silkworm-*.Log").OrderBy(Function(f) f.LastWriteTime).Last()
         Assert.Contains("Pre-flight checks complete!", File.ReadAllText(startLog.FullName))
+        Assert.Empty(Errors)
     End Sub
 
     <Fact>
