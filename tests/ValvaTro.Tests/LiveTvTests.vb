@@ -1,0 +1,26 @@
+''' <summary>Live TV: categories, channels and playing a channel, against the stand-in panel.</summary>
+Public Class LiveTvTests
+    Public Sub New()
+        App.Start()
+    End Sub
+
+    <Fact>
+    Public Sub LiveTvListsCategoriesAndChannelsAndPlaysAChannelWithNowNext()
+        OnUi(Sub()
+                 Main.liveTVMode()
+                 Dim categories = Main.lvCategory.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
+                 Assert.Contains("UK | News", categories)
+                 Assert.Contains("Sports", categories)
+                 Main.lvCategory.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "UK | News").Selected = True
+                 Main.categoryClicked()
+                 Dim channels = Main.lvStream.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
+                 Assert.Equal({"News One HD", "News One SD", "World Report"}, channels.OrderBy(Function(c) c))
+                 Main.lvStream.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "News One HD").Selected = True
+                 Main.channelClicked("0")
+                 Assert.NotEqual("", Main.tbEPGNow.Text)
+                 Assert.NotEqual("", Main.tbEPGNext.Text)
+             End Sub)
+        Assert.True(WaitFor(Function() Main.Player.IsPlaying, 20), "the channel did not play")
+        OnUi(Sub() mediabuttons.stopPressed())
+    End Sub
+End Class
