@@ -28,4 +28,13 @@ Public Module App
              End Sub)
         Assert.True(WaitFor(Function() MyProject.Forms.mainForm.Visible, 120), "mainForm was not shown")
     End Sub
+
+    ''' <summary>Selects a list's item by its text as a click does: focus, focused item, selection.</summary>
+    Public Sub ClickItem(list As ListView, text As String)
+        Dim item = list.Items.Cast(Of ListViewItem).First(Function(i) i.Text = text)
+        list.Focus()
+        list.SelectedItems.Clear()
+        item.Focused = True
+        item.Selected = True
+    End Sub
 End Module

@@ -11,11 +11,11 @@ Public Class LiveTvTests
                  Dim categories = Main.lvCategory.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
                  Assert.Contains("UK | News", categories)
                  Assert.Contains("Sports", categories)
-                 Main.lvCategory.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "UK | News").Selected = True
+                 ClickItem(Main.lvCategory, "UK | News")
                  Main.categoryClicked()
                  Dim channels = Main.lvStream.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
                  Assert.Equal({"News One HD", "News One SD", "World Report"}, channels.OrderBy(Function(c) c))
-                 Main.lvStream.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "News One HD").Selected = True
+                 ClickItem(Main.lvStream, "News One HD")
                  Main.channelClicked("0")
                  Assert.NotEqual("", Main.tbEPGNow.Text)
                  Assert.NotEqual("", Main.tbEPGNext.Text)

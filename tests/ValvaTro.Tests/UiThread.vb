@@ -55,6 +55,11 @@ Public Module UiThread
         If failure IsNot Nothing Then Throw New Exception("On the UI thread: " & failure.ToString(), failure)
     End Sub
 
+    ''' <summary>Starts the call on the UI thread without waiting, for one that opens a modal dialog.</summary>
+    Public Sub PostUi(action As Action)
+        uiForm.BeginInvoke(action)
+    End Sub
+
     Public Function OnUi(Of T)(func As Func(Of T)) As T
         Dim result As T
         OnUi(Sub() result = func())
