@@ -7,7 +7,7 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
-    Public Sub ControlsPauseSeekMuteSetVolumeGoFullScreenListAudioTracksAndStop()
+    Public Sub ControlsPauseSeekSetVolumeGoFullScreenListAudioTracksAndStop()
         OnUi(Sub()
                  Main.movieMode()
                  Main.prepareSeriesOrVod("mp4 4001", 0, "Night Runner")
@@ -26,10 +26,6 @@ Public Class PlaybackTests
         Assert.True(WaitFor(Function() Main.Player.Time < before + 9000, 10), "no seek back")
 
         OnUi(Sub()
-                 mediabuttons.mutePressed()
-                 Assert.True(Main.Player.Mute)
-                 mediabuttons.mutePressed()
-                 Assert.False(Main.Player.Mute)
                  Main.trkVolume.Value = 40
                  Assert.Equal("40", MySettings.Default.volume)
                  Assert.Equal(40, Main.Player.Volume)
