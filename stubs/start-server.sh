@@ -13,7 +13,7 @@ if [ "${1:-}" = "--fresh" ]; then rm -rf "$STATE/userdata.json" "$STATE/site.log
 nohup mono "$EXE" "$STUBS" >> "$STATE/server.log" 2>&1 < /dev/null &
 pid=$!
 echo "$pid" > "$STATE/server.pid"
-for _ in $(seq 120); do
+for _ in $(seq 360); do
   if curl -sf -o /dev/null --max-time 5 --cacert "$STUBS/certs/ca.crt" "https://appconfig.example/silkworm/php/getconfig.php?appver=05" \
      && (exec 3<>/dev/tcp/127.0.0.1/587) 2>/dev/null; then
     echo "stand-in ready (pid $pid; log $STATE/server.log)"
@@ -26,5 +26,5 @@ for _ in $(seq 120); do
   fi
   sleep 0.5
 done
-echo "start-server: the stand-in did not answer within 60 s" >&2
+echo "start-server: the stand-in did not answer within 180 s" >&2
 exit 1
