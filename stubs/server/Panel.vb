@@ -97,11 +97,11 @@ Module Panel
             Case "get_vod_categories"
                 Return SendJson(ctx, Categories(Films))
             Case "get_live_streams"
-                Return SendJson(ctx, LiveStreams(base, cat))
+                Return SendJson(ctx, Listing(Live("channels"), base, cat, "stream_id"))
             Case "get_series"
-                Return SendJson(ctx, SeriesList(base, cat))
+                Return SendJson(ctx, Listing(Series("series"), base, cat, "series_id"))
             Case "get_vod_streams"
-                Return SendJson(ctx, VodStreams(base, cat))
+                Return SendJson(ctx, Listing(Films("films"), base, cat, "stream_id", "container_extension"))
             Case "get_series_info"
                 Return SendJson(ctx, SeriesInfo(base, Arg(q, "series_id")))
             Case "get_vod_info"
@@ -150,33 +150,18 @@ Module Panel
         Return RealUnix(StartTime.AddDays(-CInt(item("added_days_ago")))).ToString()
     End Function
 
-    Private Function LiveStreams(base As String, cat As String) As JArray
+    ' One list of the panel (channels, films or series), of a category or all, with the fields the
+    ' program reads: its ids and name, and the icon as a URL where it has one.
+    Private Function Listing(items As JToken, base As String, cat As String, ParamArray fields As String()) As JArray
         Dim result As New JArray
-        Dim num = 0
-        For Each c In Live("channels")
-            num += 1
-            If cat <> "" AndAlso CStr(c("category_id")) <> cat Then Continue For
-            result.Add(New JObject From {
-                {"num", num}, {"name", c("name")}, {"stream_type", "live"}, {"stream_id", c("stream_id")},
-                {"stream_icon", Icon(base, c("icon"))}, {"epg_channel_id", c("epg_channel_id")},
-                {"added", Added(c)}, {"category_id", CStr(c("category_id"))}, {"custom_sid", ""},
-                {"tv_archive", 0}, {"direct_source", ""}, {"tv_archive_duration", 0}})
-        Next
-        Return result
-    End Function
-
-    Private Function VodStreams(base As String, cat As String) As JArray
-        Dim result As New JArray
-        Dim num = 0
-        For Each f In Films("films")
-            num += 1
-            If cat <> "" AndAlso CStr(f("category_id")) <> cat Then Continue For
-            result.Add(New JObject From {
-                {"num", num}, {"name", f("name")}, {"stream_type", "movie"}, {"stream_id", f("stream_id")},
-                {"stream_icon", Icon(base, f("icon"))}, {"rating", f("rating")},
-                {"rating_5based", Math.Round(CDbl(f("rating")) / 2, 1)}, {"added", Added(f)},
-                {"category_id", CStr(f("category_id"))}, {"container_extension", f("container_extension")},
-                {"custom_sid", ""}, {"direct_source", ""}})
+        For Each item In items
+            If cat <> "" AndAlso CStr(item("category_id")) <> cat Then Continue For
+            Dim entry As New JObject From {{"name", item("name")}, {"category_id", CStr(item("category_id"))}}
+            For Each field In fields
+                entry(field) = item(field)
+            Next
+            If item("icon") IsNot Nothing Then entry("stream_icon") = Icon(base, item("icon"))
+            result.Add(entry)
         Next
         Return result
     End Function
