@@ -28,7 +28,7 @@ Public Module UiThread
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
-        ready.WaitOne()
+        If Not ready.WaitOne(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("The UI thread did not start (is the display there?)")
     End Sub
 
     Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
