@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports ValvaTro.My
 
 ''' <summary>
@@ -36,5 +37,15 @@ Public Module App
         list.SelectedItems.Clear()
         item.Focused = True
         item.Selected = True
+    End Sub
+
+    ''' <summary>Calls a form's own (private) method, such as a button's handler.</summary>
+    Public Function Run(target As Object, method As String, ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, args)
+    End Function
+
+    ''' <summary>Runs a MouseClick handler as a left click on the control does.</summary>
+    Public Sub Click(target As Object, handler As String)
+        Run(target, handler, target, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 End Module

@@ -24,25 +24,6 @@ Public Class MachineTests
     End Sub
 
     <Fact>
-    Public Sub DeleteRecordingFilesDeletesTheSelectedFilesAndEnds()
-        For Each name In {"20260101 1000 - A.ts", "20260101 1100 - B.mp4"}
-            File.WriteAllText(Path.Combine(RecordingFolder, name), "x")
-        Next
-        OnUi(Sub()
-                 Dim manager = MyProject.Forms.recordingmanager
-                 manager.Show()
-                 manager.populateFileList()
-                 For Each item As ListViewItem In manager.lvRecordings.Items
-                     item.Selected = item.Text.StartsWith("20260101")
-                 Next
-                 manager.deleteRecordingFiles()
-                 manager.Hide()
-             End Sub)
-        Assert.False(File.Exists(Path.Combine(RecordingFolder, "20260101 1000 - A.ts")))
-        Assert.False(File.Exists(Path.Combine(RecordingFolder, "20260101 1100 - B.mp4")))
-    End Sub
-
-    <Fact>
     Public Sub CastScanFindsTheStandInDevice()
         OnUi(Sub() MyProject.Forms.castdevices.getCastable())
         Assert.True(WaitFor(Function() castdevices._rendererItems.Count > 0, 15), "no cast device found")

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -11,6 +12,8 @@ Public Module UiThread
     Private uiForm As Form
     Private ReadOnly startLock As New Object
     Public ReadOnly Errors As New List(Of Exception)
+    ''' <summary>The texts of the message boxes closed, each the box's own string fields.</summary>
+    Public ReadOnly Messages As New List(Of String)
 
     Private Sub StartThread()
         Dim ready As New ManualResetEvent(False)
@@ -34,6 +37,8 @@ Public Module UiThread
     Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" Then
+                Dim texts = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String))
+                Messages.Add(String.Join(vbLf, texts.Select(Function(x) x.GetValue(f))))
                 f.Close()
             End If
         Next

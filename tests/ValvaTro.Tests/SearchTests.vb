@@ -1,0 +1,40 @@
+Imports ValvaTro.My
+
+''' <summary>Search of the current mode's streams, and locating a stream's category.</summary>
+Public Class SearchTests
+    Public Sub New()
+        App.Start()
+    End Sub
+
+    <Fact>
+    Public Sub SearchListsTheStreamsOfTheModeWhoseNameHoldsTheText()
+        OnUi(Sub() Main.liveTVMode())
+        PostUi(Sub() Click(Main, "btnSearch_MouseClick"))
+        Assert.True(WaitFor(Function() MyProject.Forms.searchform.Visible, 10), "no search dialog")
+        OnUi(Sub()
+                 Dim form = MyProject.Forms.searchform
+                 Assert.Equal("Search LIVE TV Channels for...?", form.lblSearchLabel.Text)
+                 form.tbSearchCriteria.Text = "NEWS"
+                 Run(form, "OKbutton")
+             End Sub)
+        Assert.True(WaitFor(Function() Not MyProject.Forms.searchform.Visible, 10), "the dialog stayed open")
+        Dim found = OnUi(Function() Main.lvStream.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList())
+        Assert.Equal({"News One HD", "News One SD"}, found.OrderBy(Function(n) n))
+    End Sub
+
+    <Fact>
+    Public Sub LocateNamesTheCategoryOfAChannelAndOfAFilm()
+        Messages.Clear()
+        For Each mode In {(1, "world", "World Report", "That channel can be found in the Category: UK | News"),
+                          (3, "night", "Night Runner", "That film can be found in the Category: Action")}
+            OnUi(Sub()
+                     If mode.Item1 = 1 Then Main.liveTVMode() Else Main.movieMode()
+                     Main.populateSearches(If(mode.Item1 = 1, Main.StrLiveStream, Main.strVodStream), mode.Item2, "MAIN")
+                     ClickItem(Main.lvStream, mode.Item3)
+                     Main.cmsRightClick.Show(Main.lvStream, New Drawing.Point(5, 5))
+                     Main.tsmLocateStream.PerformClick()
+                 End Sub)
+            Assert.Contains(mode.Item4, Messages.Last())
+        Next
+    End Sub
+End Class
