@@ -39,6 +39,11 @@ Public Module App
         item.Selected = True
     End Sub
 
+    ''' <summary>The texts of a list, read on the UI thread (the forms' default instances are its own).</summary>
+    Public Function Names(list As Func(Of ListView)) As List(Of String)
+        Return OnUi(Function() list().Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList())
+    End Function
+
     ''' <summary>Calls a form's own (private) method, such as a button's handler.</summary>
     Public Function Run(target As Object, method As String, ParamArray args() As Object) As Object
         Return target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, args)
