@@ -62,7 +62,21 @@ Public Module UiThread
 
     ''' <summary>Starts the call on the UI thread without waiting, for one that opens a modal dialog.</summary>
     Public Sub PostUi(action As Action)
-        uiForm.BeginInvoke(action)
+        uiForm.BeginInvoke(Sub()
+                               Try
+                                   action()
+                               Catch ex As Exception
+                                   Errors.Add(ex)
+                               End Try
+                           End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Waits until a dialog that has closed has left its modal loop, which ends at the next message
+    ''' the loop takes: a call posted sooner would run inside it.
+    ''' </summary>
+    Public Sub WaitClosed(dialog As Func(Of Form))
+        If Not WaitFor(Function() Not dialog().Modal, 10) Then Throw New TimeoutException("The dialog did not close")
     End Sub
 
     Public Function OnUi(Of T)(func As Func(Of T)) As T
