@@ -18,7 +18,6 @@ Public Class seriesexplorer
                 rtbEpisodePlot.Text = Nothing
                 lblSeriesTitle.Text = infojson.Item("name")
                 tbSeriesDescription.Text = infojson.Item("plot")
-                imgSeriesImage.ImageLocation = infojson.Item("cover")
                 If infojson.Item("genre") <> "" Then
                     lblGenre.Text = "Genre: " & infojson.Item("genre").ToString
                     lblGenre.Visible = True

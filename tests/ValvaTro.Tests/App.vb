@@ -39,6 +39,26 @@ Public Module App
         item.Selected = True
     End Sub
 
+    ''' <summary>
+    ''' Opens a series in the series explorer as a click on it does, and waits for its seasons and
+    ''' for its cover, whose download under Mono must end before the next one starts.
+    ''' </summary>
+    Public Function OpenSeries(category As String, name As String) As seriesexplorer
+        OnUi(Sub()
+                 Main.SeriesMode()
+                 ClickItem(Main.lvCategory, category)
+                 Main.categoryClicked()
+                 ClickItem(Main.lvStream, name)
+             End Sub)
+        PostUi(Sub() Main.channelClicked("0"))
+        Assert.True(WaitFor(Function()
+                                Dim explorer = MyProject.Forms.seriesexplorer
+                                Return explorer.Visible AndAlso explorer.flpSeasons.Controls.Count > 0 AndAlso
+                                    explorer.imgSeriesImage.Image IsNot Nothing AndAlso explorer.imgSeriesImage.Image IsNot explorer.imgSeriesImage.InitialImage
+                            End Function, 20), "the series explorer did not open")
+        Return OnUi(Function() MyProject.Forms.seriesexplorer)
+    End Function
+
     ''' <summary>The texts of a list, read on the UI thread (the forms' default instances are its own).</summary>
     Public Function Names(list As Func(Of ListView)) As List(Of String)
         Return OnUi(Function() list().Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList())

@@ -8,15 +8,8 @@ Public Class SeriesTests
 
     <Fact>
     Public Sub SeriesExplorerListsSeasonsAndEpisodesAndPlaysAnEpisode()
-        OnUi(Sub()
-                 Main.SeriesMode()
-                 ClickItem(Main.lvCategory, "Drama Series")
-                 Main.categoryClicked()
-                 ClickItem(Main.lvStream, "The Long Road")
-             End Sub)
-        PostUi(Sub() Main.channelClicked("0"))
-        Dim explorer = OnUi(Function() MyProject.Forms.seriesexplorer)
-        Assert.True(WaitFor(Function() explorer.Visible AndAlso explorer.flpSeasons.Controls.Count = 2, 20), "no seasons")
+        Dim explorer = OpenSeries("Drama Series", "The Long Road")
+        Assert.Equal(2, OnUi(Function() explorer.flpSeasons.Controls.Count))
         OnUi(Sub()
                  explorer.seasonButtonClicked(explorer.flpSeasons.Controls(0), EventArgs.Empty)
                  Assert.NotEqual(0, explorer.lvEpisodes.Items.Count)
@@ -24,6 +17,7 @@ Public Class SeriesTests
                  explorer.Close()
                  Main.prepareSeriesOrVod(episode.Tag, 0, episode.Text)
              End Sub)
+        WaitClosed(Function() explorer)
         Assert.True(WaitFor(Function() Main.Player.IsPlaying, 20), "the episode did not play")
         OnUi(Sub() mediabuttons.stopPressed())
     End Sub

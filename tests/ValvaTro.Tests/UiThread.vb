@@ -76,7 +76,7 @@ Public Module UiThread
     ''' the loop takes: a call posted sooner would run inside it.
     ''' </summary>
     Public Sub WaitClosed(dialog As Func(Of Form))
-        If Not WaitFor(Function() Not dialog().Modal, 10) Then Throw New TimeoutException("The dialog did not close")
+        If Not WaitFor(Function() Not dialog().Modal, 10) Then Throw New TimeoutException("The dialog did not close: " & String.Join(vbLf, Errors))
     End Sub
 
     Public Function OnUi(Of T)(func As Func(Of T)) As T
