@@ -1,0 +1,96 @@
+Imports ValvaTro.My
+
+''' <summary>Schedules: added by hand with repeats, clashes refused, edited, deleted, recorded on time.</summary>
+Public Class ScheduleTests
+    Public Sub New()
+        App.Start()
+    End Sub
+
+    Private Shared ReadOnly Property Manager As recordingmanager
+        Get
+            Return MyProject.Forms.recordingmanager
+        End Get
+    End Property
+
+    ''' <summary>Adds a schedule of News One HD in the recording manager's add-manual dialog.</summary>
+    Private Shared Sub AddManual(start As Date, [stop] As Date, days As Integer, repeats As Integer)
+        OnUi(Sub() If Not Manager.Visible Then Manager.Show())
+        PostUi(Sub() Click(Manager, "btnAddManualSchedule_MouseClick"))
+        Assert.True(WaitFor(Function() MyProject.Forms.addmanual.Visible AndAlso MyProject.Forms.addmanual.lvCategory.Items.Count > 0, 10), "no add-manual dialog")
+        OnUi(Sub()
+                 Dim dialog = MyProject.Forms.addmanual
+                 ClickItem(dialog.lvCategory, "UK | News")
+                 Click(dialog, "lvCategory_MouseClick")
+                 ClickItem(dialog.lvChannels, "News One HD")
+                 dialog.dtStartDate.Value = start
+                 dialog.dtStopTime.Value = [stop]
+                 dialog.numDays.Value = days
+                 dialog.numRepeat.Value = repeats
+                 Click(dialog, "btnAddToSchedule_MouseClick")
+                 dialog.Close()
+             End Sub)
+        WaitClosed(Function() MyProject.Forms.addmanual)
+    End Sub
+
+    Private Shared Function Starts() As List(Of Date)
+        Return Names(Function() Manager.lvSchedule).Select(Function(s) CDate(s)).ToList()
+    End Function
+
+    <Fact>
+    Public Sub ManualSchedulesRepeatRefuseAClashAreEditedAndDeleted()
+        Dim start = Today.AddDays(1).AddHours(10)
+        AddManual(start, start.AddHours(1), 1, 2)
+        Assert.Equal({start, start.AddDays(1), start.AddDays(2)}, Starts())
+
+        Messages.Clear()
+        AddManual(start.AddMinutes(30), start.AddMinutes(90), 0, 0)
+        Assert.Contains(Messages, Function(m) m.Contains("There is a clash"))
+        Assert.Equal(3, Starts().Count)
+
+        OnUi(Sub() Manager.lvSchedule.Items(0).Selected = True)
+        PostUi(Sub() Click(Manager, "btnEditSelected_MouseClick"))
+        Assert.True(WaitFor(Function() MyProject.Forms.schedit.Visible, 10), "no schedule editor")
+        OnUi(Sub()
+                 MyProject.Forms.schedit.dtpStopRecordingTime.Value = start.AddMinutes(30)
+                 Click(MyProject.Forms.schedit, "btnSave_MouseClick")
+             End Sub)
+        WaitClosed(Function() MyProject.Forms.schedit)
+        Assert.Equal(start.AddMinutes(30), OnUi(Function() CDate(Manager.lvSchedule.Items(0).SubItems(1).Text)))
+
+        OnUi(Sub()
+                 For Each item As ListViewItem In Manager.lvSchedule.Items
+                     item.Selected = True
+                 Next
+                 Click(Manager, "btnDeleteSchedule_MouseClick")
+             End Sub)
+        Assert.True(WaitFor(Function() Not Manager.bgwDeleteBatchSchedule.IsBusy AndAlso Manager.lvSchedule.Items.Count = 0, 10), "not deleted")
+        OnUi(Sub()
+                 Manager.getUserSchedules("USER", "RECMAN")
+                 Assert.Empty(Manager.lvSchedule.Items)
+                 Manager.Close()
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheNextScheduleIsShownCheckedAMinuteBeforeAndRecordedFromStartToStop()
+        For Each f In Directory.GetFiles(RecordingFolder)
+            File.Delete(f)
+        Next
+        Dim now = Date.Now.AddSeconds(15)
+        Dim start = now.Date.AddHours(now.Hour).AddMinutes(now.Minute + 2)
+        AddManual(start, start.AddMinutes(1), 0, 0)
+        OnUi(Sub() Manager.Close())
+
+        Assert.True(WaitFor(Function() Main.lblEditNext.Visible AndAlso Main.tbQueuedSchedule.Text.Contains(start.ToString("HH:mm")), 5), "the next schedule is not shown")
+        Assert.True(WaitFor(Function() Main.lblPrecording.Visible AndAlso Main.Recorder.IsPlaying, 80), "no pre-record check")
+        Assert.True(WaitFor(Function() Not Main.lblPrecording.Visible, 40), "the pre-record check did not end")
+        Assert.DoesNotContain("R005", OnUi(Function() alerting.getAlerts().ToString()))
+
+        Dim recording = Path.Combine(RecordingFolder, $"{start:yyyyMMdd HHmm} - News One HD.ts")
+        Assert.True(WaitFor(Function() Main.Recorder.IsPlaying AndAlso File.Exists(recording), 40), "the schedule did not start recording")
+        Assert.True(Date.Now >= start)
+        Assert.True(WaitFor(Function() Not Main.Recorder.IsPlaying, 75), "the recording did not stop")
+        Assert.True(Date.Now >= start.AddMinutes(1))
+        Assert.True(New FileInfo(Directory.GetFiles(RecordingFolder).Single()).Length > 0)
+    End Sub
+End Class
