@@ -43,6 +43,8 @@ Public Class appupdater
 
     Private Sub downloadAndRun(strURL As String, strFileName As String, blnRunAfter As Boolean, strArguments As String)
 
+        ' Mono has no folder for CommonDocuments (the dialog would throw): start at MyDocuments there.
+        If Environment.GetFolderPath(FolderBrowserDialog.RootFolder) = "" Then FolderBrowserDialog.RootFolder = Environment.SpecialFolder.MyDocuments
         Dim Result As DialogResult = FolderBrowserDialog.ShowDialog()
 
         Dim strFolderPath As String = FolderBrowserDialog.SelectedPath

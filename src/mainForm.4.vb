@@ -553,7 +553,7 @@ Partial Public Class mainForm
 
                 ttGeneric.SetToolTip(btnRecording, "Stop Recording")   ' change tooltip to user reflects what they are seeing onscreen
 
-                recordingmanager.lblCurrentlyRecording.Text = strFilename.Substring(16, strFilename.Length - 20)
+                recordingmanager.lblCurrentlyRecording.Text = Path.GetFileNameWithoutExtension(strFilename).Substring(16)
                 recordingmanager.lblCurrentlyRecording.Visible = True
                 getActiveConnectionAsThread()
 
@@ -743,7 +743,7 @@ Partial Public Class mainForm
 
             ttGeneric.SetToolTip(btnRecording, "Stop Recording")   ' change tooltip to user reflects what they are seeing onscreen
 
-            recordingmanager.lblCurrentlyRecording.Text = strFilename.Substring(16, strFilename.Length - 20)
+            recordingmanager.lblCurrentlyRecording.Text = Path.GetFileNameWithoutExtension(strFilename).Substring(16)
             recordingmanager.lblCurrentlyRecording.Visible = True
 
             getActiveConnectionAsThread()

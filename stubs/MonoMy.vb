@@ -6,6 +6,8 @@
 '   it has not changed as an empty string. There are no earlier version's settings to upgrade
 '   from here; Reload drops the loaded values so the next read fetches them from the store, and
 '   the provider writes each value through its type's converter.
+' - My.Computer.Network: Mono's DownloadFile with showUI fails building its progress dialog, so
+'   the download runs without it.
 Namespace My
     <Configuration.SettingsProvider(GetType(MonoSettingsProvider))>
     Partial Friend NotInheritable Class MySettings
@@ -39,6 +41,20 @@ Namespace My
                 Return _fileSystem
             End Get
         End Property
+
+        Private ReadOnly _network As New MonoNetwork
+
+        Public Shadows ReadOnly Property Network As MonoNetwork
+            Get
+                Return _network
+            End Get
+        End Property
+    End Class
+
+    Friend Class MonoNetwork
+        Public Sub DownloadFile(address As String, destinationFileName As String, userName As String, password As String, showUI As Boolean, connectionTimeout As Integer, overwrite As Boolean)
+            Call New Devices.Network().DownloadFile(address, destinationFileName, userName, password, False, connectionTimeout, overwrite)
+        End Sub
     End Class
 
     Friend Class MonoFileSystem

@@ -8,6 +8,7 @@ Imports ValvaTro.My
 Public Module App
     Public ReadOnly RecordingFolder As String = Path.Combine(Path.GetTempPath(), "valvatro-recordings")
     Public ReadOnly StubLog As String = Environment.GetEnvironmentVariable("VALVATRO_STUB_LOG")
+    Public ReadOnly Stubs As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(App).Assembly.Location), "../../../../../stubs"))
     Private started As Boolean
 
     Public ReadOnly Property Main As mainForm

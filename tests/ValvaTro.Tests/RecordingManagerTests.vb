@@ -11,7 +11,7 @@ Public Class RecordingManagerTests
         For Each f In Directory.GetFiles(RecordingFolder)
             File.Delete(f)
         Next
-        Dim media = Path.Combine(Path.GetDirectoryName(GetType(RecordingManagerTests).Assembly.Location), "../../../../../stubs/media/live1.ts")
+        Dim media = Path.Combine(Stubs, "media", "live1.ts")
         Dim recording = Path.Combine(RecordingFolder, "20261201 1000 - News One HD.ts")
         File.Copy(media, recording)
         File.WriteAllText(Path.Combine(RecordingFolder, "20261201 1100 - World Report.mp4"), "x")
