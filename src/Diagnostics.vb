@@ -112,6 +112,7 @@ Public Class Diagnostics
         If imgConnectAlpha.Tag = 1 Then
             Dim alphaHostname As String = mainForm.strAlphaURL
             alphaHostname = alphaHostname.Replace("https://", "")
+            alphaHostname = alphaHostname.Replace("http://", "")
             alphaHostname = alphaHostname.Replace("/", "")
 
             Dim intPort As Short = alphaHostname.IndexOf(":")

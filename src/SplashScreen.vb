@@ -157,7 +157,7 @@ Public Class SplashScreen
 
     Private Sub SplashScreen_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         'Write log file.....
-        Dim strLogFileName As String = "Silkworm-" & Format(Now, "yyyy-MM-dd HHmmss") & ".Log"
+        Dim strLogFileName As String = "Silkworm-" & Format(Now, "yyyy-MM-dd HHmmss") & ".log"
         ' The name includes seconds, so each run normally opens a new file; append mode only
         ' matters if two closes land in the same second.
         Dim writer As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(mainForm.strTmpPath & strLogFileName, True)
@@ -172,7 +172,7 @@ Public Class SplashScreen
     End Sub
 
     Private Function purgeLogFiles()
-        ' This matches the "Silkworm-*.Log" files written on closing. The current run's log does
+        ' This matches the "Silkworm-*.log" files written on closing. The current run's log does
         ' not exist yet, so only earlier runs are purged.
         Dim filteredFiles As String() = Directory.GetFiles(mainForm.strTmpPath, $"Silkworm-*.log", searchOption:=SearchOption.TopDirectoryOnly)
 

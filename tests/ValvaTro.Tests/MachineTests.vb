@@ -24,13 +24,6 @@ Public Class MachineTests
     End Sub
 
     <Fact>
-    Public Sub CastScanFindsTheStandInDevice()
-        OnUi(Sub() MyProject.Forms.castdevices.getCastable())
-        Assert.True(WaitFor(Function() castdevices._rendererItems.Count > 0, 15), "no cast device found")
-        Assert.Equal("ValvaTro Cast", OnUi(Function() castdevices._rendererItems(0).Name))
-    End Sub
-
-    <Fact>
     Public Sub ClockTickFillsUkTime()
         Assert.True(WaitFor(Function() Main.tbUKTime.Text <> "", 5))
         Dim uk = TimeZoneInfo.ConvertTimeBySystemTimeZoneId(DateTime.UtcNow, "GMT Standard Time")

@@ -37,7 +37,7 @@ Public Class StartTests
                  Assert.True(Main.blnLoggedIn)
                  Assert.Equal("2", Main.tbMaxConnections.Text)
              End Sub)
-        Dim startLog = New DirectoryInfo(Path.GetTempPath()).GetFiles("Silkworm-*.Log").OrderBy(Function(f) f.LastWriteTime).Last()
+        Dim startLog = New DirectoryInfo(Path.GetTempPath()).GetFiles("Silkworm-*.log").OrderBy(Function(f) f.LastWriteTime).Last()
         Assert.Contains("Pre-flight checks complete!", File.ReadAllText(startLog.FullName))
         Assert.Empty(Errors)
     End Sub

@@ -14,6 +14,8 @@ Public Module UiThread
     Public ReadOnly Errors As New List(Of Exception)
     ''' <summary>The texts of the message boxes closed, each the box's own string fields.</summary>
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The button a message box holding one of these texts is answered with; others close.</summary>
+    Public ReadOnly Answers As New Dictionary(Of String, DialogResult)
 
     Private Sub StartThread()
         Dim ready As New ManualResetEvent(False)
@@ -38,8 +40,10 @@ Public Module UiThread
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim texts = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String))
-                Messages.Add(String.Join(vbLf, texts.Select(Function(x) x.GetValue(f))))
-                f.Close()
+                Dim text = String.Join(vbLf, texts.Select(Function(x) x.GetValue(f)))
+                Messages.Add(text)
+                Dim answer = Answers.FirstOrDefault(Function(a) text.Contains(a.Key))
+                If answer.Key Is Nothing Then f.Close() Else f.DialogResult = answer.Value
             End If
         Next
     End Sub
