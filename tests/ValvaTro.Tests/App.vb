@@ -2,8 +2,9 @@ Imports System.Reflection
 Imports ValvaTro.My
 
 ''' <summary>
-''' Starts the program once for the tests, as its own start does: SplashScreen runs the pre-flight
-''' checks against the stand-ins and shows mainForm. The user is the stand-in's account alice.
+''' Starts the program once for the tests, as its own start does for a new user: SplashScreen runs
+''' the pre-flight checks against the stand-ins, asks for the account (the stand-in's alice) in
+''' Settings and shows mainForm.
 ''' </summary>
 Public Module App
     Public ReadOnly RecordingFolder As String = Path.Combine(Path.GetTempPath(), "valvatro-recordings")
@@ -21,12 +22,19 @@ Public Module App
         If started Then Return
         started = True
         Directory.CreateDirectory(RecordingFolder)
+        ' A new user: no account saved, so the start asks for one in Settings.
         OnUi(Sub()
-                 MySettings.Default.username = "alice"
-                 MySettings.Default.password = "alice-pass"
+                 MySettings.Default.username = ""
+                 MySettings.Default.password = ""
                  MySettings.Default.recordingfolder = RecordingFolder
                  MySettings.Default.Save()
-                 MyProject.Forms.SplashScreen.Show()
+             End Sub)
+        PostUi(Sub() MyProject.Forms.SplashScreen.Show())
+        Assert.True(WaitFor(Function() MyProject.Forms.Settings.Visible, 60), "Settings was not opened for the account")
+        OnUi(Sub()
+                 MyProject.Forms.Settings.tbUsername.Text = "alice"
+                 MyProject.Forms.Settings.tbPassword.Text = "alice-pass"
+                 MyProject.Forms.Settings.Close()
              End Sub)
         Assert.True(WaitFor(Function() MyProject.Forms.mainForm.Visible, 120), "mainForm was not shown")
     End Sub
@@ -39,6 +47,15 @@ Public Module App
         item.Focused = True
         item.Selected = True
     End Sub
+
+    ''' <summary>
+    ''' True once the player plays and the playing timer, on a thread of its own, has ended its
+    ''' start-up work (subtitles, bookmark, playlist entry): a stop pressed during it can hang here.
+    ''' Read on the UI thread.
+    ''' </summary>
+    Public Function PlayingSettled() As Boolean
+        Return Main.Player.IsPlaying AndAlso Not Main.blnIsConnecting AndAlso Main.lblConnecting.Text = "" AndAlso Not Main.spnConnectingSpinner.Visible
+    End Function
 
     ''' <summary>
     ''' Opens a series in the series explorer as a click on it does, and waits for its seasons and

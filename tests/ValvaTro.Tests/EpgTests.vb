@@ -54,7 +54,7 @@ Public Class EpgTests
                  guide.Close()
              End Sub)
         WaitClosed(Function() guide)
-        Assert.True(WaitFor(Function() Main.Player.IsPlaying, 20), "the channel did not play")
+        Assert.True(WaitFor(AddressOf PlayingSettled, 20), "the channel did not play")
         OnUi(Sub() mediabuttons.stopPressed())
     End Sub
 
@@ -86,7 +86,7 @@ Public Class EpgTests
                  search.Close()
              End Sub)
         WaitClosed(Function() search)
-        Assert.True(WaitFor(Function() Main.Player.IsPlaying, 20), "the channel did not play")
+        Assert.True(WaitFor(AddressOf PlayingSettled, 20), "the channel did not play")
         OnUi(Sub() mediabuttons.stopPressed())
     End Sub
 End Class

@@ -20,7 +20,7 @@ Public Class LiveTvTests
                  Assert.NotEqual("", Main.tbEPGNow.Text)
                  Assert.NotEqual("", Main.tbEPGNext.Text)
              End Sub)
-        Assert.True(WaitFor(Function() Main.Player.IsPlaying, 20), "the channel did not play")
+        Assert.True(WaitFor(AddressOf PlayingSettled, 20), "the channel did not play")
         OnUi(Sub() mediabuttons.stopPressed())
     End Sub
 End Class

@@ -12,7 +12,7 @@ Public Class PlaybackTests
                  Main.movieMode()
                  Main.prepareSeriesOrVod("mp4 4001", 0, "Night Runner")
              End Sub)
-        Assert.True(WaitFor(Function() Main.Player.IsPlaying AndAlso Main.Player.Time > 0, 20), "the film did not play")
+        Assert.True(WaitFor(Function() PlayingSettled() AndAlso Main.Player.Time > 0, 20), "the film did not play")
 
         OnUi(Sub() mediabuttons.Play())
         Assert.True(WaitFor(Function() Not Main.Player.IsPlaying, 5), "not paused")

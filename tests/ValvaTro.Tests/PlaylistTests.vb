@@ -50,7 +50,7 @@ Public Class PlaylistTests
         WaitClosed(Function() MyProject.Forms.playlist)
         Assert.True(WaitFor(Function()
                                 playlist.getPlaylist(False)
-                                Return Main.Player.IsPlaying AndAlso Not Newtonsoft.Json.Linq.JArray.Parse(MyProject.Forms.playlist.strPlaylist).Any(Function(p) CStr(p("streamid")) = "4001")
+                                Return PlayingSettled() AndAlso Not Newtonsoft.Json.Linq.JArray.Parse(MyProject.Forms.playlist.strPlaylist).Any(Function(p) CStr(p("streamid")) = "4001")
                             End Function, 20), "the film played is still in the playlist")
         OnUi(Sub() mediabuttons.stopPressed())
 

@@ -18,7 +18,7 @@ Public Class SeriesTests
                  Main.prepareSeriesOrVod(episode.Tag, 0, episode.Text)
              End Sub)
         WaitClosed(Function() explorer)
-        Assert.True(WaitFor(Function() Main.Player.IsPlaying, 20), "the episode did not play")
+        Assert.True(WaitFor(AddressOf PlayingSettled, 20), "the episode did not play")
         OnUi(Sub() mediabuttons.stopPressed())
     End Sub
 End Class

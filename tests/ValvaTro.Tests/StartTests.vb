@@ -38,6 +38,7 @@ Public Class StartTests
                  Assert.Equal("2", Main.tbMaxConnections.Text)
              End Sub)
         Dim startLog = New DirectoryInfo(Path.GetTempPath()).GetFiles("Silkworm-*.log").OrderBy(Function(f) f.LastWriteTime).Last()
+        Assert.Contains("User Sub: alice added.", File.ReadAllText(startLog.FullName))
         Assert.Contains("Pre-flight checks complete!", File.ReadAllText(startLog.FullName))
         Assert.Empty(Errors)
     End Sub
