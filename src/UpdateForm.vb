@@ -103,6 +103,8 @@ Public Class UpdateForm
             MsgBox("Could not delete the Channel Files, they may be locked or in use by another process.", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
         End Try
 
-        downloadChannelFiles()
+        ' Run after Shown has returned: Mono raises Shown on a later ShowDialog only if the form
+        ' was not closed inside it.
+        BeginInvoke(New MethodInvoker(AddressOf downloadChannelFiles))
     End Sub
 End Class

@@ -32,6 +32,17 @@ Public Class ScheduleTests
         WaitClosed(Function() MyProject.Forms.addmanual)
     End Sub
 
+    ''' <summary>Opens the schedule editor from a link on mainForm and closes it unchanged.</summary>
+    Private Shared Sub OpenEditor(link As String, channel As String)
+        PostUi(Sub() Run(Main, link, Nothing, New LinkLabelLinkClickedEventArgs(Nothing, MouseButtons.Left)))
+        Assert.True(WaitFor(Function() MyProject.Forms.schedit.Visible, 10), "no schedule editor")
+        OnUi(Sub()
+                 Assert.Equal(channel, MyProject.Forms.schedit.tbChannelProg.Text)
+                 Click(MyProject.Forms.schedit, "btnCloseCancel_MouseClick")
+             End Sub)
+        WaitClosed(Function() MyProject.Forms.schedit)
+    End Sub
+
     Private Shared Function Starts() As List(Of Date)
         Return Names(Function() Manager.lvSchedule).Select(Function(s) CDate(s)).ToList()
     End Function
@@ -82,6 +93,7 @@ Public Class ScheduleTests
         OnUi(Sub() Manager.Close())
 
         Assert.True(WaitFor(Function() Main.lblEditNext.Visible AndAlso Main.tbQueuedSchedule.Text.Contains(start.ToString("HH:mm")), 5), "the next schedule is not shown")
+        OpenEditor("lblEditNext_LinkClicked", "News One HD")
         Assert.True(WaitFor(Function() Main.lblPrecording.Visible AndAlso Main.Recorder.IsPlaying, 80), "no pre-record check")
         Assert.True(WaitFor(Function() Not Main.lblPrecording.Visible, 40), "the pre-record check did not end")
         Assert.DoesNotContain("R005", OnUi(Function() alerting.getAlerts().ToString()))
@@ -89,6 +101,7 @@ Public Class ScheduleTests
         Dim recording = Path.Combine(RecordingFolder, $"{start:yyyyMMdd HHmm} - News One HD.ts")
         Assert.True(WaitFor(Function() Main.Recorder.IsPlaying AndAlso File.Exists(recording), 40), "the schedule did not start recording")
         Assert.True(Date.Now >= start)
+        OpenEditor("lblEditNow_LinkClicked", "News One HD")
         Assert.True(WaitFor(Function() Not Main.Recorder.IsPlaying, 75), "the recording did not stop")
         Assert.True(Date.Now >= start.AddMinutes(1))
         Assert.True(New FileInfo(Directory.GetFiles(RecordingFolder).Single()).Length > 0)
