@@ -195,7 +195,9 @@ Partial Public Class mainForm
             End If
 
             If playlistId <> "0" AndAlso playlistId IsNot Nothing Then
-                playlist.deletePlaylistTableEntry(playlistId)
+                ' On the UI thread: this timer runs on a thread of its own, where the playlist form
+                ' would be another instance (and under Mono its creation there can hang).
+                BeginInvoke(New MethodInvoker(Sub() playlist.deletePlaylistTableEntry(playlistId)))
             End If
 
             lblConnecting.Text = ""

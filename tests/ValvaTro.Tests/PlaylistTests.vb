@@ -48,10 +48,13 @@ Public Class PlaylistTests
                  Click(MyProject.Forms.playlist, "btnPlaySelected_MouseClick")
              End Sub)
         WaitClosed(Function() MyProject.Forms.playlist)
-        Assert.True(WaitFor(Function()
-                                playlist.getPlaylist(False)
-                                Return PlayingSettled() AndAlso Not Newtonsoft.Json.Linq.JArray.Parse(MyProject.Forms.playlist.strPlaylist).Any(Function(p) CStr(p("streamid")) = "4001")
-                            End Function, 20), "the film played is still in the playlist")
+        ' The entry is read from the site on this thread: the playing timer deletes it on its own.
+        Assert.True(WaitFor(AddressOf PlayingSettled, 20), "the film did not play")
+        Dim siteList = OnUi(Function() Main.strSitePath & "/silkworm/php/getplaylist.php?username=alice")
+        Assert.True(Enumerable.Range(0, 50).Any(Function(i)
+                                                   Threading.Thread.Sleep(200)
+                                                   Return Not Newtonsoft.Json.Linq.JArray.Parse(New Net.WebClient().DownloadString(siteList)).Any(Function(p) CStr(p("streamid")) = "4001")
+                                               End Function), "the film played is still in the playlist")
         OnUi(Sub() mediabuttons.stopPressed())
 
         PostUi(Sub() Click(Main, "imgPlaylist_MouseClick"))
