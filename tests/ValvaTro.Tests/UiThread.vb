@@ -11,6 +11,8 @@ Imports System.Threading
 Public Module UiThread
     Private uiForm As Form
     Private ReadOnly startLock As New Object
+    Private startFailure As Exception
+    Private stage As String
     Public ReadOnly Errors As New List(Of Exception)
     ''' <summary>The texts of the message boxes closed, each the box's own string fields.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -20,20 +22,33 @@ Public Module UiThread
     Private Sub StartThread()
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
-                                Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
-                                AddHandler Application.ThreadException, Sub(sender, e) Errors.Add(e.Exception)
-                                uiForm = New Form()
-                                Dim h = uiForm.Handle
-                                Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
-                                AddHandler closer.Tick, AddressOf CloseMessageBoxes
-                                closer.Start()
-                                ready.Set()
+                                Try
+                                    stage = "mode"
+                                    Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                                    AddHandler Application.ThreadException, Sub(sender, e) Errors.Add(e.Exception)
+                                    stage = "form"
+                                    uiForm = New Form()
+                                    stage = "handle"
+                                    Dim h = uiForm.Handle
+                                    stage = "timer"
+                                    Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
+                                    AddHandler closer.Tick, AddressOf CloseMessageBoxes
+                                    closer.Start()
+                                    stage = "ready"
+                                    ready.Set()
+                                Catch ex As Exception
+                                    stage = ex.ToString()
+                                    Throw
+                                End Try
                                 Application.Run()
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
-        If Not ready.WaitOne(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("The UI thread did not start (is the display there?)")
+        If Not ready.WaitOne(TimeSpan.FromSeconds(60)) Then
+            startFailure = New TimeoutException("The UI thread did not start (is the display there?) at " & stage)
+            Throw startFailure
+        End If
     End Sub
 
     Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
@@ -50,6 +65,7 @@ Public Module UiThread
 
     Public Sub OnUi(action As Action)
         SyncLock startLock
+            If startFailure IsNot Nothing Then Throw startFailure
             If uiForm Is Nothing Then StartThread()
         End SyncLock
         Dim failure As Exception = Nothing
