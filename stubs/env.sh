@@ -11,8 +11,8 @@ export VALVATRO_STUB_LOG="${VALVATRO_STUB_LOG:-/tmp/valvatro-stubs.log}"
 if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:99
   # A display left by a stopped run keeps its lock and socket files: start Xvfb unless it is alive.
-  xpid=$(tr -d ' ' < /tmp/.X99-lock 2>/dev/null)
-  read -r _ xcomm xstate _ < "/proc/${xpid:-0}/stat" 2>/dev/null
+  xpid=$(tr -d ' ' 2>/dev/null < /tmp/.X99-lock)
+  read -r _ xcomm xstate _ 2>/dev/null < "/proc/${xpid:-0}/stat"
   if [ "$xcomm" != "(Xvfb)" ] || [ "$xstate" = Z ]; then
     rm -f /tmp/.X99-lock /tmp/.X11-unix/X99
     Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
