@@ -17,9 +17,9 @@ Public Class SearchTests
                  form.tbSearchCriteria.Text = "NEWS"
                  Run(form, "OKbutton")
              End Sub)
-        Assert.True(WaitFor(Function() Not MyProject.Forms.searchform.Visible, 10), "the dialog stayed open")
-        Dim found = OnUi(Function() Main.lvStream.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList())
-        Assert.Equal({"News One HD", "News One SD"}, found.OrderBy(Function(n) n))
+        WaitClosed(Function() MyProject.Forms.searchform)
+        Assert.True(WaitFor(Function() Main.lvStream.Items.Count = 2, 10), "no search results")
+        Assert.Equal({"News One HD", "News One SD"}, Names(Function() Main.lvStream).OrderBy(Function(n) n))
     End Sub
 
     <Fact>
