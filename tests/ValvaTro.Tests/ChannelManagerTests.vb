@@ -25,6 +25,7 @@ Public Class ChannelManagerTests
         OnUi(Sub()
                  Main.blnPINUsed = False
                  Main.liveTVMode()
+                 Manager.tbcTabs.SelectTab(0)
                  Manager.Show()
                  ClickItem(Manager.lvCategory, "UK | News")
                  Click(Manager, "lvCategory_MouseClick")
@@ -60,6 +61,7 @@ Public Class ChannelManagerTests
         ' Unlocking in the channel manager asks for the PIN once in a session.
         OnUi(Sub()
                  Main.blnPINUsed = False
+                 Manager.tbcTabs.SelectTab(0)
                  Manager.Show()
                  ClickItem(Manager.lvLockHide, "Sports")
              End Sub)
@@ -77,7 +79,10 @@ Public Class ChannelManagerTests
 
         ' Changing the PIN asks for the current one, then takes the new one.
         For Each change In {("0000", "4321"), ("4321", "0000")}
-            OnUi(Sub() Manager.Show())
+            OnUi(Sub()
+                     Manager.tbcTabs.SelectTab(0)
+                     Manager.Show()
+                 End Sub)
             PostUi(Sub() Click(Manager, "btnChangePin_MouseClick"))
             EnterPin(change.Item1)
             EnterPin(change.Item2)

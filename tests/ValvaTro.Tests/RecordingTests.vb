@@ -23,7 +23,11 @@ Public Class RecordingTests
     Public Sub RecordingIsRefusedWithoutAFreeConnection()
         ' Two other players (curl) hold both of alice's connections.
         Dim streams = Enumerable.Range(0, 2).Select(Function(i) Process.Start("curl", "-sk -o /dev/null " & Live102)).ToList()
-        Threading.Thread.Sleep(1500)
+        Dim userInfo = "https://streams.example:8443/player_api.php?username=alice&password=alice-pass"
+        Assert.True(Enumerable.Range(0, 50).Any(Function(i)
+                                                   Threading.Thread.Sleep(200)
+                                                   Return CStr(Newtonsoft.Json.Linq.JObject.Parse(New Net.WebClient().DownloadString(userInfo))("user_info")("active_cons")) = "2"
+                                               End Function), "the players did not connect")
         Try
             OnUi(Sub() Main.attendedRecording(Live102, "News One SD", "", "CPBTN"))
             Assert.False(OnUi(Function() Main.Recorder.IsPlaying))
