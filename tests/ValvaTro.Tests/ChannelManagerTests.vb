@@ -12,6 +12,7 @@ Public Class ChannelManagerTests
                  MyProject.Forms.pin.tbPin.Text = pin
                  MyProject.Forms.pin.checkPin()
              End Sub)
+        WaitClosed(Function() MyProject.Forms.pin)
     End Sub
 
     Private Shared ReadOnly Property Manager As channelmanager
