@@ -7,12 +7,12 @@ Public Class ChannelManagerTests
     End Sub
 
     Private Shared Sub EnterPin(pin As String)
-        Assert.True(WaitFor(Function() MyProject.Forms.pin.Visible, 10), "no PIN dialog")
+        ' A new dialog has an empty box (its Shown clears it); the one just answered keeps the PIN.
+        Assert.True(WaitFor(Function() MyProject.Forms.pin.Visible AndAlso MyProject.Forms.pin.tbPin.Text = "", 10), "no PIN dialog")
         OnUi(Sub()
                  MyProject.Forms.pin.tbPin.Text = pin
                  MyProject.Forms.pin.checkPin()
              End Sub)
-        WaitClosed(Function() MyProject.Forms.pin)
     End Sub
 
     Private Shared ReadOnly Property Manager As channelmanager
@@ -54,6 +54,7 @@ Public Class ChannelManagerTests
         ' The locked category opens with the PIN only.
         PostUi(Sub() Run(Main, "imgLocked_Click", Main, EventArgs.Empty))
         EnterPin("9999")
+        WaitClosed(Function() MyProject.Forms.pin)
         Assert.True(OnUi(Function() Main.imgLocked.Visible))
         PostUi(Sub() Run(Main, "imgLocked_Click", Main, EventArgs.Empty))
         EnterPin("0000")
