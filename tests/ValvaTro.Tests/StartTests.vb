@@ -12,6 +12,7 @@ Public Class StartTests
                  Assert.NotNull(MyProject.Forms.SplashScreen.tbStartupText)
                  Assert.NotNull(MyProject.Forms.mainForm.VideoView)
 
+                 Dim userPin = MyProject.Forms.mainForm.strPIN
                  MyProject.Forms.mainForm.strPIN = "4321"
                  Dim dialog = MyProject.Forms.pin
                  dialog.lblPinText.Text = "Enter your PIN"
@@ -25,6 +26,7 @@ Public Class StartTests
                  dialog.tbPin.Text = "9999"
                  dialog.checkPin()
                  Assert.True(dialog.pinValid)
+                 MyProject.Forms.mainForm.strPIN = userPin
              End Sub)
     End Sub
 
