@@ -77,6 +77,18 @@ Public Module App
         Return OnUi(Function() MyProject.Forms.seriesexplorer)
     End Function
 
+    ''' <summary>Opens a film in the movie explorer as a click on it does.</summary>
+    Public Sub OpenFilm(category As String, name As String)
+        OnUi(Sub()
+                 Main.movieMode()
+                 ClickItem(Main.lvCategory, category)
+                 Main.categoryClicked()
+                 ClickItem(Main.lvStream, name)
+             End Sub)
+        PostUi(Sub() Main.channelClicked("0"))
+        Assert.True(WaitFor(Function() MyProject.Forms.movieexplorer.Visible, 20), "no movie explorer")
+    End Sub
+
     ''' <summary>The texts of a list, read on the UI thread (the forms' default instances are its own).</summary>
     Public Function Names(list As Func(Of ListView)) As List(Of String)
         Return OnUi(Function() list().Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList())

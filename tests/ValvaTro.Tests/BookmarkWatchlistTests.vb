@@ -62,12 +62,8 @@ Public Class BookmarkWatchlistTests
         OnUi(Sub()
                  Main.movieMode()
                  Main.delWatchlistForUserByType()
-                 ClickItem(Main.lvCategory, "Action")
-                 Main.categoryClicked()
-                 ClickItem(Main.lvStream, "Night Runner")
              End Sub)
-        PostUi(Sub() Main.channelClicked("0"))
-        Assert.True(WaitFor(Function() MyProject.Forms.movieexplorer.Visible, 20), "no movie explorer")
+        OpenFilm("Action", "Night Runner")
         OnUi(Sub()
                  Dim explorer = MyProject.Forms.movieexplorer
                  Assert.False(explorer.swcWatchList.Checked)
