@@ -54,7 +54,7 @@ Public Module App
     ''' Read on the UI thread.
     ''' </summary>
     Public Function PlayingSettled() As Boolean
-        Return Not Main.blnIsConnecting AndAlso Main.lblConnecting.Text = "" AndAlso Not Main.spnConnectingSpinner.Visible AndAlso Main.Player.IsPlaying
+        Return Not Main.blnIsConnecting AndAlso Not Main.spnConnectingSpinner.Visible AndAlso Main.Player.IsPlaying
     End Function
 
     ''' <summary>
