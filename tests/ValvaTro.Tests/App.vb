@@ -57,6 +57,12 @@ Public Module App
         Return Not Main.blnIsConnecting AndAlso Not Main.spnConnectingSpinner.Visible AndAlso Main.Player.IsPlaying
     End Function
 
+    ''' <summary>Waits until a play has settled (the <paramref name="what"/> plays), then stops it.</summary>
+    Public Sub StopOncePlaying(what As String)
+        Assert.True(WaitFor(AddressOf PlayingSettled, 20), $"the {what} did not play")
+        OnUi(Sub() mediabuttons.stopPressed())
+    End Sub
+
     ''' <summary>
     ''' Opens a series in the series explorer as a click on it does, and waits for its seasons and
     ''' for its cover, whose download under Mono must end before the next one starts.

@@ -54,8 +54,7 @@ Public Class EpgTests
                  guide.Close()
              End Sub)
         WaitClosed(Function() guide)
-        Assert.True(WaitFor(AddressOf PlayingSettled, 20), "the channel did not play")
-        OnUi(Sub() mediabuttons.stopPressed())
+        StopOncePlaying("channel")
     End Sub
 
     <Fact>
@@ -86,7 +85,6 @@ Public Class EpgTests
                  search.Close()
              End Sub)
         WaitClosed(Function() search)
-        Assert.True(WaitFor(AddressOf PlayingSettled, 20), "the channel did not play")
-        OnUi(Sub() mediabuttons.stopPressed())
+        StopOncePlaying("channel")
     End Sub
 End Class

@@ -20,7 +20,6 @@ Public Class LiveTvTests
                  Assert.NotEqual("", Main.tbEPGNow.Text)
                  Assert.NotEqual("", Main.tbEPGNext.Text)
              End Sub)
-        Assert.True(WaitFor(AddressOf PlayingSettled, 20), "the channel did not play")
-        OnUi(Sub() mediabuttons.stopPressed())
+        StopOncePlaying("channel")
     End Sub
 End Class

@@ -28,8 +28,7 @@ Public Class RecordingManagerTests
                  Assert.False(manager.Visible)
                  Assert.Equal("20261201 1000 - News One HD.ts", Main.tbNowPlaying.Text)
              End Sub)
-        Assert.True(WaitFor(AddressOf PlayingSettled, 20), "the recording did not play")
-        OnUi(Sub() mediabuttons.stopPressed())
+        StopOncePlaying("recording")
 
         OnUi(Sub()
                  Dim manager = MyProject.Forms.recordingmanager

@@ -18,7 +18,6 @@ Public Class SeriesTests
                  Main.prepareSeriesOrVod(episode.Tag, 0, episode.Text)
              End Sub)
         WaitClosed(Function() explorer)
-        Assert.True(WaitFor(AddressOf PlayingSettled, 20), "the episode did not play")
-        OnUi(Sub() mediabuttons.stopPressed())
+        StopOncePlaying("episode")
     End Sub
 End Class
