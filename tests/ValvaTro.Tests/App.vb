@@ -63,18 +63,23 @@ Public Module App
         OnUi(Sub() mediabuttons.stopPressed())
     End Sub
 
-    ''' <summary>
-    ''' Opens a series in the series explorer as a click on it does, and waits for its seasons and
-    ''' for its cover, whose download under Mono must end before the next one starts.
-    ''' </summary>
-    Public Function OpenSeries(category As String, name As String) As seriesexplorer
+    ''' <summary>In a mode, opens a category and clicks a stream in it, as a user's clicks do.</summary>
+    Private Sub ClickStream(mode As Action, category As String, name As String)
         OnUi(Sub()
-                 Main.SeriesMode()
+                 mode()
                  ClickItem(Main.lvCategory, category)
                  Main.categoryClicked()
                  ClickItem(Main.lvStream, name)
              End Sub)
         PostUi(Sub() Main.channelClicked("0"))
+    End Sub
+
+    ''' <summary>
+    ''' Opens a series in the series explorer as a click on it does, and waits for its seasons and
+    ''' for its cover, whose download under Mono must end before the next one starts.
+    ''' </summary>
+    Public Function OpenSeries(category As String, name As String) As seriesexplorer
+        ClickStream(Sub() Main.SeriesMode(), category, name)
         Assert.True(WaitFor(Function()
                                 Dim explorer = MyProject.Forms.seriesexplorer
                                 Return explorer.Visible AndAlso explorer.flpSeasons.Controls.Count > 0 AndAlso
@@ -85,13 +90,7 @@ Public Module App
 
     ''' <summary>Opens a film in the movie explorer as a click on it does.</summary>
     Public Sub OpenFilm(category As String, name As String)
-        OnUi(Sub()
-                 Main.movieMode()
-                 ClickItem(Main.lvCategory, category)
-                 Main.categoryClicked()
-                 ClickItem(Main.lvStream, name)
-             End Sub)
-        PostUi(Sub() Main.channelClicked("0"))
+        ClickStream(Sub() Main.movieMode(), category, name)
         Assert.True(WaitFor(Function() MyProject.Forms.movieexplorer.Visible, 20), "no movie explorer")
     End Sub
 
