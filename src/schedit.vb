@@ -222,7 +222,7 @@ Public Class schedit
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             ' The delete is queued and run on the background worker, and the form closes without
             ' waiting for it.
-            recordingmanager.lstDeleteScheduleItems.Add(tbChannelProg.Tag)
+            recordingmanager.lstDeleteScheduleItems.Add(getSplitElement(tbChannelProg.Tag, 0))
             recordingmanager.bgwDeleteBatchSchedule.RunWorkerAsync()
 
             Me.Close()

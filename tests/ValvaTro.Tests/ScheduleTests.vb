@@ -1,6 +1,6 @@
 Imports ValvaTro.My
 
-''' <summary>Schedules: added by hand with repeats, clashes refused, edited, deleted, recorded on time.</summary>
+''' <summary>Schedules: added by hand with repeats, clashes refused, edited, deleted (in the editor too), recorded on time.</summary>
 Public Class ScheduleTests
     Public Sub New()
         App.Start()
@@ -67,6 +67,15 @@ Public Class ScheduleTests
              End Sub)
         WaitClosed(Function() MyProject.Forms.schedit)
         Assert.Equal(start.AddMinutes(30), OnUi(Function() CDate(Manager.lvSchedule.Items(0).SubItems(1).Text)))
+
+        ' Deleted in the editor: the list is read from the site again once the delete has run.
+        OnUi(Sub() Manager.lvSchedule.Items(0).Selected = True)
+        PostUi(Sub() Click(Manager, "btnEditSelected_MouseClick"))
+        Assert.True(WaitFor(Function() MyProject.Forms.schedit.Visible, 10), "no schedule editor")
+        OnUi(Sub() Click(MyProject.Forms.schedit, "btnDeleteScheduleItem_MouseClick"))
+        WaitClosed(Function() MyProject.Forms.schedit)
+        Assert.True(WaitFor(Function() Not Manager.bgwDeleteBatchSchedule.IsBusy AndAlso Manager.lvSchedule.Items.Count <> 3, 10), "not deleted in the editor")
+        Assert.Equal({start.AddDays(1), start.AddDays(2)}, Starts())
 
         OnUi(Sub()
                  For Each item As ListViewItem In Manager.lvSchedule.Items
