@@ -106,7 +106,6 @@ Public Class mediabuttons
     Public Shared Sub Fullscreen()
         ' A Tag of "CAST" means casting is active, and full screen and pop-out are then ignored.
         If mainForm.btnCast.Tag <> "CAST" Then
-            fullScreenForm.ShowInTaskbar = False
             fullScreenForm.ShowIcon = False
 
             If Not mainForm.Player.Media Is Nothing Then
@@ -115,6 +114,9 @@ Public Class mediabuttons
                     ' The whole video panel moves between the two forms. It must leave
                     ' fullScreenForm before it is added back to mainForm.
                     fullScreenForm.Controls.Remove(mainForm.pnlTableLayout)
+                    ' Mono re-creates every child window (the video's too) when ShowInTaskbar
+                    ' changes on a form with a handle; Windows keeps them. So the panel is out first.
+                    fullScreenForm.ShowInTaskbar = False
                     mainForm.Controls.Add(mainForm.pnlTableLayout)
                     fullScreenForm.Hide()
                     mainForm.blnIsFullScreen = False
@@ -129,6 +131,11 @@ Public Class mediabuttons
                     mainForm.btnFullScreen.Image = My.Resources.full_screen
                     mainForm.tmrFullscreenTimer.Stop()
                     mainForm.pnlTableLayout.Dock = DockStyle.None
+                    ' Windows moves the panel back to its bounds from before docking; Mono only records
+                    ' them and leaves its window docked, so it is moved off them and back.
+                    Dim rctBounds As Rectangle = mainForm.pnlTableLayout.Bounds
+                    mainForm.pnlTableLayout.Bounds = Rectangle.Empty
+                    mainForm.pnlTableLayout.Bounds = rctBounds
                     mainForm.Player.AspectRatio = "Best Fit"
                     mainForm.pnlControls.Visible = True
                     fullScreenForm.TopMost = False
@@ -137,6 +144,7 @@ Public Class mediabuttons
                     setAspectRatio()
                     mainForm.Focus()
                 Else
+                    fullScreenForm.ShowInTaskbar = False
                     InitFullScreenForm()
                     mainForm.Player.AspectRatio = getAspectRatio()
                     mainForm.lblAspectRatioType.Text = getAspectRatio()
@@ -205,7 +213,10 @@ Public Class mediabuttons
             mainForm.Player.AspectRatio = getAspectRatio()
             mainForm.pnlControls.Visible = False
             mainForm.pnlTableLayout.RowCount = 1
+            ' As on leaving, the panel is out while ShowInTaskbar changes (Mono re-creates its windows).
+            fullScreenForm.Controls.Remove(mainForm.pnlTableLayout)
             fullScreenForm.ShowInTaskbar = True
+            fullScreenForm.Controls.Add(mainForm.pnlTableLayout)
             fullScreenForm.TopMost = True
         End If
     End Sub

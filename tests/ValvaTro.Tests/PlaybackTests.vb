@@ -1,18 +1,23 @@
 Imports ValvaTro.My
 
-''' <summary>The playback controls on a film from the stand-in panel.</summary>
+''' <summary>The playback controls on a film from the stand-in panel, full screen and pop-out.</summary>
 Public Class PlaybackTests
     Public Sub New()
         App.Start()
     End Sub
 
-    <Fact>
-    Public Sub ControlsPauseSeekSetVolumeGoFullScreenListAudioTracksAndStop()
+    ''' <summary>Plays the film Night Runner and waits until it plays.</summary>
+    Private Shared Sub PlayFilm()
         OnUi(Sub()
                  Main.movieMode()
                  Main.prepareSeriesOrVod("mp4 4001", 0, "Night Runner")
              End Sub)
         Assert.True(WaitFor(Function() PlayingSettled() AndAlso Main.Player.Time > 0, 20), "the film did not play")
+    End Sub
+
+    <Fact>
+    Public Sub ControlsPauseSeekSetVolumeGoFullScreenListAudioTracksAndStop()
+        PlayFilm()
 
         OnUi(Sub() mediabuttons.Play())
         Assert.True(WaitFor(Function() Not Main.Player.IsPlaying, 5), "not paused")
@@ -25,6 +30,7 @@ Public Class PlaybackTests
         OnUi(Sub() mediabuttons.rewindPressed())
         Assert.True(WaitFor(Function() Main.Player.Time < before + 9000, 10), "no seek back")
 
+        Dim designed = OnUi(Function() Main.pnlTableLayout.Bounds)
         OnUi(Sub()
                  Main.trkVolume.Value = 40
                  Assert.Equal("40", MySettings.Default.volume)
@@ -41,8 +47,45 @@ Public Class PlaybackTests
         PostUi(Sub() MyProject.Forms.playersettings.ShowDialog())
         Assert.True(WaitFor(Function() MyProject.Forms.playersettings.lvAudioTracks.Items.Count = 2, 10), "audio tracks not listed")
         OnUi(Sub() MyProject.Forms.playersettings.Close())
+        ' Back from full screen, the panel is where the designer has it, also once messages have run.
+        Assert.Equal(designed, OnUi(Function() Main.pnlTableLayout.Bounds))
 
         OnUi(Sub() mediabuttons.stopPressed())
         Assert.Null(OnUi(Function() Main.Player.Media))
+    End Sub
+
+    ''' <summary>
+    ''' True when the screen over the video view changes twice in a row, as a playing film does: a
+    ''' black window, or one that is only being mapped, does not.
+    ''' </summary>
+    Private Shared Function VideoShows() As Boolean
+        Dim area = Rectangle.Intersect(Main.VideoView.RectangleToScreen(Main.VideoView.ClientRectangle), Screen.PrimaryScreen.Bounds)
+        Dim shots As New List(Of Bitmap)
+        For i = 0 To 2
+            shots.Add(New Bitmap(area.Width, area.Height))
+            Using g = Graphics.FromImage(shots(i))
+                g.CopyFromScreen(area.Location, Point.Empty, area.Size)
+            End Using
+            Threading.Thread.Sleep(200)
+        Next
+        Dim changed = Function(a As Bitmap, b As Bitmap) Enumerable.Range(0, area.Width \ 4).Any(Function(x) Enumerable.Range(0, area.Height \ 4).Any(Function(y) a.GetPixel(x * 4, y * 4) <> b.GetPixel(x * 4, y * 4)))
+        Return changed(shots(0), shots(1)) AndAlso changed(shots(1), shots(2))
+    End Function
+
+    <Fact>
+    Public Sub PopOutShowsTheVideoTwiceAndBackLeavesTheVideoPanelAsDesigned()
+        PlayFilm()
+        Dim designed = OnUi(Function() Main.pnlTableLayout.Bounds)
+        Dim popOutSize As Size
+        For Each time In {"first", "second"}
+            OnUi(Sub() mediabuttons.popOutPressed())
+            Assert.True(WaitFor(Function() MyProject.Forms.fullScreenForm.Visible AndAlso VideoShows(), 10), $"no video in the {time} pop-out")
+            If time = "first" Then popOutSize = OnUi(Function() MyProject.Forms.fullScreenForm.Size)
+            Assert.Equal(popOutSize, OnUi(Function() MyProject.Forms.fullScreenForm.Size))
+            OnUi(Sub() mediabuttons.Fullscreen())
+            Assert.True(WaitFor(AddressOf VideoShows, 10), $"no video in mainForm after the {time} pop-out")
+            Assert.Equal(designed, OnUi(Function() Main.pnlTableLayout.Bounds))
+        Next
+        OnUi(Sub() mediabuttons.stopPressed())
     End Sub
 End Class
