@@ -48,6 +48,8 @@ Public Class castdevices
         AddHandler rendererDiscoverer.ItemAdded, AddressOf RendererDiscoverer_ItemAdded
 
         rendererDiscoverer.Start()
+        ' Mono cannot end the process while a discoverer that has found a device still runs; Windows can.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() rendererDiscoverer.Stop()
         ' The count right after Start is the baseline for the first timer tick.
         bytDevStart = _rendererItems.count
 

@@ -5,8 +5,19 @@ Namespace My
 
         Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
 
+        Private Shared addedHandler As Boolean
+
+        ' SaveMySettingsOnExit: the settings are saved when the application shuts down.
+        Private Shared Sub AutoSaveSettings(sender As Object, e As EventArgs)
+            If My.Application.SaveMySettingsOnExit Then My.Settings.Save()
+        End Sub
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
+                If Not addedHandler Then
+                    AddHandler My.Application.Shutdown, AddressOf AutoSaveSettings
+                    addedHandler = True
+                End If
                 Return defaultInstance
             End Get
         End Property

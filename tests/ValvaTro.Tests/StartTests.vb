@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Threading
 Imports ValvaTro.My
 
 Public Class StartTests
@@ -56,5 +57,77 @@ Public Class StartTests
             OnUi(Sub() Main.GetSubInfo("alice", "alice-pass", "MAIN"))
         End Try
         Assert.True(OnUi(Function() Main.blnLoggedIn))
+    End Sub
+
+    <Fact>
+    Public Sub SettingsChangedWithoutASaveAreSavedWhenTheApplicationShutsDown()
+        App.Start()
+        Dim width = OnUi(Function() MySettings.Default.popoutwidth)
+        Try
+            OnUi(Sub()
+                     MySettings.Default.popoutwidth = width + 1
+                     GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(MyProject.Application, Nothing)
+                 End Sub)
+            Assert.Equal(width + 1, New MySettings().popoutwidth)
+        Finally
+            OnUi(Sub() MySettings.Default.popoutwidth = width)
+        End Try
+    End Sub
+
+    ''' <summary>Starts a program on display :98, with a folder of its own for settings and temporary files where one is given.</summary>
+    Private Shared Function StartOn98(program As String, args As String, Optional folder As String = Nothing) As Process
+        Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        info.EnvironmentVariables("DISPLAY") = ":98"
+        If folder IsNot Nothing Then
+            info.EnvironmentVariables("XDG_DATA_HOME") = folder
+            info.EnvironmentVariables("TMPDIR") = folder
+        End If
+        Return Process.Start(info)
+    End Function
+
+    Private Shared Function Xdotool(args As String) As String
+        Using p = StartOn98("xdotool", args)
+            Dim output = p.StandardOutput.ReadToEnd().Trim()
+            p.WaitForExit()
+            Return output
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The program's own start in a process of its own, on a display of its own with a window
+    ''' manager, as a new user who answers the start's messages, closes Settings unfilled and then
+    ''' closes the main window: the process ends (the cast scan has found the stand-in device).
+    ''' </summary>
+    <Fact>
+    Public Sub TheProgramEndsOnceItsMainWindowHasClosed()
+        Dim folder = Path.Combine(Path.GetTempPath(), "valvatro-exit-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        ' A display that a stopped run left keeps its lock and socket files.
+        File.Delete("/tmp/.X98-lock")
+        File.Delete("/tmp/.X11-unix/X98")
+        Dim started As New List(Of Process) From {StartOn98("Xvfb", ":98 -screen 0 1280x1024x24")}
+        Try
+            Assert.True(SpinWait.SpinUntil(Function() File.Exists("/tmp/.X11-unix/X98"), 10000), "no display :98")
+            started.Add(StartOn98("openbox", ""))
+            Dim program = StartOn98("mono", Path.Combine(Stubs, "../src/bin/Debug/net48/ValvaTro.exe"), folder)
+            started.Add(program)
+            Dim active = ""
+            Dim until = Now.AddSeconds(90)
+            Do Until active.StartsWith("ValvaTro (Silkworm) - Release") OrElse Now > until
+                Thread.Sleep(1000)
+                active = Xdotool("getactivewindow getwindowname")
+                If active = "ValvaTro (Silkworm)" Then Xdotool("key Return")
+                If active = "Settings" Then Xdotool("key Escape")
+            Loop
+            Assert.StartsWith("ValvaTro (Silkworm) - Release", active)
+            Assert.Contains("Found 1 Castable Device/s", File.ReadAllText(Directory.GetFiles(folder, "Silkworm-*.log").Single()))
+            Xdotool("key alt+F4")
+            Assert.True(program.WaitForExit(15000), "the program did not end")
+        Finally
+            For Each p In started
+                If Not p.HasExited Then p.Kill()
+            Next
+            Directory.Delete(folder, True)
+        End Try
     End Sub
 End Class
