@@ -17,7 +17,8 @@ conf=$here/avahi-daemon.conf
 publish_pid=$dir/publish.pid
 avahi_pid=$dir/avahi-daemon.pid
 
-alive() { [ -f "$1" ] && kill -0 "$(cat "$1")" 2>/dev/null; }
+# Alive: the pid in the file is a running avahi process (a stopped run's pid may be reused).
+alive() { [ -f "$1" ] && grep -qs avahi "/proc/$(cat "$1")/comm"; }
 
 dbus_running() {
     [ -S /run/dbus/system_bus_socket ] && [ -f /run/dbus/pid ] &&
@@ -32,7 +33,7 @@ start() {
         dbus-daemon --system --fork || { echo "cast-device: dbus-daemon failed" >&2; return 1; }
     fi
 
-    if ! avahi-daemon -c 2>/dev/null; then
+    if ! pgrep -x avahi-daemon >/dev/null; then
         rm -f /run/avahi-daemon/pid
         setsid avahi-daemon -f "$conf" --no-rlimits --no-proc-title \
             >"$dir/avahi-daemon.log" 2>&1 </dev/null &
