@@ -45,7 +45,14 @@ fi
 SAN="$(printf 'DNS:%s,' "${HOSTS[@]}")IP:127.0.0.1"
 if [ ! -s server.crt ] || [ "$(cat san.txt 2>/dev/null)" != "$SAN" ] || ! openssl verify -CAfile ca.crt server.crt >/dev/null 2>&1 \
    || ! openssl x509 -checkend 86400 -noout -in server.crt >/dev/null; then
-  openssl req -newkey rsa:2048 -nodes -sha256 -keyout server.key -out server.csr -subj "/CN=streams.example" 2>/dev/null
+  # Mono's PVK reader fails (HttpListener resets every TLS connection) on a key any of whose private
+  # parts is shorter than its full width (256 bytes for the exponent, 128 for the rest): make another.
+  until openssl genrsa -out server.key 2048 2>/dev/null && openssl rsa -in server.key -noout -text 2>/dev/null | awk '
+      /^[a-zA-Z]/ { part = $1 } /^ / { gsub(/[ :]/, ""); hex[part] = hex[part] $0 }
+      END { for (p in hex) { sub(/^00/, "", hex[p]); n[p] = length(hex[p]) / 2 }
+            exit !(n["privateExponent:"] == 256 && n["prime1:"] == 128 && n["prime2:"] == 128 &&
+                   n["exponent1:"] == 128 && n["exponent2:"] == 128 && n["coefficient:"] == 128) }'; do :; done
+  openssl req -new -key server.key -sha256 -out server.csr -subj "/CN=streams.example" 2>/dev/null
   printf 'subjectAltName=%s\nbasicConstraints=CA:FALSE\nkeyUsage=critical,digitalSignature,keyEncipherment\nextendedKeyUsage=serverAuth\n' "$SAN" > server.ext
   openssl x509 -req -sha256 -days 825 -in server.csr -CA ca.crt -CAkey ca.key -CAcreateserial -extfile server.ext -out server.crt 2>/dev/null
   echo "$SAN" > san.txt
