@@ -17,8 +17,9 @@ conf=$here/avahi-daemon.conf
 publish_pid=$dir/publish.pid
 avahi_pid=$dir/avahi-daemon.pid
 
-# Alive: the pid in the file is a running avahi process (a stopped run's pid may be reused).
-alive() { [ -f "$1" ] && grep -qs avahi "/proc/$(cat "$1")/comm"; }
+# Alive: the pid in the file is an avahi process that has not ended (a killed one may stay a
+# zombie, and a stopped run's pid may be reused).
+alive() { [ -f "$1" ] && grep -qs "(avahi[^)]*) [^Z]" "/proc/$(cat "$1")/stat"; }
 
 dbus_running() {
     [ -S /run/dbus/system_bus_socket ] && [ -f /run/dbus/pid ] &&
@@ -33,7 +34,7 @@ start() {
         dbus-daemon --system --fork || { echo "cast-device: dbus-daemon failed" >&2; return 1; }
     fi
 
-    if ! pgrep -x avahi-daemon >/dev/null; then
+    if ! alive /run/avahi-daemon/pid; then
         rm -f /run/avahi-daemon/pid
         setsid avahi-daemon -f "$conf" --no-rlimits --no-proc-title \
             >"$dir/avahi-daemon.log" 2>&1 </dev/null &
