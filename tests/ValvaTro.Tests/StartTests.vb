@@ -74,9 +74,12 @@ Public Class StartTests
         End Try
     End Sub
 
-    ''' <summary>Starts a program on display :98, with a folder of its own for settings and temporary files where one is given.</summary>
-    Private Shared Function StartOn98(program As String, args As String, Optional folder As String = Nothing) As Process
-        Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+    ''' <summary>
+    ''' Starts a program on display :98, with a folder of its own for settings and temporary files
+    ''' where one is given; only output that is read is redirected (an unread pipe can fill and block).
+    ''' </summary>
+    Private Shared Function StartOn98(program As String, args As String, Optional folder As String = Nothing, Optional readOutput As Boolean = False) As Process
+        Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = readOutput}
         info.EnvironmentVariables("DISPLAY") = ":98"
         If folder IsNot Nothing Then
             info.EnvironmentVariables("XDG_DATA_HOME") = folder
@@ -86,7 +89,7 @@ Public Class StartTests
     End Function
 
     Private Shared Function Xdotool(args As String) As String
-        Using p = StartOn98("xdotool", args)
+        Using p = StartOn98("xdotool", args, readOutput:=True)
             Dim output = p.StandardOutput.ReadToEnd().Trim()
             p.WaitForExit()
             Return output
