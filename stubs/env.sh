@@ -1,5 +1,5 @@
 # Sourced by ./start, tests/run and .ci/run: the environment ValvaTro runs in under Mono on Linux,
-# with an X display (Xvfb :99 where there is none), the stand-ins of stubs/ and their settings.
+# with an X display (Xvfb :99 and openbox where there is none), the stand-ins of stubs/ and their settings.
 stubs=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
 export MONO_IOMAP=all
 # LibVLC's threads block signals, so Mono's default signal-based GC suspend waits for ever once
@@ -17,6 +17,8 @@ if [ -z "${DISPLAY:-}" ]; then
     rm -f /tmp/.X99-lock /tmp/.X11-unix/X99
     Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
     for i in $(seq 50); do [ -e /tmp/.X11-unix/X99 ] && break; sleep 0.1; done
+    # A window manager activates a window again when a dialog over it closes, as a desktop does.
+    openbox >/dev/null 2>&1 &
   fi
 fi
 sh "$stubs/cast-device.sh" start >/dev/null

@@ -63,11 +63,34 @@ Public Module UiThread
         Next
     End Sub
 
-    Public Sub OnUi(action As Action)
+    ''' <summary>
+    ''' True unless a modal form other than the innermost open dialog (the one form ShowDialog leaves
+    ''' enabled) has the focus: under a window manager the focus reaches a dialog some time after it
+    ''' shows, or leaves a closing one late, and Mono ignores a Close while another modal form is active.
+    ''' </summary>
+    Private Function FocusSettled() As Boolean
+        Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f.Enabled)
+        Return Form.ActiveForm Is Nothing OrElse Form.ActiveForm Is dialog OrElse Not Form.ActiveForm.Modal
+    End Function
+
+    ''' <summary>Waits, 10 s at most, until the focus has settled on the UI thread.</summary>
+    Private Sub Settle()
         SyncLock startLock
             If startFailure IsNot Nothing Then Throw startFailure
             If uiForm Is Nothing Then StartThread()
         End SyncLock
+        Dim until As Date = Now.AddSeconds(10)
+        Dim settled As Boolean
+        Do
+            Dim result = uiForm.BeginInvoke(Sub() settled = FocusSettled())
+            If Not result.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("The UI thread did not answer")
+            If settled Then Return
+            Thread.Sleep(20)
+        Loop While Now < until
+    End Sub
+
+    Public Sub OnUi(action As Action)
+        Settle()
         Dim failure As Exception = Nothing
         Dim result = uiForm.BeginInvoke(Sub()
                                             Try
@@ -82,6 +105,7 @@ Public Module UiThread
 
     ''' <summary>Starts the call on the UI thread without waiting, for one that opens a modal dialog.</summary>
     Public Sub PostUi(action As Action)
+        Settle()
         uiForm.BeginInvoke(Sub()
                                Try
                                    action()
