@@ -449,6 +449,9 @@ Partial Public Class mainForm
         tmrTaskTimer.Stop()
         tmrClockTimer.Stop()
         tmrCastingTimer.Stop()
+        ' Under Mono, LibVLC's thread that raised Player.Playing counts as a foreground thread and
+        ' the process waits for it to end: the playback stops here, as the end of the process does on Windows.
+        Player.Stop()
 
         Me.Dispose()
         Application.Exit()

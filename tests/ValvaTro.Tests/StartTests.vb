@@ -98,8 +98,8 @@ Public Class StartTests
 
     ''' <summary>
     ''' The program's own start in a process of its own, on a display of its own with a window
-    ''' manager, as a new user who answers the start's messages, closes Settings unfilled and then
-    ''' closes the main window: the process ends (the cast scan has found the stand-in device).
+    ''' manager, as a new user who answers the start's messages, logs in in Settings, plays a channel
+    ''' and then closes the main window: the process ends (the cast scan has found the stand-in device).
     ''' </summary>
     <Fact>
     Public Sub TheProgramEndsOnceItsMainWindowHasClosed()
@@ -115,17 +115,38 @@ Public Class StartTests
             Dim program = StartOn98("mono", Path.Combine(Stubs, "../src/bin/Debug/net48/ValvaTro.exe"), folder)
             started.Add(program)
             Dim active = ""
+            Dim loggedIn = False
             Dim until = Now.AddSeconds(90)
             Do Until active.StartsWith("ValvaTro (Silkworm) - Release") OrElse Now > until
                 Thread.Sleep(1000)
                 active = Xdotool("getactivewindow getwindowname")
                 If active = "ValvaTro (Silkworm)" Then Xdotool("key Return")
-                If active = "Settings" Then Xdotool("key Escape")
+                If active = "Settings" AndAlso loggedIn Then Xdotool("key Escape")
+                If active = "Settings" AndAlso Not loggedIn Then
+                    ' The account typed into its boxes and Login clicked, where Settings shows them.
+                    Xdotool("getactivewindow mousemove --window %1 248 68 click 1 type alice")
+                    Xdotool("getactivewindow mousemove --window %1 248 98 click 1 type alice-pass")
+                    Xdotool("getactivewindow mousemove --window %1 169 142 click 1")
+                    loggedIn = True
+                End If
             Loop
             Assert.StartsWith("ValvaTro (Silkworm) - Release", active)
             Assert.Contains("Found 1 Castable Device/s", File.ReadAllText(Directory.GetFiles(folder, "Silkworm-*.log").Single()))
+            ' Live TV, UK | News and News One HD clicked where mainForm shows them, once moved into the screen.
+            Dim serverLog = Path.Combine(Stubs, "state", "server.log")
+            Dim streams = Function() File.ReadAllLines(serverLog).Count(Function(l) l.Contains("/live/alice/"))
+            Dim streamed = streams()
+            Dim main = Xdotool("getactivewindow")
+            Xdotool($"windowmove {main} 0 0")
+            For Each place In {"14 12", "111 93", "360 45"}
+                Thread.Sleep(2000)
+                Xdotool($"mousemove --window {main} {place} click 1")
+            Next
+            Thread.Sleep(8000)
             Xdotool("key alt+F4")
             Assert.True(program.WaitForExit(15000), "the program did not end")
+            ' The stand-in logs a stream once it has ended.
+            Assert.True(SpinWait.SpinUntil(Function() streams() > streamed, 5000), "the channel did not play")
         Finally
             For Each p In started
                 If Not p.HasExited Then p.Kill()
