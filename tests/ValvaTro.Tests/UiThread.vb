@@ -82,8 +82,7 @@ Public Module UiThread
         Dim until As Date = Now.AddSeconds(10)
         Dim settled As Boolean
         Do
-            Dim result = uiForm.BeginInvoke(Sub() settled = FocusSettled())
-            If Not result.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("The UI thread did not answer")
+            RunOnUi(Sub() settled = FocusSettled())
             If settled Then Return
             Thread.Sleep(20)
         Loop While Now < until
@@ -91,6 +90,11 @@ Public Module UiThread
 
     Public Sub OnUi(action As Action)
         Settle()
+        RunOnUi(action)
+    End Sub
+
+    ''' <summary>Runs the call on the UI thread and waits for it; what it throws is thrown here.</summary>
+    Private Sub RunOnUi(action As Action)
         Dim failure As Exception = Nothing
         Dim result = uiForm.BeginInvoke(Sub()
                                             Try
