@@ -70,7 +70,8 @@ Public Module UiThread
     ''' </summary>
     Private Function FocusSettled() As Boolean
         Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f.Enabled)
-        Return Form.ActiveForm Is Nothing OrElse Form.ActiveForm Is dialog OrElse Not Form.ActiveForm.Modal
+        Dim active = Form.ActiveForm
+        Return active Is Nothing OrElse active Is dialog OrElse Not active.Modal
     End Function
 
     ''' <summary>Waits, 10 s at most, until the focus has settled on the UI thread.</summary>
