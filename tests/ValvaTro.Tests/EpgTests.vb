@@ -45,7 +45,6 @@ Public Class EpgTests
                  Assert.Equal("A studio panel argues over the week's politics.", guide.rtbDescription.Text)
                  Click(guide, "btnAddSchedule_MouseClick")
              End Sub)
-        Assert.Equal({$"{Today.AddDays(1):yyyy-MM-dd} 17:00 News One HD"}, TakeSchedules())
 
         OnUi(Sub()
                  ClickItem(guide.lvChannels, "World Report")
@@ -54,6 +53,7 @@ Public Class EpgTests
                  guide.Close()
              End Sub)
         WaitClosed(Function() guide)
+        Assert.Equal({$"{Today.AddDays(1):yyyy-MM-dd} 17:00 News One HD"}, TakeSchedules())
         StopOncePlaying("channel")
     End Sub
 
@@ -76,7 +76,6 @@ Public Class EpgTests
                  ClickItem(search.lvChannels, "News One SD")
                  Click(search, "btnAddSchedule_MouseClick")
              End Sub)
-        Assert.Equal({$"{tomorrow:yyyy-MM-dd HH:mm} News One SD"}, TakeSchedules())
 
         OnUi(Sub()
                  ClickItem(search.lvChannels, "News One SD")
@@ -85,6 +84,7 @@ Public Class EpgTests
                  search.Close()
              End Sub)
         WaitClosed(Function() search)
+        Assert.Equal({$"{tomorrow:yyyy-MM-dd HH:mm} News One SD"}, TakeSchedules())
         StopOncePlaying("channel")
     End Sub
 End Class
