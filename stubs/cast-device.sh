@@ -17,13 +17,12 @@ conf=$here/avahi-daemon.conf
 publish_pid=$dir/publish.pid
 avahi_pid=$dir/avahi-daemon.pid
 
-# Alive: the pid in the file is an avahi process that has not ended (a killed one may stay a
-# zombie, and a stopped run's pid may be reused).
-alive() { [ -f "$1" ] && grep -qs "(avahi[^)]*) [^Z]" "/proc/$(cat "$1")/stat"; }
+# Alive: the pid in the file is an avahi process (or the one named) that has not ended (a killed
+# one may stay a zombie, and a stopped run's pid may be reused).
+alive() { [ -f "$1" ] && grep -qs "(${2:-avahi[^)]*}) [^Z]" "/proc/$(cat "$1")/stat"; }
 
 dbus_running() {
-    [ -S /run/dbus/system_bus_socket ] && [ -f /run/dbus/pid ] &&
-        kill -0 "$(cat /run/dbus/pid)" 2>/dev/null
+    [ -S /run/dbus/system_bus_socket ] && alive /run/dbus/pid dbus-daemon
 }
 
 start() {
