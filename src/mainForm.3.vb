@@ -429,9 +429,20 @@ Partial Public Class mainForm
         End If
     End Sub
 
+    ' Mono pairs two clicks into a double-click only at the same point of the control, and the first
+    ' click's border change below moves the video under the pointer; Windows pairs them on the screen.
+    Private dteLastVideoClick As Date, ptLastVideoClick As Point
+
     Private Sub VideoView_MouseClick(sender As Object, e As MouseEventArgs) Handles VideoView.MouseClick
         If e.Button = MouseButtons.Left And blnIsPoppedOut = True Then
 
+            If (Now - dteLastVideoClick).TotalMilliseconds < SystemInformation.DoubleClickTime AndAlso
+                New Rectangle(ptLastVideoClick - New Size(SystemInformation.DoubleClickSize.Width \ 2, SystemInformation.DoubleClickSize.Height \ 2), SystemInformation.DoubleClickSize).Contains(Cursor.Position) Then
+                VideoView_MouseDoubleClick(sender, e)
+                Return
+            End If
+            dteLastVideoClick = Now
+            ptLastVideoClick = Cursor.Position
             If fullScreenForm.FormBorderStyle = FormBorderStyle.None Then
                 fullScreenForm.FormBorderStyle = FormBorderStyle.Sizable
             Else

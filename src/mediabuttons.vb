@@ -114,9 +114,8 @@ Public Class mediabuttons
                     ' The whole video panel moves between the two forms. It must leave
                     ' fullScreenForm before it is added back to mainForm.
                     fullScreenForm.Controls.Remove(mainForm.pnlTableLayout)
-                    ' Mono re-creates every child window (the video's too) when ShowInTaskbar
-                    ' changes on a form with a handle; Windows keeps them. So the panel is out first.
-                    fullScreenForm.ShowInTaskbar = False
+                    ' ShowInTaskbar is set back to False on the next entry, while the form is hidden:
+                    ' Mono re-creates the form's window when it changes, at times mapped after Hide.
                     mainForm.Controls.Add(mainForm.pnlTableLayout)
                     fullScreenForm.Hide()
                     mainForm.blnIsFullScreen = False
@@ -213,7 +212,8 @@ Public Class mediabuttons
             mainForm.Player.AspectRatio = getAspectRatio()
             mainForm.pnlControls.Visible = False
             mainForm.pnlTableLayout.RowCount = 1
-            ' As on leaving, the panel is out while ShowInTaskbar changes (Mono re-creates its windows).
+            ' The panel is out while ShowInTaskbar changes: Mono re-creates every child window (the video's
+            ' too) when it changes on a form with a handle; Windows keeps them.
             fullScreenForm.Controls.Remove(mainForm.pnlTableLayout)
             fullScreenForm.ShowInTaskbar = True
             fullScreenForm.Controls.Add(mainForm.pnlTableLayout)

@@ -72,20 +72,41 @@ Public Class PlaybackTests
         Return changed(shots(0), shots(1)) AndAlso changed(shots(1), shots(2))
     End Function
 
+    Private Shared Function Xdotool(args As String) As String
+        Using p = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim output = p.StandardOutput.ReadToEnd().Trim()
+            p.WaitForExit()
+            Return output
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Pop-out and back six times, by the window's close box, by a double-click on the video and by the
+    ''' full-screen toggle (Escape): a window left on the screen after it is a race, so more than once.
+    ''' </summary>
     <Fact>
-    Public Sub PopOutShowsTheVideoTwiceAndBackLeavesTheVideoPanelAsDesigned()
+    Public Sub PopOutShowsTheVideoAndBackLeavesTheVideoPanelAsDesignedAndNoPopOutWindow()
         PlayFilm()
         Dim designed = OnUi(Function() Main.pnlTableLayout.Bounds)
-        Dim popOutSize As Size
-        For Each time In {"first", "second"}
+        For round = 1 To 6
             OnUi(Sub() mediabuttons.popOutPressed())
-            Assert.True(WaitFor(Function() MyProject.Forms.fullScreenForm.Visible AndAlso VideoShows(), 10), $"no video in the {time} pop-out")
-            If time = "first" Then popOutSize = OnUi(Function() MyProject.Forms.fullScreenForm.Size)
-            Assert.Equal(popOutSize, OnUi(Function() MyProject.Forms.fullScreenForm.Size))
-            OnUi(Sub() mediabuttons.Fullscreen())
-            Assert.True(WaitFor(AddressOf VideoShows, 10), $"no video in mainForm after the {time} pop-out")
+            Assert.True(WaitFor(Function() MyProject.Forms.fullScreenForm.Visible AndAlso VideoShows(), 10), $"no video in pop-out {round}")
+            ' The size the pop-out had when it was left is the next one's.
+            If round > 1 Then Assert.Equal(New Size(MySettings.Default.popoutwidth, MySettings.Default.popoutheight), OnUi(Function() MyProject.Forms.fullScreenForm.Size))
+            Dim mapped = $"search --onlyvisible --name ""^{OnUi(Function() MyProject.Forms.fullScreenForm.Text)}$"""
+            Select Case round Mod 3
+                Case 1 : OnUi(Sub() MyProject.Forms.fullScreenForm.Close())
+                Case 2 : Xdotool($"mousemove --window {Xdotool(mapped)} 300 200 click --repeat 2 --delay 80 1")
+                Case 0 : OnUi(Sub() mediabuttons.Fullscreen())
+            End Select
+            Assert.True(WaitFor(Function() Not Main.blnIsPoppedOut AndAlso VideoShows(), 10), $"no video in mainForm after pop-out {round}")
             Assert.Equal(designed, OnUi(Function() Main.pnlTableLayout.Bounds))
+            Threading.Thread.Sleep(1000)
+            Assert.True(Xdotool(mapped) = "", $"the window of pop-out {round} stays on the screen")
         Next
+        OnUi(Sub() mediabuttons.Fullscreen())
+        Assert.True(WaitFor(Function() MyProject.Forms.fullScreenForm.Visible AndAlso VideoShows(), 10), "no video in full screen after the pop-outs")
+        OnUi(Sub() mediabuttons.Fullscreen())
         OnUi(Sub() mediabuttons.stopPressed())
     End Sub
 End Class
