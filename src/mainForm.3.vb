@@ -430,24 +430,25 @@ Partial Public Class mainForm
     End Sub
 
     ' Mono pairs two clicks into a double-click only at the same point of the control, and the first
-    ' click's border change below moves the video under the pointer; Windows pairs them on the screen.
+    ' click's border change below moves the video under the pointer; Windows pairs them on the screen,
+    ' so under Mono alone a second click soon after, near the first, is taken as the double-click.
     Private dteLastVideoClick As Date, ptLastVideoClick As Point
 
     Private Sub VideoView_MouseClick(sender As Object, e As MouseEventArgs) Handles VideoView.MouseClick
         If e.Button = MouseButtons.Left And blnIsPoppedOut = True Then
 
-            If (Now - dteLastVideoClick).TotalMilliseconds < SystemInformation.DoubleClickTime AndAlso
+            If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso (Now - dteLastVideoClick).TotalMilliseconds < SystemInformation.DoubleClickTime AndAlso
                 New Rectangle(ptLastVideoClick - New Size(SystemInformation.DoubleClickSize.Width \ 2, SystemInformation.DoubleClickSize.Height \ 2), SystemInformation.DoubleClickSize).Contains(Cursor.Position) Then
                 VideoView_MouseDoubleClick(sender, e)
                 Return
             End If
-            dteLastVideoClick = Now
-            ptLastVideoClick = Cursor.Position
             If fullScreenForm.FormBorderStyle = FormBorderStyle.None Then
                 fullScreenForm.FormBorderStyle = FormBorderStyle.Sizable
             Else
                 fullScreenForm.FormBorderStyle = FormBorderStyle.None
             End If
+            dteLastVideoClick = Now
+            ptLastVideoClick = Cursor.Position
 
         End If
 

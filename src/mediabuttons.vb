@@ -114,8 +114,6 @@ Public Class mediabuttons
                     ' The whole video panel moves between the two forms. It must leave
                     ' fullScreenForm before it is added back to mainForm.
                     fullScreenForm.Controls.Remove(mainForm.pnlTableLayout)
-                    ' ShowInTaskbar is set back to False on the next entry, while the form is hidden:
-                    ' Mono re-creates the form's window when it changes, at times mapped after Hide.
                     mainForm.Controls.Add(mainForm.pnlTableLayout)
                     fullScreenForm.Hide()
                     mainForm.blnIsFullScreen = False
@@ -143,6 +141,8 @@ Public Class mediabuttons
                     setAspectRatio()
                     mainForm.Focus()
                 Else
+                    ' Set here, while the form is hidden, and not on leaving: Mono re-creates the form's
+                    ' window when ShowInTaskbar changes, and at times maps it after Hide.
                     fullScreenForm.ShowInTaskbar = False
                     InitFullScreenForm()
                     mainForm.Player.AspectRatio = getAspectRatio()

@@ -81,8 +81,9 @@ Public Class PlaybackTests
     End Function
 
     ''' <summary>
-    ''' Pop-out and back six times, by the window's close box, by a double-click on the video and by the
-    ''' full-screen toggle (Escape): a window left on the screen after it is a race, so more than once.
+    ''' Pop-out and back six times, by Close (as the window's close box), by a double-click on the video
+    ''' and by the full-screen toggle (as Escape): a window left on the screen after it is a race, so
+    ''' more than once. A size given to the pop-out is the next one's.
     ''' </summary>
     <Fact>
     Public Sub PopOutShowsTheVideoAndBackLeavesTheVideoPanelAsDesignedAndNoPopOutWindow()
@@ -91,8 +92,8 @@ Public Class PlaybackTests
         For round = 1 To 6
             OnUi(Sub() mediabuttons.popOutPressed())
             Assert.True(WaitFor(Function() MyProject.Forms.fullScreenForm.Visible AndAlso VideoShows(), 10), $"no video in pop-out {round}")
-            ' The size the pop-out had when it was left is the next one's.
-            If round > 1 Then Assert.Equal(New Size(MySettings.Default.popoutwidth, MySettings.Default.popoutheight), OnUi(Function() MyProject.Forms.fullScreenForm.Size))
+            If round = 1 Then OnUi(Sub() MyProject.Forms.fullScreenForm.Size = New Size(640, 400))
+            If round = 2 Then Assert.Equal(New Size(640, 400), OnUi(Function() MyProject.Forms.fullScreenForm.Size))
             Dim mapped = $"search --onlyvisible --name ""^{OnUi(Function() MyProject.Forms.fullScreenForm.Text)}$"""
             Select Case round Mod 3
                 Case 1 : OnUi(Sub() MyProject.Forms.fullScreenForm.Close())
