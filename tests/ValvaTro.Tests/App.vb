@@ -108,4 +108,15 @@ Public Module App
     Public Sub Click(target As Object, handler As String)
         Run(target, handler, target, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
+
+    ''' <summary>Runs xdotool on the tests' display, or on the one given, and returns its output.</summary>
+    Public Function Xdotool(args As String, Optional display As String = Nothing) As String
+        Dim info As New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        If display IsNot Nothing Then info.EnvironmentVariables("DISPLAY") = display
+        Using p = Process.Start(info)
+            Dim output = p.StandardOutput.ReadToEnd().Trim()
+            p.WaitForExit()
+            Return output
+        End Using
+    End Function
 End Module

@@ -72,14 +72,6 @@ Public Class PlaybackTests
         Return changed(shots(0), shots(1)) AndAlso changed(shots(1), shots(2))
     End Function
 
-    Private Shared Function Xdotool(args As String) As String
-        Using p = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim output = p.StandardOutput.ReadToEnd().Trim()
-            p.WaitForExit()
-            Return output
-        End Using
-    End Function
-
     ''' <summary>
     ''' Pop-out and back six times, by Close (as the window's close box), by a double-click on the video
     ''' and by the full-screen toggle (as Escape): a window left on the screen after it is a race, so

@@ -76,10 +76,10 @@ Public Class StartTests
 
     ''' <summary>
     ''' Starts a program on display :98, with a folder of its own for settings and temporary files
-    ''' where one is given; only output that is read is redirected (an unread pipe can fill and block).
+    ''' where one is given; its output is not redirected (an unread pipe can fill and block).
     ''' </summary>
-    Private Shared Function StartOn98(program As String, args As String, Optional folder As String = Nothing, Optional readOutput As Boolean = False) As Process
-        Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = readOutput}
+    Private Shared Function StartOn98(program As String, args As String, Optional folder As String = Nothing) As Process
+        Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False}
         info.EnvironmentVariables("DISPLAY") = ":98"
         If folder IsNot Nothing Then
             info.EnvironmentVariables("XDG_DATA_HOME") = folder
@@ -89,11 +89,7 @@ Public Class StartTests
     End Function
 
     Private Shared Function Xdotool(args As String) As String
-        Using p = StartOn98("xdotool", args, readOutput:=True)
-            Dim output = p.StandardOutput.ReadToEnd().Trim()
-            p.WaitForExit()
-            Return output
-        End Using
+        Return App.Xdotool(args, ":98")
     End Function
 
     ''' <summary>
