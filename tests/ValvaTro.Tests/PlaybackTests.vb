@@ -84,7 +84,12 @@ Public Class PlaybackTests
         For round = 1 To 6
             OnUi(Sub() mediabuttons.popOutPressed())
             Assert.True(WaitFor(Function() MyProject.Forms.fullScreenForm.Visible AndAlso VideoShows(), 10), $"no video in pop-out {round}")
-            If round = 1 Then OnUi(Sub() MyProject.Forms.fullScreenForm.Size = New Size(640, 400))
+            If round = 1 Then
+                ' The window manager answers the pop-out's own sizing a while after it shows: a size set
+                ' before that was at times undone (700x500 read back at the next pop-out).
+                Threading.Thread.Sleep(1000)
+                OnUi(Sub() MyProject.Forms.fullScreenForm.Size = New Size(640, 400))
+            End If
             If round = 2 Then Assert.Equal(New Size(640, 400), OnUi(Function() MyProject.Forms.fullScreenForm.Size))
             Dim mapped = $"search --onlyvisible --name ""^{OnUi(Function() MyProject.Forms.fullScreenForm.Text)}$"""
             Select Case round Mod 3
