@@ -13,7 +13,13 @@ Public Class Settings
             End If
             tbRecordingFolder.Text = My.Settings.recordingfolder
             If My.Settings.recordingfolder <> "" Then
-                lblFreeSpace.Text = getFreeSpace()
+                ' A folder whose drive cannot be read must not stop the other settings loading
+                ' (closing saves them all).
+                Try
+                    lblFreeSpace.Text = getFreeSpace()
+                Catch
+                    lblFreeSpace.Text = "Free Space on drive: UNKNOWN"
+                End Try
             Else
                 lblFreeSpace.Text = ""
             End If
@@ -114,7 +120,7 @@ Public Class Settings
         ' Tag is "NEW" only when no username was stored at open, so the log line is written once,
         ' for a first login, and then cleared.
         If tbUsername.Tag <> "" Then
-            If tbUsername.Tag = "NEW" Then
+            If tbUsername.Tag = "NEW" AndAlso My.Settings.username <> "" Then
                 SplashScreen.writeToLog("INFO", "User Sub: " & My.Settings.username & " added.", 0)
                 tbUsername.Tag = ""
             End If
@@ -131,8 +137,8 @@ Public Class Settings
         My.Settings.aspectratio = cbAspectRatio.SelectedItem
     End Sub
 
-    Private Sub cbAspectRatio_KeyUp(sender As Object, e As KeyEventArgs) Handles cbAspectRatio.KeyUp
-        e.SuppressKeyPress = True
+    Private Sub cbAspectRatio_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cbAspectRatio.KeyPress
+        e.Handled = True
     End Sub
 
     Private Sub btnShowPassword_MouseClick(sender As Object, e As MouseEventArgs) Handles btnShowPassword.MouseClick

@@ -49,12 +49,12 @@ Public Class appupdater
 
         Dim strFolderPath As String = FolderBrowserDialog.SelectedPath
 
-        If strFolderPath <> "" Then
+        If Result = DialogResult.OK AndAlso strFolderPath <> "" Then
 
             My.Computer.Network.DownloadFile(strURL + strFileName,
                 strFolderPath & "\" & strFileName, "", "", True, 60000, True)
 
-            getWebRequest(mainForm.strSitePath & "/silkworm/php/adddownloadlog.php?username=" & My.Settings.username & "&from=" & FileVersionInfo.GetVersionInfo(Application.ExecutablePath).FileVersion.Replace(".", "") & "&to=" & mainForm.strLatestVersion.Replace(".", "") & "&filename=" & strFileName)
+            getWebRequest(mainForm.strSitePath & "/silkworm/php/adddownloadlog.php?username=" & Uri.EscapeDataString(My.Settings.username) & "&from=" & FileVersionInfo.GetVersionInfo(Application.ExecutablePath).FileVersion.Replace(".", "") & "&to=" & mainForm.strLatestVersion.Replace(".", "") & "&filename=" & strFileName)
 
             If blnRunAfter = True Then
                 Dim psiP = New ProcessStartInfo()
@@ -64,8 +64,13 @@ Public Class appupdater
                 psiP.Arguments = strArguments
                 psiP.WindowStyle = ProcessWindowStyle.Normal
                 psiP.Verb = "runas"
-                Process.Start(psiP)
-                Environment.Exit(0)
+                Try
+                    Process.Start(psiP)
+                    Environment.Exit(0)
+                Catch ex As System.ComponentModel.Win32Exception
+                    ' Declining the elevation prompt throws (the operation was cancelled by the user).
+                    MsgBox("The update was not started: " & ex.Message, MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
+                End Try
             End If
 
         End If

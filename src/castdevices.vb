@@ -18,13 +18,16 @@ Public Class castdevices
         lvCastDevice.Items.Clear()
 
         lviNew = New ListViewItem
-        For Each rendererItem In _rendererItems
-            lviNew = lvCastDevice.Items.Add(New ListViewItem({rendererItem.name, rendererItem.canrendervideo}))
-            ' Rows are sorted after adding, so Tag keeps each row's position in _rendererItems
-            ' rather than its display position.
-            lviNew.Tag = bytcount
-            bytcount += 1
-        Next
+        ' The discoverer adds to the list on its own thread.
+        SyncLock _rendererItems
+            For Each rendererItem In _rendererItems
+                lviNew = lvCastDevice.Items.Add(New ListViewItem({rendererItem.name, rendererItem.canrendervideo}))
+                ' Rows are sorted after adding, so Tag keeps each row's position in _rendererItems
+                ' rather than its display position.
+                lviNew.Tag = bytcount
+                bytcount += 1
+            Next
+        End SyncLock
 
         lvCastDevice.Sort()
 
@@ -56,7 +59,9 @@ Public Class castdevices
     End Sub
 
     Public Shared Sub RendererDiscoverer_ItemAdded(sender As Object, e As RendererDiscovererItemAddedEventArgs)
-        _rendererItems.Add(e.RendererItem)
+        SyncLock _rendererItems
+            _rendererItems.Add(e.RendererItem)
+        End SyncLock
     End Sub
 
     Private Sub btnRescan_MouseClick(sender As Object, e As MouseEventArgs) Handles btnRescan.MouseClick

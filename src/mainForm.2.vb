@@ -371,6 +371,7 @@ Partial Public Class mainForm
                         generic.populateMovieStreams(lvCategory.Items(intIndex).Tag)
                 End Select
             Catch
+                MsgBox("Unable to list the streams of this category!" & Environment.NewLine & Environment.NewLine & "Refresh the channel files and try again.", , strAppTitle)
             End Try
         End If
     End Sub

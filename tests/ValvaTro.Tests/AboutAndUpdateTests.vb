@@ -28,7 +28,26 @@ Public Class AboutAndUpdateTests
 
     <Fact>
     Public Sub AnUpdateZipIsDownloadedIntoTheChosenFolderAndLogged()
-        Dim folder = Path.Combine(Path.GetTempPath(), "valvatro-update")
+        Dim zip = DownloadUpgradeZip("valvatro-update", DialogResult.OK)
+        Assert.True(WaitFor(Function() File.Exists(zip), 30), "not downloaded")
+        Assert.Equal(File.ReadAllBytes(Path.Combine(Stubs, "data", "downloads", "silkworm-upgrade-portable.zip")), File.ReadAllBytes(zip))
+        Assert.True(WaitFor(Function() File.ReadAllText(Path.Combine(Stubs, "state", "site.log")).Contains("download user=alice from=") AndAlso
+                                File.ReadAllText(Path.Combine(Stubs, "state", "site.log")).Contains("to=3580 filename=silkworm-upgrade-portable.zip"), 10), "the download was not logged")
+    End Sub
+
+    <Fact>
+    Public Sub CancellingTheFolderDialogDownloadsNothingIntoTheFolderChosenBefore()
+        Dim zip = DownloadUpgradeZip("valvatro-update-cancelled", DialogResult.Cancel)
+        ' The link's handler downloads on the UI thread once the dialog has closed, so it has ended here.
+        Assert.False(File.Exists(zip), "downloaded although the folder dialog was cancelled")
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the portable upgrade's link with the folder chosen on an earlier download, answers
+    ''' the folder dialog (Mono's own form) and returns the path the zip is downloaded to.
+    ''' </summary>
+    Private Function DownloadUpgradeZip(folderName As String, answer As DialogResult) As String
+        Dim folder = Path.Combine(Path.GetTempPath(), folderName)
         If Directory.Exists(folder) Then Directory.Delete(folder, True)
         Directory.CreateDirectory(folder)
         PostUi(Sub()
@@ -36,16 +55,13 @@ Public Class AboutAndUpdateTests
                  updater.FolderBrowserDialog.SelectedPath = folder
                  Run(updater, "llUpgradeZip_LinkClicked", Nothing, New LinkLabelLinkClickedEventArgs(Nothing, MouseButtons.Left))
              End Sub)
-        ' The folder dialog is Mono's own form: closed, it leaves the folder chosen above.
+        Dim dialog As Form = Nothing
         Assert.True(WaitFor(Function()
-                                Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
-                                dialog?.Close()
+                                dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
+                                If dialog IsNot Nothing Then dialog.DialogResult = answer
                                 Return dialog IsNot Nothing
                             End Function, 10), "no folder dialog")
-        Dim zip = Path.Combine(folder, "silkworm-upgrade-portable.zip")
-        Assert.True(WaitFor(Function() File.Exists(zip), 30), "not downloaded")
-        Assert.Equal(File.ReadAllBytes(Path.Combine(Stubs, "data", "downloads", "silkworm-upgrade-portable.zip")), File.ReadAllBytes(zip))
-        Assert.True(WaitFor(Function() File.ReadAllText(Path.Combine(Stubs, "state", "site.log")).Contains("download user=alice from=") AndAlso
-                                File.ReadAllText(Path.Combine(Stubs, "state", "site.log")).Contains("to=3580 filename=silkworm-upgrade-portable.zip"), 10), "the download was not logged")
-    End Sub
+        WaitClosed(Function() dialog)
+        Return Path.Combine(folder, "silkworm-upgrade-portable.zip")
+    End Function
 End Class

@@ -30,4 +30,23 @@ Public Class SettingsTests
                  Assert.Equal("alice", MySettings.Default.username)
              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AFolderWhoseFreeSpaceCannotBeReadKeepsTheOtherSettingsOnClose()
+        OnUi(Sub()
+                 Dim form = MyProject.Forms.Settings
+                 ' Stored unlike the switch shows now, so a switch left unloaded is saved wrong.
+                 MySettings.Default.clearsearch = Not form.swcClearSearch.Checked
+                 Dim clearSearch = MySettings.Default.clearsearch
+                 ' Too short a path for the drive lookup, which fails as for a drive that cannot be read.
+                 MySettings.Default.recordingfolder = "/r"
+                 Try
+                     form.Show()
+                     form.Close()
+                     Assert.Equal(clearSearch, MySettings.Default.clearsearch)
+                 Finally
+                     MySettings.Default.recordingfolder = RecordingFolder
+                 End Try
+             End Sub)
+    End Sub
 End Class
