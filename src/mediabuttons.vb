@@ -191,7 +191,8 @@ Public Class mediabuttons
     End Sub
 
     Public Shared Sub popOutPressed()
-        If mainForm.btnCast.Tag <> "CAST" Then
+        ' As Fullscreen, pop-out does nothing with no media loaded.
+        If mainForm.btnCast.Tag <> "CAST" AndAlso Not mainForm.Player.Media Is Nothing Then
             ' Pop-out reuses the full-screen path to move the panel into fullScreenForm, then
             ' turns it into a sizable, topmost window.
             If Not mainForm.blnIsFullScreen Then

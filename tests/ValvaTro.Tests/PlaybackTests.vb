@@ -39,6 +39,11 @@ Public Class PlaybackTests
                  mediabuttons.Fullscreen()
                  Assert.True(Main.blnIsFullScreen)
                  Assert.Same(MyProject.Forms.fullScreenForm, Main.pnlTableLayout.Parent)
+                 ' Full screen does not hold back Windows shutting down.
+                 Dim shutdown As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+                 Run(MyProject.Forms.fullScreenForm, "OnFormClosing", shutdown)
+                 Assert.False(shutdown.Cancel)
+                 Assert.True(Main.blnIsFullScreen)
                  mediabuttons.Fullscreen()
                  Assert.False(Main.blnIsFullScreen)
                  Assert.Same(Main, Main.pnlTableLayout.Parent)
@@ -101,5 +106,8 @@ Public Class PlaybackTests
         Assert.True(WaitFor(Function() MyProject.Forms.fullScreenForm.Visible AndAlso VideoShows(), 10), "no video in full screen after the pop-outs")
         OnUi(Sub() mediabuttons.Fullscreen())
         OnUi(Sub() mediabuttons.stopPressed())
+        ' With nothing loaded, pop-out leaves mainForm's controls as they are.
+        OnUi(Sub() mediabuttons.popOutPressed())
+        Assert.True(OnUi(Function() Not Main.blnIsPoppedOut AndAlso Main.pnlControls.Visible))
     End Sub
 End Class
