@@ -206,7 +206,7 @@ Partial Class seriesexplorer
         btnClose.Font = New Font("Segoe UI", 12F, FontStyle.Regular, GraphicsUnit.Point)
         btnClose.HoverTextColor = Color.FromArgb(CByte(48), CByte(49), CByte(51))
         btnClose.InfoColor = Color.FromArgb(CByte(144), CByte(147), CByte(153))
-        btnClose.Location = New Point(4677, -93)
+        btnClose.Location = New Point(1026, 10)
         btnClose.Name = "btnClose"
         btnClose.PrimaryColor = Color.FromArgb(CByte(64), CByte(158), CByte(255))
         btnClose.Size = New Size(101, 40)

@@ -9,9 +9,10 @@ Public Class seriesexplorer
             Dim infojson = bjson.SelectToken("info")
             Dim bSeason As String
             Dim seasonjson = bjson.SelectToken("seasons")
-            ' The form is rebuilt only when the shown description differs from the stored series
-            ' plot. Otherwise the season buttons, episode list and selection stay as they were.
-            If tbSeriesDescription.Text <> infojson.Item("plot") Then
+            ' The form is rebuilt only when the series data differs from the data it was last built
+            ' from. Otherwise the season buttons, episode list and selection stay as they were.
+            If tbSeriesDescription.Tag <> mainForm.strSeriesSpecificData Then
+                tbSeriesDescription.Tag = mainForm.strSeriesSpecificData
                 flpSeasons.Controls.Clear()
                 lvEpisodes.Items.Clear()
                 lblEpisodes.Text = "Episodes"
@@ -112,6 +113,8 @@ Public Class seriesexplorer
             btnPlaylist.Refresh()
             btnPlaylist.Tag = "0"
             btnPlaylist.Enabled = True
+        Else
+            setButton()
         End If
         Cursor.Current = Cursors.Default
     End Sub
@@ -181,6 +184,12 @@ Public Class seriesexplorer
                 btnPlaylist.Text = "Add selected to Playlist"
                 btnPlaylist.Refresh()
                 btnPlaylist.Tag = "1"
+                btnPlaylist.Enabled = True
+            Else
+                ' rtbEpisodePlot.Tag holds the season shown.
+                btnPlaylist.Text = "Add Season " & rtbEpisodePlot.Tag & " to Playlist"
+                btnPlaylist.Refresh()
+                btnPlaylist.Tag = "0"
                 btnPlaylist.Enabled = True
             End If
         End If
