@@ -234,6 +234,8 @@ Partial Public Class mainForm
         Dim myMedia As Media = New Media(libVLC, New Uri(strUrl))
         myMedia.SetMeta(MetadataType.Title, strNowPlaying)
         Player.Play(myMedia)
+        ' The player holds its own reference to the media.
+        myMedia.Dispose()
 
         lblConnecting.Visible = True
         spnConnectingSpinner.Spinning = True
@@ -248,7 +250,9 @@ Partial Public Class mainForm
 
         Player.[Stop]()
 
-        Player.Play(New Media(libVLC, New Uri(strFiletoPlay)))
+        Using myMedia As New Media(libVLC, New Uri(strFiletoPlay))
+            Player.Play(myMedia)
+        End Using
 
         tmrPlayingTimer.Start()
 
@@ -284,7 +288,7 @@ Partial Public Class mainForm
 
 
     Private Sub btnStop_MouseClick(sender As Object, e As MouseEventArgs) Handles btnStop.MouseClick
-        If e.Button = MouseButtons.Left And Player.Media IsNot Nothing Or lblConnecting.Text = "CONNECTING..." Then
+        If e.Button = MouseButtons.Left And (Player.Media IsNot Nothing Or lblConnecting.Text = "CONNECTING...") Then
             mediabuttons.stopPressed()
         End If
     End Sub
@@ -571,7 +575,7 @@ Partial Public Class mainForm
                 addFavourite(tbNowPlaying.Tag, "F", tbNowPlaying.Text, True)
                 If Not lvCategory.FocusedItem Is Nothing Then
                     If lvCategory.Items(lvCategory.FocusedItem.Index).Tag = "FAV" Then
-                        lvStream.Items.Add(tbNowPlaying.Text)
+                        lvStream.Items.Add(tbNowPlaying.Text).Tag = tbNowPlaying.Tag
                     End If
                 End If
             Else
