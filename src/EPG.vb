@@ -28,8 +28,8 @@ Public Class EPG
         End If
     End Sub
     ''' <summary>
-    ''' Indices from the main form's lists are used here directly, so both forms must list the same
-    ''' items in the same order.
+    ''' The category index from the main form's list is used here directly, so both forms must list
+    ''' the same categories in the same order.
     ''' </summary>
     Private Sub EPG_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         If mainForm.lvCategory.SelectedItems.Count > 0 Then
@@ -46,11 +46,16 @@ Public Class EPG
             End If
 
             If mainForm.lvStream.SelectedItems.Count > 0 Then
-                epgSelectedChannel = mainForm.lvStream.SelectedIndices(0)
-                lvChannels.Items(epgSelectedChannel).Focused = True
-                lvChannels.Items(epgSelectedChannel).Selected = True
-                lvChannels.Items(epgSelectedChannel).EnsureVisible()
-                populateEPG(lvChannels.Items(epgSelectedChannel).Tag)
+                ' The channel is found by its stream id: after a search, mainForm lists channels
+                ' that are not in its selected category.
+                Dim channel As ListViewItem = lvChannels.Items.Cast(Of ListViewItem).FirstOrDefault(Function(c) CStr(c.Tag) = CStr(mainForm.lvStream.SelectedItems(0).Tag))
+                If channel IsNot Nothing Then
+                    epgSelectedChannel = channel.Index
+                    lvChannels.Items(epgSelectedChannel).Focused = True
+                    lvChannels.Items(epgSelectedChannel).Selected = True
+                    lvChannels.Items(epgSelectedChannel).EnsureVisible()
+                    populateEPG(lvChannels.Items(epgSelectedChannel).Tag)
+                End If
             End If
         Else
             populateLiveCategories("EPG")
@@ -127,7 +132,7 @@ Public Class EPG
         End If
     End Sub
     Private Sub lvChannels_KeyUp(sender As Object, e As KeyEventArgs) Handles lvChannels.KeyUp
-        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.PageUp Or e.KeyCode = Keys.PageDown Then
+        If (e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.PageUp Or e.KeyCode = Keys.PageDown) AndAlso lvChannels.SelectedItems.Count > 0 Then
             btnAddSchedule.Enabled = False
 
             Dim i As Integer = lvChannels.SelectedIndices(0)
@@ -212,7 +217,7 @@ Public Class EPG
     End Sub
 
     Private Sub lvEPG_KeyUp(sender As Object, e As KeyEventArgs) Handles lvEPG.KeyUp
-        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.PageUp Or e.KeyCode = Keys.PageDown Then
+        If (e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.PageUp Or e.KeyCode = Keys.PageDown) AndAlso lvEPG.SelectedItems.Count > 0 Then
             Dim i As Integer = lvEPG.SelectedIndices(0)
             populateDescription(lvEPG.Items(i).Tag)
         End If

@@ -41,8 +41,8 @@ Public Class epgsearch
         strSearchText = (strSearchText.Replace("'", "^"))
         Me.Cursor = Cursors.WaitCursor
         ' Apostrophes were swapped for "^" above; replaceChars turns "^" back into apostrophes on
-        ' the way out.
-        Dim strSearchURL As String = mainForm.strSitePath & "/silkworm/php/epg/epgquery.php?querytext=" & strSearchText & "&querytype=" & strSearchType
+        ' the way out. The text is escaped, so "&", "#", "+" or "%" in it stays part of the query.
+        Dim strSearchURL As String = mainForm.strSitePath & "/silkworm/php/epg/epgquery.php?querytext=" & Uri.EscapeDataString(strSearchText) & "&querytype=" & strSearchType
         strSearchResults = getWebRequest(strSearchURL)
 
         ' Nothing, an empty string and "[]" all count as no match.
@@ -148,7 +148,7 @@ Public Class epgsearch
     Private Sub populateChannels(strChannelGroup As String)
         'get the channels for that group
         Dim chResults As String
-        chResults = getWebRequest(mainForm.strSitePath & "/silkworm/php/epg/getchannelsforgroup.php?cg=" & strChannelGroup)
+        chResults = getWebRequest(mainForm.strSitePath & "/silkworm/php/epg/getchannelsforgroup.php?cg=" & Uri.EscapeDataString(strChannelGroup))
         ' The list is cleared before the check, so old channels disappear even when none are
         ' found.
         lvChannels.Items.Clear()
@@ -260,7 +260,6 @@ Public Class epgsearch
             Dim selItems As ListView.SelectedListViewItemCollection = lvProgramming.SelectedItems
             Dim selItem As Object
             Dim tmpDateStart, tmpDateStop As Date
-            Dim dtToday As Date = Today
             For Each selItem In selItems
                 ' The start text is parsed with Convert.ToDateTime under the current culture, so
                 ' it must stay in the form populatePrograms writes.
@@ -274,10 +273,10 @@ Public Class epgsearch
                         Exit For
                     End If
                 End If
-                ' This compares the stop and start cells as text, not as dates; when the stop text
-                ' sorts lower, the stop is rebuilt from tomorrow's date followed by the stop text.
-                If selItem.subitems(1).text < selItem.subitems(0).text Then
-                    tmpDateStop = Convert.ToDateTime((dtToday.AddDays(1) & " ") + selItem.subitems(1).text)
+                ' Both cells hold a date and a time, so they are compared as dates; a stop before
+                ' the start is taken as the same time on the next day.
+                If CDate(selItem.subitems(1).text) < CDate(selItem.subitems(0).text) Then
+                    tmpDateStop = Convert.ToDateTime(selItem.subitems(1).text).AddDays(1)
                 Else
                     tmpDateStop = Convert.ToDateTime(selItem.subitems(1).text)
                 End If

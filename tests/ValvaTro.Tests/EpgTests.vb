@@ -50,6 +50,27 @@ Public Class EpgTests
                  ClickItem(guide.lvChannels, "World Report")
                  Run(guide, "lvChannels_MouseDoubleClick", guide, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
                  Assert.Equal("World Report", Main.tbNowPlaying.Text)
+
+                 ' A channel with no listing, and an arrow key in its empty programme list.
+                 ClickItem(guide.lvCategory, "Sports")
+                 Click(guide, "lvCategory_MouseClick")
+                 ClickItem(guide.lvChannels, "Sports Arena 2")
+                 Click(guide, "lvChannels_MouseClick")
+                 Assert.Equal(0, guide.lvEPG.Items.Count)
+                 Run(guide, "lvEPG_KeyUp", guide.lvEPG, New KeyEventArgs(Keys.Down))
+                 guide.Close()
+             End Sub)
+        WaitClosed(Function() guide)
+
+        ' Opened on a channel found by a search, which is not in the selected category.
+        OnUi(Sub()
+                 Main.populateSearches(Main.StrLiveStream, "Arena 2", "MAIN")
+                 ClickItem(Main.lvStream, "Sports Arena 2")
+             End Sub)
+        PostUi(Sub() Click(Main, "btnEPG_MouseClick"))
+        Assert.True(WaitFor(Function() guide.Visible, 10), "no guide")
+        OnUi(Sub()
+                 Assert.Empty(guide.lvChannels.SelectedItems)
                  guide.Close()
              End Sub)
         WaitClosed(Function() guide)
@@ -65,8 +86,12 @@ Public Class EpgTests
         Assert.True(WaitFor(Function() search.Visible, 10), "no EPG search")
         Dim tomorrow = Today.AddDays(1).AddHours(17)
         OnUi(Sub()
-                 search.tbSearchCriteria.Text = "studio panel"
+                 search.tbSearchCriteria.Text = "highlights & gallery"
                  search.rbDescription.Checked = True
+                 Click(search, "btnOK_MouseClick")
+                 Assert.Equal({"Arts Overnight"}, search.lvProgramming.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text).Distinct())
+
+                 search.tbSearchCriteria.Text = "studio panel"
                  Click(search, "btnOK_MouseClick")
                  Assert.All(search.lvProgramming.Items.Cast(Of ListViewItem), Sub(i) Assert.Equal("The Big Debate", i.SubItems(2).Text))
                  ClickItem(search.lvProgramming, search.lvProgramming.Items.Cast(Of ListViewItem).First(Function(i) CDate(i.Text) = tomorrow).Text)
@@ -86,5 +111,34 @@ Public Class EpgTests
         WaitClosed(Function() search)
         Assert.Equal({$"{tomorrow:yyyy-MM-dd HH:mm} News One SD"}, TakeSchedules())
         StopOncePlaying("channel")
+    End Sub
+
+    <Fact>
+    Public Sub SearchSchedulesAMorningProgrammeWhereTimesEndInAMOrPM()
+        ' In en-US the stop text "…11:00:00 AM" sorts below the start text "…9:00:00 AM".
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        ' The UI thread's calls run in the culture of the thread that makes them.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Dim tomorrow = Today.AddDays(1).AddHours(9)
+        Try
+            OnUi(Sub() Main.liveTVMode())
+            PostUi(Sub() MyProject.Forms.epgsearch.ShowDialog())
+            Dim search = OnUi(Function() MyProject.Forms.epgsearch)
+            Assert.True(WaitFor(Function() search.Visible, 10), "no EPG search")
+            OnUi(Sub()
+                     search.tbSearchCriteria.Text = "Newsroom"
+                     search.rbTitle.Checked = True
+                     Click(search, "btnOK_MouseClick")
+                     ClickItem(search.lvProgramming, search.lvProgramming.Items.Cast(Of ListViewItem).First(Function(i) CDate(i.Text) = tomorrow).Text)
+                     Click(search, "lvProgramming_MouseClick")
+                     ClickItem(search.lvChannels, "News One HD")
+                     Click(search, "btnAddSchedule_MouseClick")
+                     search.Close()
+                 End Sub)
+            WaitClosed(Function() search)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal({$"{tomorrow:yyyy-MM-dd HH:mm} News One HD"}, TakeSchedules())
     End Sub
 End Class
