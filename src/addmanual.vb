@@ -78,10 +78,13 @@ Public Class addmanual
                     ' Takes the date from the date picker and only the time of day from the time
                     ' picker, e.g. chosen day plus 20:30.
                     Dim dtsdt = dtStartDate.Value.Date + dtStartTime.Value.TimeOfDay
-                    Dim strdatetimestart = dtsdt.ToString
+                    ' One form in every culture, so the cut below takes off the seconds (a culture
+                    ' with AM/PM would end in its marker) and isValidScheduleItem, which compares
+                    ' the texts, sorts them as the times.
+                    Dim strdatetimestart = dtsdt.ToString("yyyy-MM-dd HH:mm:ss")
 
                     Dim dtspt = dtStopDate.Value.Date + dtStopTime.Value.TimeOfDay
-                    Dim strdatetimeend = dtspt.ToString
+                    Dim strdatetimeend = dtspt.ToString("yyyy-MM-dd HH:mm:ss")
 
                     ' The button is enabled only while a channel is selected.
                     Dim selectedIndex As Integer = lvChannels.SelectedIndices(0)
