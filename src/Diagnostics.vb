@@ -127,8 +127,13 @@ Public Class Diagnostics
         Dim varPing As New Ping()
 
         ' RoundtripTime is 0 when the reply status is not Success, so an unanswered ping shows as
-        ' "0 MS".
-        Return varPing.Send(strHostname).RoundtripTime & " MS"
+        ' "0 MS". A name that does not resolve or an unreachable network throws instead (a
+        ' PingException on Windows, a SocketException under Mono) and shows the same.
+        Try
+            Return varPing.Send(strHostname).RoundtripTime & " MS"
+        Catch ex As Exception
+            Return "0 MS"
+        End Try
     End Function
     Private Sub btnClose_MouseClick(sender As Object, e As MouseEventArgs) Handles btnClose.MouseClick
         If e.Button = MouseButtons.Left Then
@@ -237,6 +242,8 @@ Public Class Diagnostics
             MsgBox(ex.ToString)
             flpZipfile.Visible = False
         End Try
+        ' Releases the attachment's file, so the zip can be deleted after this.
+        varMsg.Dispose()
     End Sub
 
     Private Sub btnPing_MouseClick(sender As Object, e As MouseEventArgs) Handles btnPing.MouseClick

@@ -57,6 +57,11 @@ Public Class DiagnosticsTests
     End Sub
 
     <Fact>
+    Public Sub APingToANameThatDoesNotResolveShowsAsUnanswered()
+        Assert.Equal("0 MS", OnUi(Function() Diagnostics().returnPingTime("nothing.invalid")))
+    End Sub
+
+    <Fact>
     Public Sub SendDiagnosticsMailsTheZipOfLogsAndChannelFiles()
         Dim mailbox = Path.Combine(Stubs, "state", "mailbox")
         Dim before = If(Directory.Exists(mailbox), Directory.GetFiles(mailbox).Length, 0)
