@@ -32,7 +32,7 @@ Public Class SplashScreen
         writeToLog("INFO", "Using " & IsSecure(True), 1)
 
         writeToLog("INFO", "Checking for new version...", 0)
-        If isUpgrade(mainForm.strLatestVersion.Replace(".", ""), GetVersionInfo(Application.ExecutablePath).FileVersion.Replace(".", "")) = True Then
+        If isUpgrade(mainForm.strLatestVersion, GetVersionInfo(Application.ExecutablePath).FileVersion) = True Then
             writeToLog("INFO", "A new version of the app (" & mainForm.strLatestVersion & ") is available", 1)
             mainForm.imgUpdate.Tag = "05 " & mainForm.strLatestVersion  'S[X]-VERSION_NUMBER
             mainForm.imgUpdate.Visible = True
@@ -237,7 +237,8 @@ Public Class SplashScreen
     End Sub
 
     Private Function isUpgrade(ByVal strLatestVer As String, ByVal strThisVersion As String)
-        If Int(strLatestVer) > Int(strThisVersion) Then
+        ' Compared part by part, so 3.10.0 is newer than 3.9.9.
+        If New Version(strLatestVer) > New Version(strThisVersion) Then
             isUpgrade = True
         Else
             isUpgrade = False
