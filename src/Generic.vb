@@ -511,9 +511,10 @@ Module Generic
         Dim strSuccess As String
         Try
             strSuccess = getWebRequest(updateURL)
-            strNowNext = strSuccess
+            ' getWebRequest returns Nothing when the request fails; its callers parse a JSON object.
+            strNowNext = If(strSuccess, "{}")
         Catch exp As Exception
-            strNowNext = "[]"
+            strNowNext = "{}"
         End Try
         Return strNowNext
     End Function

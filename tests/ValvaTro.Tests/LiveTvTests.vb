@@ -22,4 +22,17 @@ Public Class LiveTvTests
              End Sub)
         StopOncePlaying("channel")
     End Sub
+
+    <Fact>
+    Public Sub TheNowProgrammeIsEmptyWhenThePanelCannotBeReached()
+        Dim panel = OnUi(Function() mainForm.strAlphaURL)
+        Try
+            OnUi(Sub()
+                     mainForm.strAlphaURL = "http://127.0.0.1:9/"
+                     Assert.Equal("", getNowByStreamId("1001"))
+                 End Sub)
+        Finally
+            OnUi(Sub() mainForm.strAlphaURL = panel)
+        End Try
+    End Sub
 End Class
