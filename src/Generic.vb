@@ -5,11 +5,12 @@ Imports LibVLCSharp.Shared
 
 Module Generic
     Public Function getWebRequest(url As String)
+        Dim response As System.Net.HttpWebResponse = Nothing
         Try
             Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create(New Uri(url))
             request.Timeout = 300000
             request.Method = "GET"
-            Dim response As System.Net.HttpWebResponse = request.GetResponse()
+            response = request.GetResponse()
             Dim responseStream As Stream = response.GetResponseStream()
             Dim readStream As New StreamReader(responseStream)
             Dim strContents As String = readStream.ReadToEnd()
@@ -19,6 +20,7 @@ Module Generic
             response.Dispose()
             Return strContents
         Catch exp As Exception
+            If response IsNot Nothing Then response.Close()
             Return Nothing
         End Try
     End Function
@@ -97,14 +99,13 @@ Module Generic
 
     Public Sub getCategoryAndStreams(strUpdateURL As String, bytSourceType As Byte, strFileSuffix As String)
         Dim strSuccess As String
-        Dim writer As System.IO.StreamWriter
 
         Try
             strSuccess = getWebRequest(strUpdateURL)
             If strSuccess <> Nothing Then
-                writer = My.Computer.FileSystem.OpenTextFileWriter(mainForm.strTmpPath & CStr(bytSourceType) & "-" & strFileSuffix, False)
-                writer.WriteLine(strSuccess)
-                writer.Close()
+                Using writer As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(mainForm.strTmpPath & CStr(bytSourceType) & "-" & strFileSuffix, False)
+                    writer.WriteLine(strSuccess)
+                End Using
             Else
                 MsgBox("No Channel Data - Potential issue talking to server", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
             End If
@@ -195,7 +196,7 @@ Module Generic
                 addmanual.lvCategory.Sort()
                 addmanual.lvCategory.Items.Add("** Favourites **").Tag = "FAV"
                 addmanual.lvCategory.AutoResizeColumns(1)
-                addmanual.lvCategory.Columns(0).Width = mainForm.lvCategory.Width - 4 - SystemInformation.VerticalScrollBarWidth
+                addmanual.lvCategory.Columns(0).Width = addmanual.lvCategory.Width - 4 - SystemInformation.VerticalScrollBarWidth
                 addmanual.lvCategory.Sorting = SortOrder.Ascending
                 addmanual.lvCategory.Sort()
                 Cursor.Current = Cursors.Default
