@@ -198,8 +198,12 @@ Public Class channelmanager
         If lvLockHide.SelectedItems.Count = lvLockHide.Items.Count Then
             If mainForm.blnPINUsed OrElse PINRequest() = True Then
                 strResult = getWebRequest(mainForm.strSitePath & "/silkworm/php/delallnonfavouritesbyuser.php?username=" & My.Settings.username)
+                For Each attachmentItem As ListViewItem In lvLockHide.Items
+                    lvCategory.Items.Add(attachmentItem.SubItems(0).Text).Tag = attachmentItem.Tag
+                Next
                 lvLockHide.Items.Clear()
                 mainForm.blnPINUsed = True
+                hasHiddenOrUnhidden = True
             End If
             Exit Sub
         Else
@@ -328,6 +332,7 @@ Public Class channelmanager
                 lvLockHide.Items.Add(New ListViewItem({attachmentItem.SubItems(0).Text, "L"})).Tag = attachmentItem.Tag
                 lvCategory.Items.Remove(attachmentItem)
             Next
+            hasHiddenOrUnhidden = True
         End If
     End Sub
 
@@ -381,7 +386,7 @@ Public Class channelmanager
     End Sub
 
     Private Sub playBookmark()
-        Dim intIndex As Integer = Me.lvBookmarks.FocusedItem.Index
+        Dim intIndex As Integer = Me.lvBookmarks.SelectedIndices(0)
         Dim data() As String
         data = Split(lvBookmarks.Items(intIndex).Tag, " ")
         mediabuttons.stopPressed() 'Stop current stream
@@ -411,7 +416,7 @@ Public Class channelmanager
     End Sub
 
     Private Sub deleteBookmarks()
-        Dim intIndex As Integer = Me.lvBookmarks.FocusedItem.Index
+        Dim intIndex As Integer = Me.lvBookmarks.SelectedIndices(0)
         Dim data() As String
         data = Split(lvBookmarks.Items(intIndex).Tag, " ")
         mainForm.delBookmark(data(0))
@@ -461,8 +466,8 @@ Public Class channelmanager
     End Sub
 
     Private Sub gotoItem()
-        Dim intIndex As Integer = Me.lvWatchlist.FocusedItem.Index
-        'The Tag holds the streamID (or seriesid for series).
+        Dim intIndex As Integer = Me.lvWatchlist.SelectedIndices(0)
+        'The Tag holds the seriesid for series, the extension and streamID for VODs.
         Dim strStreamID As String
         If mainForm.bytSelectedSource = 2 Then
             'It's a Series
@@ -473,7 +478,7 @@ Public Class channelmanager
         Else
             'It's a VOD !
             strStreamID = lvWatchlist.Items(intIndex).Tag
-            mainForm.strVodSpecificData = getWebRequest(mainForm.strAlphaURL & "player_api.php?username=" & My.Settings.username & "&password=" & My.Settings.password & "&action=get_vod_info&vod_id=" & strStreamID)
+            mainForm.strVodSpecificData = getWebRequest(mainForm.strAlphaURL & "player_api.php?username=" & My.Settings.username & "&password=" & My.Settings.password & "&action=get_vod_info&vod_id=" & getSplitElement(strStreamID, 1))
             movieexplorer.lblMovieTitle.Text = lvWatchlist.Items(intIndex).Text
             movieexplorer.lblMovieTitle.Tag = strStreamID
             movieexplorer.ShowDialog()
@@ -500,7 +505,7 @@ Public Class channelmanager
 
     Private Sub deleteWatchlist()
         Dim strWatchType As String
-        Dim intIndex As Integer = Me.lvWatchlist.FocusedItem.Index
+        Dim intIndex As Integer = Me.lvWatchlist.SelectedIndices(0)
         Dim data() As String
         If mainForm.bytSelectedSource = 2 Then
             '0 = Live TV, 1 = Live Radio; 2 = Series, 3 = Movies

@@ -95,5 +95,7 @@ Public Class BookmarkWatchlistTests
                  Manager.Close()
              End Sub)
         WaitClosed(Function() Manager)
+        ' Going to the film asked for its details by its id alone.
+        Assert.DoesNotContain(File.ReadAllLines(Path.Combine(Stubs, "state", "server.log")), Function(l) l.Contains("vod_id=mp4"))
     End Sub
 End Class

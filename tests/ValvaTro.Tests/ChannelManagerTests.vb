@@ -94,4 +94,33 @@ Public Class ChannelManagerTests
             OnUi(Sub() Manager.Close())
         Next
     End Sub
+
+    <Fact>
+    Public Sub ALockAloneHoldsAndUnlockingAllAtOnceReturnsTheCategories()
+        OnUi(Sub()
+                 Main.blnPINUsed = True
+                 Main.addFavourite("2", "H", "UK | Entertainment", False)
+                 Main.liveTVMode()
+                 Manager.tbcTabs.SelectTab(0)
+                 Manager.Show()
+                 ClickItem(Manager.lvCategory, "Sports")
+                 Click(Manager, "btnLockSelected_MouseClick")
+                 Manager.Close()
+                 ClickItem(Main.lvCategory, "Sports")
+                 Main.categoryClicked()
+                 Assert.True(Main.imgLocked.Visible)
+
+                 Manager.Show()
+                 For Each item As ListViewItem In Manager.lvLockHide.Items
+                     item.Selected = True
+                 Next
+                 Click(Manager, "btnUnlockUnhideSelected_MouseClick")
+                 Assert.Contains("UK | Entertainment", Manager.lvCategory.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                 Manager.Close()
+                 ClickItem(Main.lvCategory, "Sports")
+                 Main.categoryClicked()
+                 Assert.False(Main.imgLocked.Visible)
+             End Sub)
+        Assert.Contains("UK | Entertainment", Names(Function() Main.lvCategory))
+    End Sub
 End Class
