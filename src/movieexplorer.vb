@@ -25,7 +25,8 @@ Public Class movieexplorer
             btnMovieDB.Enabled = False
 
             ' The tag holds either "<prefix> <id>" or just the id. The second token is taken as
-            ' the id when there is one.
+            ' the id when there is one; a tag of just the id is given the film's extension as its
+            ' prefix, which playing and adding to the playlist read.
             Dim lsplit = Split(lblMovieTitle.Tag, " ")
             Dim strID As String
             If lsplit.Length > 1 Then
@@ -35,6 +36,7 @@ Public Class movieexplorer
             Else
 
                 strID = lblMovieTitle.Tag
+                lblMovieTitle.Tag = Generic.getExtforMovie(strID) & " " & strID
 
             End If
 

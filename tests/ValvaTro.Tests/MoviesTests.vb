@@ -23,4 +23,23 @@ Public Class MoviesTests
                  MyProject.Forms.movieexplorer.Close()
              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AFilmOpenedByItsIdAloneIsAddedToThePlaylist()
+        OnUi(Sub()
+                 Main.movieMode()
+                 getWebRequest(Main.strSitePath & "/silkworm/php/delplaylist.php?username=alice")
+                 playlist.getPlaylist(False)
+                 MyProject.Forms.movieexplorer.lblMovieTitle.Text = "Night Runner"
+                 MyProject.Forms.movieexplorer.lblMovieTitle.Tag = "4001"
+             End Sub)
+        PostUi(Sub() MyProject.Forms.movieexplorer.ShowDialog())
+        Assert.True(WaitFor(Function() MyProject.Forms.movieexplorer.Visible AndAlso MyProject.Forms.movieexplorer.tbMovieDescription.Text <> "", 20), "no film details")
+        OnUi(Sub()
+                 Click(MyProject.Forms.movieexplorer, "btnAddPlaylist_MouseClick")
+                 MyProject.Forms.movieexplorer.Close()
+                 Assert.Contains(Newtonsoft.Json.Linq.JArray.Parse(MyProject.Forms.playlist.strPlaylist), Function(p) CStr(p("streamid")) = "4001" AndAlso CStr(p("streamext")) = "mp4")
+             End Sub)
+        WaitClosed(Function() MyProject.Forms.movieexplorer)
+    End Sub
 End Class
