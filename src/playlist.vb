@@ -130,6 +130,7 @@ Public Class playlist
             getWebRequest(mainForm.strSitePath & "/silkworm/php/delplaylist.php?playid=" & strItemsToDelete)
             updateLabel()
         End If
+        getPlaylist(False)
     End Sub
 
     Private Sub playlist_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -164,7 +165,7 @@ Public Class playlist
             Return
         End If
         Dim intItem As Integer
-        intItem = Me.lvPlaylist.FocusedItem.Index
+        intItem = Me.lvPlaylist.SelectedIndices(0)
         stopPressed() 'Not sure if we need this still
         If getplaylistType(Me.lvPlaylist.Items.Item(intItem).Tag) = "S" Then
             mainForm.SeriesMode()

@@ -66,4 +66,31 @@ Public Class PlaylistTests
              End Sub)
         WaitClosed(Function() MyProject.Forms.playlist)
     End Sub
+
+    <Fact>
+    Public Sub AFilmDeletedFromThePlaylistCanBeAddedAgain()
+        OnUi(Sub()
+                 getWebRequest(Main.strSitePath & "/silkworm/php/delplaylist.php?username=alice")
+                 playlist.getPlaylist(False)
+             End Sub)
+        Dim addFilm = Sub()
+                          OpenFilm("Action", "Night Runner")
+                          OnUi(Sub()
+                                   Click(MyProject.Forms.movieexplorer, "btnAddPlaylist_MouseClick")
+                                   MyProject.Forms.movieexplorer.Close()
+                               End Sub)
+                          WaitClosed(Function() MyProject.Forms.movieexplorer)
+                      End Sub
+        addFilm()
+        PostUi(Sub() Click(Main, "imgPlaylist_MouseClick"))
+        Assert.True(WaitFor(Function() MyProject.Forms.playlist.Visible AndAlso MyProject.Forms.playlist.lvPlaylist.Items.Count = 1, 10), "the film is not listed")
+        OnUi(Sub()
+                 ClickItem(MyProject.Forms.playlist.lvPlaylist, "Night Runner")
+                 Click(MyProject.Forms.playlist, "btnDeleteSelected_MouseClick")
+                 MyProject.Forms.playlist.Close()
+             End Sub)
+        WaitClosed(Function() MyProject.Forms.playlist)
+        addFilm()
+        Assert.True(OnUi(Function() playlist.getPlaylist(False)), "the film was not added again")
+    End Sub
 End Class
