@@ -33,9 +33,10 @@ Public Class searchform
 
     ''' <summary>
     ''' KeyPreview is set on the form, so Enter and Escape reach this handler even while the text
-    ''' box has focus.
+    ''' box has focus. It acts on the key going down: the Enter that closes the warning box does so
+    ''' going down, and its key-up then reaches this form.
     ''' </summary>
-    Private Sub searchform_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub searchform_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
             OKbutton()
         End If

@@ -23,6 +23,24 @@ Public Class SearchTests
     End Sub
 
     <Fact>
+    Public Sub TheKeyUpOfTheEnterClosingTheWarningDoesNotWarnAgain()
+        OnUi(Sub() Main.liveTVMode())
+        PostUi(Sub() Click(Main, "btnSearch_MouseClick"))
+        Assert.True(WaitFor(Function() MyProject.Forms.searchform.Visible, 10), "no search dialog")
+        OnUi(Sub()
+                 Dim form = MyProject.Forms.searchform
+                 form.tbSearchCriteria.Text = "N"
+                 Messages.Clear()
+                 Run(form, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+                 Assert.Empty(Messages)
+                 Run(form, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                 Assert.Single(Messages)
+                 Run(form, "CloseButton")
+             End Sub)
+        WaitClosed(Function() MyProject.Forms.searchform)
+    End Sub
+
+    <Fact>
     Public Sub LocateNamesTheCategoryOfAChannelAndOfAFilm()
         Messages.Clear()
         For Each mode In {(1, "world", "World Report", "That channel can be found in the Category: UK | News"),
