@@ -96,8 +96,9 @@ Partial Public Class mainForm
     Private Sub tmrClockTimer_Tick(sender As Object, e As EventArgs) Handles tmrClockTimer.Tick
         tbLocalTime.Text = DateTime.Now
         Dim dateInUTC = DateTime.UtcNow
-        ' "GMT Standard Time" is the Windows zone for UK time, including summer time. All schedule
-        ' times are compared against this value.
+        ' "GMT Standard Time" is the Windows zone for UK time, including summer time. It is shown
+        ' only: schedule times are local times (UnixToTime, the pickers), so they are compared
+        ' with the local time.
         Dim ukTime = TimeZoneInfo.ConvertTimeBySystemTimeZoneId(dateInUTC, "GMT Standard Time")
 
         tbUKTime.Text = ukTime
@@ -129,14 +130,14 @@ Partial Public Class mainForm
             dateNext = dateNext.AddMinutes(-1)
             ' blnPreRecordActive lets the pre-record check start only once per slot, even if the
             ' condition stays true.
-            If (ukTime.ToString = dateNext.ToString AndAlso Recorder.IsPlaying = False) And blnPreRecordActive = False Then
+            If (DateTime.Now.ToString = dateNext.ToString AndAlso Recorder.IsPlaying = False) And blnPreRecordActive = False Then
                 blnPreRecordActive = True
 
                 preRecordingCheck(Generic.generateURL(strAlphaURL, arrNextSchedule(2), ""))
             End If
             ' These are exact string matches to the second. A start or end is acted on only if a
-            ' tick lands while the formatted UK time equals the stored string.
-            If ukTime.ToString = arrNextSchedule(0).ToString Then
+            ' tick lands while the formatted local time equals the stored string.
+            If DateTime.Now.ToString = arrNextSchedule(0).ToString Then
                 ' The running recording is stopped before the next one starts, because Recorder
                 ' can hold only one at a time.
                 If Recorder.IsPlaying Then stopRecording("SCHEDULE", arrCurrRecord(2))
@@ -163,7 +164,7 @@ Partial Public Class mainForm
         End If
 
         If arrCurrRecord(1) <> Nothing Then
-            If ukTime.ToString = arrCurrRecord(1).ToString Then
+            If DateTime.Now.ToString = arrCurrRecord(1).ToString Then
                 ' Only start and end are cleared. Index 2 is kept because stopRecording reads it
                 ' on the next line.
                 For i As Integer = 0 To 1

@@ -4,6 +4,8 @@ Imports Newtonsoft.Json.Linq
 Public Class recordingmanager
     Public lstDeleteScheduleItems As New List(Of String)
     Public lstInsertUpdateScheduleItems As New List(Of String)
+    ' Set when a batch delete is asked for while the worker runs; it runs again once done.
+    Public blnDeletePending As Boolean
 
     Private Sub recordingmanager_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Forces the form to paint before the file scan and the network request below.
@@ -180,11 +182,13 @@ Public Class recordingmanager
                         My.Computer.FileSystem.DeleteFile(strFileToDelete, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
                         retry = False
                     Else
-                        ' A failed delete leaves retry True, so the same file is attempted again.
+                        ' A failed delete is reported and the file is left in the list.
                         Try
                             My.Computer.FileSystem.DeleteFile(strFileToDelete, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
                             retry = False
                         Catch ex As Exception
+                            MsgBox(ex.Message, MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
+                            retry = False
                         End Try
                     End If
                 End If
@@ -301,17 +305,17 @@ Public Class recordingmanager
                         End If
                     Next
                     If lstDeleteScheduleItems.Count > 0 Then
-                        ' The worker must be idle when this runs, because RunWorkerAsync cannot
-                        ' start a second job while one is running.
-                        bgwDeleteBatchSchedule.RunWorkerAsync()
+                        ' RunWorkerAsync cannot start a second job while one is running, so a
+                        ' busy worker runs again with these IDs once it is done.
+                        If bgwDeleteBatchSchedule.IsBusy Then blnDeletePending = True Else bgwDeleteBatchSchedule.RunWorkerAsync(lstDeleteScheduleItems.ToArray())
                     End If
-                    ' scheduledItemCount only counts items for this machine. A USER query
-                    ' therefore always ends here and clears the queued flag and start and stop
-                    ' times on the main form.
-                    If scheduledItemCount = 0 Then
+                    ' scheduledItemCount only counts items for this machine, and only a HOST
+                    ' query counts them, so a USER query leaves the main form's queued schedule
+                    ' as the last HOST query set it.
+                    If scheduledItemCount = 0 AndAlso strQueryType = "HOST" Then
                         logNoItems(strSender)
                     End If
-                Catch ex As Exception
+                Catch ex As Newtonsoft.Json.JsonReaderException
                     logNoItems(strSender)
                 End Try
             Else
@@ -335,10 +339,10 @@ Public Class recordingmanager
     End Sub
 
     Private Function isValidScheduleItem(dtStartTime)
-        Dim currentUTCTime As DateTime = TimeZoneInfo.ConvertTimeBySystemTimeZoneId(DateTime.UtcNow, "GMT Standard Time")
-        ' GMT Standard Time is UTC in winter and UTC+1 in summer. For example, a summer UtcNow of
-        ' 12:00 becomes 13:00, so an item starting at 12:30 counts as expired.
-        If CDate(dtStartTime) > currentUTCTime Then 'Compares UTC + 1 to UTC and returns result.
+        ' UnixToTime gives the start in local time, the time the schedule was entered in, so it is
+        ' compared with the local time.
+        Dim currentLocalTime As DateTime = DateTime.Now
+        If CDate(dtStartTime) > currentLocalTime Then
             Return True
         Else
             Return False
@@ -374,13 +378,13 @@ Public Class recordingmanager
     End Sub
 
     ''' <summary>
-    ''' Runs on a worker thread. It only reads lstDeleteScheduleItems; getUserSchedules clears that
-    ''' list when RunWorkerCompleted reloads the view.
+    ''' Runs on a worker thread, on a copy of lstDeleteScheduleItems taken when it was started, as
+    ''' getUserSchedules clears and fills that list on the UI thread.
     ''' </summary>
     Private Sub bgwDeleteBatchSchedule_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwDeleteBatchSchedule.DoWork
         ' The IDs are sorted as strings, not numbers, so "12" comes before "7".
-        lstDeleteScheduleItems.Sort()
-        Dim arrRecordingsToDelete As String() = lstDeleteScheduleItems.ToArray()
+        Dim arrRecordingsToDelete As String() = e.Argument
+        Array.Sort(arrRecordingsToDelete)
         Dim strScheduleIDsTodelete As String = ""
 
         ' The IDs are joined with underscores. For example, IDs 12, 7 and 30 give "12_30_7".
@@ -424,11 +428,17 @@ Public Class recordingmanager
             lstDeleteScheduleItems.Add(getSplitElement(item.tag, 0))
             lvSchedule.Items.Remove(item)
         Next
-        bgwDeleteBatchSchedule.RunWorkerAsync()
+        If bgwDeleteBatchSchedule.IsBusy Then blnDeletePending = True Else bgwDeleteBatchSchedule.RunWorkerAsync(lstDeleteScheduleItems.ToArray())
     End Sub
 
     Private Sub bgwDeleteBatchSchedule_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwDeleteBatchSchedule.RunWorkerCompleted
-        getUserSchedules("HOST", "RECMAN")
+        ' IDs queued while the worker ran are sent before the schedules are read again.
+        If blnDeletePending Then
+            blnDeletePending = False
+            bgwDeleteBatchSchedule.RunWorkerAsync(lstDeleteScheduleItems.ToArray())
+        Else
+            getUserSchedules("HOST", "RECMAN")
+        End If
     End Sub
 
     ''' <summary>

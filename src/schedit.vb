@@ -99,10 +99,8 @@ Public Class schedit
                 Case "NXT"
 
                     If isValidScheduleItem(dtpStartRecordingTime.Value, dtpStopRecordingTime.Value, mainForm.arrNextSchedule(4)) Then
-                        updateNextOrSchedule()
-
-                        'Close schedit
-                        Me.Close()
+                        'Close schedit once saved
+                        If updateNextOrSchedule() Then Me.Close()
                     End If
                 Case "SHD"
                     ' Only the first space-separated part of the Tag is passed as the item key.
@@ -110,10 +108,8 @@ Public Class schedit
 
                     If isValidScheduleItem(dtpStartRecordingTime.Value, dtpStopRecordingTime.Value, tempHash(0)) Then
 
-                        updateNextOrSchedule()
-
-                        'Close schedit
-                        Me.Close()
+                        'Close schedit once saved
+                        If updateNextOrSchedule() Then Me.Close()
                     End If
             End Select
         End If
@@ -159,14 +155,14 @@ Public Class schedit
         End If
     End Sub
 
-    Private Sub updateNextOrSchedule()
+    Private Function updateNextOrSchedule() As Boolean
         'Repeat Checked then we need to check both fields must be completed
         If cbRepeat.Checked Then
-            ' Both repeat fields must be above zero. Otherwise this returns before anything is
-            ' prepared, but the caller still closes the form.
+            ' Both repeat fields must be above zero. Otherwise this returns False before anything
+            ' is prepared, and the form stays open with the user's edits.
             If (numDays.Value > 0 And numRepeat.Value = 0) Or (numDays.Value = 0 And numRepeat.Value > 0) Or (numDays.Value = 0 And numRepeat.Value = 0) Then
                 MsgBox("When using the Repeat Recording feature you must complete both the Repeat fields", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
-                Exit Sub
+                Return False
             End If
         End If
 
@@ -216,14 +212,15 @@ Public Class schedit
         ' This runs once, after the "U" row for the edited item and any "I" rows for repeats have
         ' been prepared.
         recordingmanager.insertOrUpdateSchedule()
-    End Sub
+        Return True
+    End Function
 
     Private Sub btnDeleteScheduleItem_MouseClick(sender As Object, e As MouseEventArgs) Handles btnDeleteScheduleItem.MouseClick
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             ' The delete is queued and run on the background worker, and the form closes without
             ' waiting for it.
             recordingmanager.lstDeleteScheduleItems.Add(getSplitElement(tbChannelProg.Tag, 0))
-            recordingmanager.bgwDeleteBatchSchedule.RunWorkerAsync()
+            If recordingmanager.bgwDeleteBatchSchedule.IsBusy Then recordingmanager.blnDeletePending = True Else recordingmanager.bgwDeleteBatchSchedule.RunWorkerAsync(recordingmanager.lstDeleteScheduleItems.ToArray())
 
             Me.Close()
         End If

@@ -41,4 +41,27 @@ Public Class RecordingManagerTests
              End Sub)
         Assert.Empty(Directory.GetFiles(RecordingFolder))
     End Sub
+
+    <Fact>
+    Public Sub ARecordingThatCannotBeDeletedIsReportedAndKept()
+        Dim recording = Path.Combine(RecordingFolder, "20261201 1200 - Locked.ts")
+        File.WriteAllText(recording, "x")
+        ' Immutable, so not even root may delete it, as a file another program holds on Windows.
+        Process.Start("chattr", $"+i ""{recording}""").WaitForExit()
+        Try
+            Messages.Clear()
+            OnUi(Sub()
+                     Dim manager = MyProject.Forms.recordingmanager
+                     manager.Show()
+                     ClickItem(manager.lvRecordings, "20261201 1200 - Locked.ts")
+                     Click(manager, "btnDeleteSelected_MouseClick")
+                     Assert.Contains("20261201 1200 - Locked.ts", manager.lvRecordings.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                     manager.Close()
+                 End Sub)
+            Assert.Contains(Messages, Function(m) m.Contains("20261201 1200 - Locked.ts"))
+        Finally
+            Process.Start("chattr", $"-i ""{recording}""").WaitForExit()
+            File.Delete(recording)
+        End Try
+    End Sub
 End Class

@@ -61,8 +61,18 @@ Public Class ScheduleTests
         OnUi(Sub() Manager.lvSchedule.Items(0).Selected = True)
         PostUi(Sub() Click(Manager, "btnEditSelected_MouseClick"))
         Assert.True(WaitFor(Function() MyProject.Forms.schedit.Visible, 10), "no schedule editor")
+        ' A repeat with one of its two fields filled is refused, and the editor stays open with the edit.
+        Messages.Clear()
         OnUi(Sub()
                  MyProject.Forms.schedit.dtpStopRecordingTime.Value = start.AddMinutes(30)
+                 MyProject.Forms.schedit.cbRepeat.Checked = True
+                 MyProject.Forms.schedit.numDays.Value = 1
+                 Click(MyProject.Forms.schedit, "btnSave_MouseClick")
+             End Sub)
+        Assert.Contains(Messages, Function(m) m.Contains("complete both the Repeat fields"))
+        Assert.False(WaitFor(Function() Not MyProject.Forms.schedit.Visible, 2), "the editor closed")
+        OnUi(Sub()
+                 MyProject.Forms.schedit.cbRepeat.Checked = False
                  Click(MyProject.Forms.schedit, "btnSave_MouseClick")
              End Sub)
         WaitClosed(Function() MyProject.Forms.schedit)
@@ -89,6 +99,33 @@ Public Class ScheduleTests
                  Assert.Empty(Manager.lvSchedule.Items)
                  Manager.Close()
              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheNextScheduleStaysQueuedWhileAllHostsAreListedOrSchedulesAreDeletedAsTheListIsRead()
+        Dim start = Today.AddDays(1).AddHours(14)
+        AddManual(start, start.AddHours(1), 1, 1)
+        Dim queued = Function() Main.blnQueuedItems AndAlso CDate(Main.arrNextSchedule(0)) = start
+        Assert.True(OnUi(queued))
+        OnUi(Sub() Click(Manager, "rbtnShowAllUser_MouseClick"))
+        Assert.True(OnUi(queued), "not queued once all hosts are listed")
+
+        ' A schedule of this machine that has passed, which the list deletes when it is read.
+        Dim past = Now.AddHours(-2)
+        Call New Net.WebClient().DownloadString($"{mainForm.strSitePath}/silkworm/php/addschedule.php?scheduleid=7&username=alice&hostname={Environment.MachineName}&streamid=101&channelname=News One HD&recstarttime={TimeToUnix(past)}&recstoptime={TimeToUnix(past.AddHours(1))}")
+        Dim row = Function(at As Date) Manager.lvSchedule.Items.Cast(Of ListViewItem).First(Function(i) CDate(i.Text) = at)
+        OnUi(Sub()
+                 row(start.AddDays(1)).Selected = True
+                 Click(Manager, "btnDeleteSchedule_MouseClick")
+                 ' Both while that delete still runs.
+                 Click(Manager, "rbtnShowAllHost_MouseClick")
+                 Assert.True(queued(), "not queued once the list is read again")
+                 row(start).Selected = True
+                 Click(Manager, "btnDeleteSchedule_MouseClick")
+             End Sub)
+        Assert.True(WaitFor(Function() Not Manager.bgwDeleteBatchSchedule.IsBusy AndAlso Manager.lvSchedule.Items.Count = 0 AndAlso Not Main.blnQueuedItems, 10), "not deleted")
+        Assert.DoesNotContain("""7""", New Net.WebClient().DownloadString($"{mainForm.strSitePath}/silkworm/php/getuserschedule.php?username=alice"))
+        OnUi(Sub() Manager.Close())
     End Sub
 
     <Fact>
