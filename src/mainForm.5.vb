@@ -33,13 +33,20 @@ Partial Public Class mainForm
             strFilename = DateTime.Now.ToString("yyyyMMdd HHmm") & " - " & strChannel & "." & My.Settings.recordingtype
         End If
 
-        ' Strips |, : and /, which Windows forbids in file names, plus quotes, and turns commas
-        ' into spaces.
+        ' Strips |, :, ?, *, <, > and double quotes, which Windows forbids in file names, plus
+        ' single quotes, turns commas into spaces, and / and \ into _ so the file stays in the
+        ' recording folder.
         strFilename = strFilename.Replace("|", "")
         strFilename = strFilename.Replace(":", "")
+        strFilename = strFilename.Replace("?", "")
+        strFilename = strFilename.Replace("*", "")
+        strFilename = strFilename.Replace("<", "")
+        strFilename = strFilename.Replace(">", "")
+        strFilename = strFilename.Replace("""", "")
         strFilename = strFilename.Replace("'", "")
         strFilename = strFilename.Replace(",", " ")
         strFilename = strFilename.Replace("/", "_")
+        strFilename = strFilename.Replace("\", "_")
 
         Return strFilename
     End Function
@@ -332,12 +339,20 @@ Partial Public Class mainForm
 
         'Check for Active Connections
         If blnLoggedIn = True Then
-            Dim jodSub As JObject = JObject.Parse(getWebRequest(strAlphaURL &
-                        "player_api.php?username=" & My.Settings.username & "&password=" & My.Settings.password))
+            ' This runs on a thread of its own: the controls are set on the UI thread, and a failed
+            ' request or reply leaves the count as it was.
+            Try
+                Dim jodSub As JObject = JObject.Parse(getWebRequest(strAlphaURL &
+                            "player_api.php?username=" & My.Settings.username & "&password=" & My.Settings.password))
 
-            tbActiveConnections.Text = jodSub("user_info")("active_cons").ToString
+                Dim strActiveCons As String = jodSub("user_info")("active_cons").ToString
+                BeginInvoke(New MethodInvoker(Sub()
+                                                  tbActiveConnections.Text = strActiveCons
 
-            lblAsOf.Text = "(As of " & Now() & ")"
+                                                  lblAsOf.Text = "(As of " & Now() & ")"
+                                              End Sub))
+            Catch ex As Exception
+            End Try
         End If
     End Sub
 
@@ -511,7 +526,7 @@ Partial Public Class mainForm
         pbrVideoSeek.Maximum = Convert.ToInt32(Player.Media.Duration)
 
         Dim tsDuration As TimeSpan = TimeSpan.FromMilliseconds(Player.Media.Duration)
-        lblTotalTime.Text = String.Format("{0: 00}", tsDuration.Hours) & ":" & String.Format("{0:00}", tsDuration.Minutes) & ":" & String.Format("{0:00}", tsDuration.Seconds)
+        lblTotalTime.Text = String.Format("{0:00}", tsDuration.Hours) & ":" & String.Format("{0:00}", tsDuration.Minutes) & ":" & String.Format("{0:00}", tsDuration.Seconds)
     End Sub
 End Class
 
@@ -566,8 +581,9 @@ Module User32Interop
         End If
 
         ' Integer minus UInteger is widened to Long in VB, so the subtraction itself cannot
-        ' overflow. Both values count milliseconds since system start.
-        Return TimeSpan.FromMilliseconds(Environment.TickCount - struct.dwTime)
+        ' overflow. Both values count milliseconds since system start in 32 bits that wrap (TickCount
+        ' turns negative after about 25 days), so the difference is taken modulo 2^32.
+        Return TimeSpan.FromMilliseconds((Environment.TickCount - struct.dwTime) And &HFFFFFFFFL)
     End Function
 
 End Module

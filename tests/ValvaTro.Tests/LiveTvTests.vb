@@ -20,6 +20,13 @@ Public Class LiveTvTests
                  Assert.NotEqual("", Main.tbEPGNow.Text)
                  Assert.NotEqual("", Main.tbEPGNext.Text)
              End Sub)
+        ' Stopping reads the active connections again on a thread of their own and shows them.
+        Dim setOn As Threading.Thread = Nothing
+        Dim record As EventHandler = Sub() setOn = Threading.Thread.CurrentThread
+        OnUi(Sub() AddHandler Main.lblAsOf.TextChanged, record)
         StopOncePlaying("channel")
+        Assert.True(WaitFor(Function() setOn IsNot Nothing, 10), "the active connections were not shown")
+        OnUi(Sub() RemoveHandler Main.lblAsOf.TextChanged, record)
+        Assert.Same(OnUi(Function() Threading.Thread.CurrentThread), setOn)
     End Sub
 End Class

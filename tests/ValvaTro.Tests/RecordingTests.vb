@@ -1,3 +1,5 @@
+Imports ValvaTro.My
+
 ''' <summary>Recording a live channel: record now and stop, refused without a free connection.</summary>
 Public Class RecordingTests
     Private Const Live102 As String = "https://streams.example:8443/live/alice/alice-pass/102.ts"
@@ -14,6 +16,16 @@ Public Class RecordingTests
         OnUi(Sub() Main.attendedRecording(Live102, "News One SD", "", "CPBTN"))
         Assert.True(WaitFor(Function() Main.Recorder.IsPlaying, 20), "not recording")
         Dim recording = Path.Combine(RecordingFolder, $"{Now:yyyyMMdd HHmm} - News One SD.ts")
+        Assert.True(WaitFor(Function() File.Exists(recording) AndAlso New FileInfo(recording).Length > 0, 20), "no recording file")
+        OnUi(Sub() Main.attendedRecording(Live102, "News One SD", "", "CPBTN"))
+        Assert.False(OnUi(Function() Main.Recorder.IsPlaying))
+    End Sub
+
+    <Fact>
+    Public Sub AProgrammeTitleWithCharactersWindowsForbidsInFileNamesIsRecordedIntoTheRecordingFolder()
+        OnUi(Sub() Main.attendedRecording(Live102, "News One SD", "Who? ""Me"" \ You", "CPBTN"))
+        Assert.True(WaitFor(Function() Main.Recorder.IsPlaying, 20), "not recording")
+        Dim recording = Path.Combine(RecordingFolder, OnUi(Function() CStr(MyProject.Forms.recordingmanager.lblCurrentlyRecording.Tag)))
         Assert.True(WaitFor(Function() File.Exists(recording) AndAlso New FileInfo(recording).Length > 0, 20), "no recording file")
         OnUi(Sub() Main.attendedRecording(Live102, "News One SD", "", "CPBTN"))
         Assert.False(OnUi(Function() Main.Recorder.IsPlaying))
