@@ -35,17 +35,23 @@ Public Class RecordingTests
     Public Sub RecordingIsRefusedWithoutAFreeConnection()
         ' Two other players (curl) hold both of alice's connections.
         Dim streams = Enumerable.Range(0, 2).Select(Function(i) Process.Start("curl", "-sk -o /dev/null " & Live102)).ToList()
-        Dim userInfo = "https://streams.example:8443/player_api.php?username=alice&password=alice-pass"
-        Assert.True(Enumerable.Range(0, 50).Any(Function(i)
-                                                   Threading.Thread.Sleep(200)
-                                                   Return CStr(Newtonsoft.Json.Linq.JObject.Parse(New Net.WebClient().DownloadString(userInfo))("user_info")("active_cons")) = "2"
-                                               End Function), "the players did not connect")
+        Assert.True(WaitForActiveConnections("2"), "the players did not connect")
         Try
             OnUi(Sub() Main.attendedRecording(Live102, "News One SD", "", "CPBTN"))
             Assert.False(OnUi(Function() Main.Recorder.IsPlaying))
             Assert.Empty(Directory.GetFiles(RecordingFolder))
         Finally
             streams.ForEach(Sub(s) s.Kill())
+            ' A recording in the next test needs the connections back.
+            Assert.True(WaitForActiveConnections("0"), "the players' connections were not released")
         End Try
     End Sub
+
+    Private Shared Function WaitForActiveConnections(count As String) As Boolean
+        Dim userInfo = "https://streams.example:8443/player_api.php?username=alice&password=alice-pass"
+        Return Enumerable.Range(0, 50).Any(Function(i)
+                                               Threading.Thread.Sleep(200)
+                                               Return CStr(Newtonsoft.Json.Linq.JObject.Parse(New Net.WebClient().DownloadString(userInfo))("user_info")("active_cons")) = count
+                                           End Function)
+    End Function
 End Class
