@@ -25,12 +25,7 @@ Public Class PlaylistTests
                             End Function)
         WaitClosed(Function() MyProject.Forms.seriesexplorer)
 
-        OpenFilm("Action", "Night Runner")
-        OnUi(Sub()
-                 Click(MyProject.Forms.movieexplorer, "btnAddPlaylist_MouseClick")
-                 MyProject.Forms.movieexplorer.Close()
-             End Sub)
-        WaitClosed(Function() MyProject.Forms.movieexplorer)
+        AddFilm()
 
         PostUi(Sub() Click(Main, "imgPlaylist_MouseClick"))
         Assert.True(WaitFor(Function() MyProject.Forms.playlist.Visible, 10), "no playlist")
@@ -73,15 +68,7 @@ Public Class PlaylistTests
                  getWebRequest(Main.strSitePath & "/silkworm/php/delplaylist.php?username=alice")
                  playlist.getPlaylist(False)
              End Sub)
-        Dim addFilm = Sub()
-                          OpenFilm("Action", "Night Runner")
-                          OnUi(Sub()
-                                   Click(MyProject.Forms.movieexplorer, "btnAddPlaylist_MouseClick")
-                                   MyProject.Forms.movieexplorer.Close()
-                               End Sub)
-                          WaitClosed(Function() MyProject.Forms.movieexplorer)
-                      End Sub
-        addFilm()
+        AddFilm()
         PostUi(Sub() Click(Main, "imgPlaylist_MouseClick"))
         Assert.True(WaitFor(Function() MyProject.Forms.playlist.Visible AndAlso MyProject.Forms.playlist.lvPlaylist.Items.Count = 1, 10), "the film is not listed")
         OnUi(Sub()
@@ -90,7 +77,17 @@ Public Class PlaylistTests
                  MyProject.Forms.playlist.Close()
              End Sub)
         WaitClosed(Function() MyProject.Forms.playlist)
-        addFilm()
+        AddFilm()
         Assert.True(OnUi(Function() playlist.getPlaylist(False)), "the film was not added again")
+    End Sub
+
+    ''' <summary>Adds Night Runner to the playlist in the movie explorer.</summary>
+    Private Shared Sub AddFilm()
+        OpenFilm("Action", "Night Runner")
+        OnUi(Sub()
+                 Click(MyProject.Forms.movieexplorer, "btnAddPlaylist_MouseClick")
+                 MyProject.Forms.movieexplorer.Close()
+             End Sub)
+        WaitClosed(Function() MyProject.Forms.movieexplorer)
     End Sub
 End Class

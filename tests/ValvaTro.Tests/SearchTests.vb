@@ -8,9 +8,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub SearchListsTheStreamsOfTheModeWhoseNameHoldsTheText()
-        OnUi(Sub() Main.liveTVMode())
-        PostUi(Sub() Click(Main, "btnSearch_MouseClick"))
-        Assert.True(WaitFor(Function() MyProject.Forms.searchform.Visible, 10), "no search dialog")
+        OpenLiveTvSearch()
         OnUi(Sub()
                  Dim form = MyProject.Forms.searchform
                  Assert.Equal("Search LIVE TV Channels for...?", form.lblSearchLabel.Text)
@@ -24,9 +22,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub TheKeyUpOfTheEnterClosingTheWarningDoesNotWarnAgain()
-        OnUi(Sub() Main.liveTVMode())
-        PostUi(Sub() Click(Main, "btnSearch_MouseClick"))
-        Assert.True(WaitFor(Function() MyProject.Forms.searchform.Visible, 10), "no search dialog")
+        OpenLiveTvSearch()
         OnUi(Sub()
                  Dim form = MyProject.Forms.searchform
                  form.tbSearchCriteria.Text = "N"
@@ -38,6 +34,12 @@ Public Class SearchTests
                  Run(form, "CloseButton")
              End Sub)
         WaitClosed(Function() MyProject.Forms.searchform)
+    End Sub
+
+    Private Shared Sub OpenLiveTvSearch()
+        OnUi(Sub() Main.liveTVMode())
+        PostUi(Sub() Click(Main, "btnSearch_MouseClick"))
+        Assert.True(WaitFor(Function() MyProject.Forms.searchform.Visible, 10), "no search dialog")
     End Sub
 
     <Fact>
