@@ -53,7 +53,7 @@ Private Sub InitializeComponent()
     pbrLoadingProgressBar.DrawHatch = True
     pbrLoadingProgressBar.ForeColor = Color.DimGray
     pbrLoadingProgressBar.Location = New Point(3, 40)
-    pbrLoadingProgressBar.Maximum = 3
+    pbrLoadingProgressBar.Maximum = 4
     pbrLoadingProgressBar.Minimum = 0
     pbrLoadingProgressBar.MinimumSize = New Size(58, 20)
     pbrLoadingProgressBar.Name = "pbrLoadingProgressBar"

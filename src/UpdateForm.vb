@@ -5,7 +5,7 @@ Public Class UpdateForm
         ' The downloads run on the UI thread, so each Update call forces a repaint before the next
         ' blocking request.
         Me.Update()
-        ' The bar steps 1, 2, 3 up to its designer Maximum of 3. Adding another section needs a
+        ' The bar steps 1, 2, 3, 4 up to its designer Maximum of 4. Adding another section needs a
         ' larger Maximum.
         pbrLoadingProgressBar.Value = 1
         lblUpdateText.Text = "Getting Live TV..."
