@@ -5,7 +5,7 @@ Public Class recordingmanager
     Public lstDeleteScheduleItems As New List(Of String)
     Public lstInsertUpdateScheduleItems As New List(Of String)
     ' Set when a batch delete is asked for while the worker runs; it runs again once done.
-    Public blnDeletePending As Boolean
+    Private blnDeletePending As Boolean
 
     Private Sub recordingmanager_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Forces the form to paint before the file scan and the network request below.
@@ -305,9 +305,7 @@ Public Class recordingmanager
                         End If
                     Next
                     If lstDeleteScheduleItems.Count > 0 Then
-                        ' RunWorkerAsync cannot start a second job while one is running, so a
-                        ' busy worker runs again with these IDs once it is done.
-                        If bgwDeleteBatchSchedule.IsBusy Then blnDeletePending = True Else bgwDeleteBatchSchedule.RunWorkerAsync(lstDeleteScheduleItems.ToArray())
+                        deleteBatchSchedule()
                     End If
                     ' scheduledItemCount only counts items for this machine, and only a HOST
                     ' query counts them, so a USER query leaves the main form's queued schedule
@@ -428,6 +426,14 @@ Public Class recordingmanager
             lstDeleteScheduleItems.Add(getSplitElement(item.tag, 0))
             lvSchedule.Items.Remove(item)
         Next
+        deleteBatchSchedule()
+    End Sub
+
+    ''' <summary>
+    ''' Starts the batch delete of lstDeleteScheduleItems. RunWorkerAsync cannot start a second job
+    ''' while one is running, so a busy worker runs again with the IDs once it is done.
+    ''' </summary>
+    Public Sub deleteBatchSchedule()
         If bgwDeleteBatchSchedule.IsBusy Then blnDeletePending = True Else bgwDeleteBatchSchedule.RunWorkerAsync(lstDeleteScheduleItems.ToArray())
     End Sub
 
@@ -435,7 +441,7 @@ Public Class recordingmanager
         ' IDs queued while the worker ran are sent before the schedules are read again.
         If blnDeletePending Then
             blnDeletePending = False
-            bgwDeleteBatchSchedule.RunWorkerAsync(lstDeleteScheduleItems.ToArray())
+            deleteBatchSchedule()
         Else
             getUserSchedules("HOST", "RECMAN")
         End If

@@ -220,7 +220,7 @@ Public Class schedit
             ' The delete is queued and run on the background worker, and the form closes without
             ' waiting for it.
             recordingmanager.lstDeleteScheduleItems.Add(getSplitElement(tbChannelProg.Tag, 0))
-            If recordingmanager.bgwDeleteBatchSchedule.IsBusy Then recordingmanager.blnDeletePending = True Else recordingmanager.bgwDeleteBatchSchedule.RunWorkerAsync(recordingmanager.lstDeleteScheduleItems.ToArray())
+            recordingmanager.deleteBatchSchedule()
 
             Me.Close()
         End If
