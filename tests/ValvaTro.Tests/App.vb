@@ -39,6 +39,20 @@ Public Module App
         Assert.True(WaitFor(Function() MyProject.Forms.mainForm.Visible, 120), "mainForm was not shown")
     End Sub
 
+    ''' <summary>
+    ''' Runs the action with the test thread in the culture: the UI thread's calls run in the
+    ''' culture of the thread that makes them.
+    ''' </summary>
+    Public Sub InCulture(name As String, action As Action)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ''' <summary>Selects a list's item by its text as a click does: focus, focused item, selection.</summary>
     Public Sub ClickItem(list As ListView, text As String)
         Dim item = list.Items.Cast(Of ListViewItem).First(Function(i) i.Text = text)

@@ -116,11 +116,8 @@ Public Class EpgTests
     <Fact>
     Public Sub SearchSchedulesAMorningProgrammeWhereTimesEndInAMOrPM()
         ' In en-US the stop text "…11:00:00 AM" sorts below the start text "…9:00:00 AM".
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        ' The UI thread's calls run in the culture of the thread that makes them.
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
         Dim tomorrow = Today.AddDays(1).AddHours(9)
-        Try
+        InCulture("en-US", Sub()
             OnUi(Sub() Main.liveTVMode())
             PostUi(Sub() MyProject.Forms.epgsearch.ShowDialog())
             Dim search = OnUi(Function() MyProject.Forms.epgsearch)
@@ -136,9 +133,7 @@ Public Class EpgTests
                      search.Close()
                  End Sub)
             WaitClosed(Function() search)
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        End Sub)
         Assert.Equal({$"{tomorrow:yyyy-MM-dd HH:mm} News One HD"}, TakeSchedules())
     End Sub
 End Class

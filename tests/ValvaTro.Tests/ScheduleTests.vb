@@ -51,14 +51,7 @@ Public Class ScheduleTests
     Public Sub ManualSchedulesRepeatRefuseAClashAreEditedAndDeleted()
         ' An evening start, added where times end in AM or PM (en-US).
         Dim start = Today.AddDays(1).AddHours(20)
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        ' The UI thread's calls run in the culture of the thread that makes them.
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-        Try
-            AddManual(start, start.AddHours(1), 1, 2)
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        InCulture("en-US", Sub() AddManual(start, start.AddHours(1), 1, 2))
         Assert.Equal({start, start.AddDays(1), start.AddDays(2)}, Starts())
 
         Messages.Clear()
