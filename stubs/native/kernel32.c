@@ -1,5 +1,5 @@
 /*
- * Stand-in for the Windows DLL kernel32.dll (Lib "Kernel32.DLL" in src/mainForm.5.vb,
+ * Stand-in for the Windows DLL kernel32.dll (Lib "Kernel32.DLL" in src/mainForm.Timers.vb,
  * module User32Interop) when ValvaTro runs under Mono on Linux. Mono's dllmap in the
  * program's app.config sends the call here. It provides only:
  *
