@@ -38,8 +38,7 @@ Module Generic
         If dteDate.IsDaylightSavingTime Then
             dteDate = DateAdd(DateInterval.Hour, -1, dteDate)
         End If
-        Dim strLong As String = DateDiff(DateInterval.Second, #1/1/1970#, dteDate)
-        Return strLong
+        Return DateDiff(DateInterval.Second, #1/1/1970#, dteDate)
     End Function
 
     Public Function getFreeSpace()
@@ -115,15 +114,15 @@ Module Generic
     End Sub
 
     Public Function getChannelFile(strFile As String)
-        Dim strLivecat As String = ""
+        Dim strContents As String = ""
         Try
             If File.Exists(strFile) Then
-                strLivecat = File.ReadAllText(strFile)
+                strContents = File.ReadAllText(strFile)
             Else
                 MsgBox("A channel file could not be loaded!  If this error persists it could be your AV or a works VPN etc", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
-                strLivecat = ""
+                strContents = ""
             End If
-            Return strLivecat
+            Return strContents
         Catch exp As Exception
             MsgBox("A channel file could not be read, try restarting the app and refreshing the Channel Files.", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
             Return ""
@@ -143,7 +142,7 @@ Module Generic
                         channelmanager.lvLockHide.Items.Add(New ListViewItem({convertFromFriendly(category.SelectToken("name")), category.SelectToken("optiontype")})).Tag = category.SelectToken("optionid")
                     End If
                 Next
-                channelmanager.lvLockHide.AutoResizeColumns(1)
+                channelmanager.lvLockHide.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                 channelmanager.lvLockHide.Columns(0).Width = 250
                 channelmanager.lvLockHide.Columns(1).Width = 50
                 channelmanager.lvLockHide.Sorting = SortOrder.Ascending
@@ -166,7 +165,7 @@ Module Generic
                 Else
                     MsgBox("LIVE Category file appears to be empty - try Refreshing Channels", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
                 End If
-                channelmanager.lvCategory.AutoResizeColumns(1)
+                channelmanager.lvCategory.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                 channelmanager.lvCategory.Columns(0).Width = channelmanager.lvCategory.Width - 4 - SystemInformation.VerticalScrollBarWidth
                 channelmanager.lvCategory.Sorting = SortOrder.Ascending
                 channelmanager.lvCategory.Sort()
@@ -190,12 +189,12 @@ Module Generic
                 Else
                     MsgBox("LIVE Category file appears to be empty - try Refreshing Channels", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
                 End If
-                addmanual.lvCategory.AutoResizeColumns(1)
+                addmanual.lvCategory.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                 addmanual.lvCategory.Columns(0).Width = addmanual.lvCategory.Width - 4 - SystemInformation.VerticalScrollBarWidth
                 addmanual.lvCategory.Sorting = SortOrder.Ascending
                 addmanual.lvCategory.Sort()
                 addmanual.lvCategory.Items.Add("** Favourites **").Tag = "FAV"
-                addmanual.lvCategory.AutoResizeColumns(1)
+                addmanual.lvCategory.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                 addmanual.lvCategory.Columns(0).Width = addmanual.lvCategory.Width - 4 - SystemInformation.VerticalScrollBarWidth
                 addmanual.lvCategory.Sorting = SortOrder.Ascending
                 addmanual.lvCategory.Sort()
@@ -223,7 +222,7 @@ Module Generic
                     MsgBox("LIVE Category file appears to be empty - try Refreshing Channels", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
                 End If
                 mainForm.lvCategory.Items.Add("** Favourites **").Tag = "FAV"
-                mainForm.lvCategory.AutoResizeColumns(1)
+                mainForm.lvCategory.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                 mainForm.lvCategory.Columns(0).Width = mainForm.lvCategory.Width - 4 - SystemInformation.VerticalScrollBarWidth
                 mainForm.lvCategory.Sorting = SortOrder.Ascending
                 mainForm.lvCategory.Sort()
@@ -250,7 +249,7 @@ Module Generic
                     MsgBox("LIVE Category file appears to be empty - try Refreshing Channels", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
                 End If
                 EPG.lvCategory.Items.Add("** Favourites **").Tag = "FAV"
-                EPG.lvCategory.AutoResizeColumns(1)
+                EPG.lvCategory.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                 EPG.lvCategory.Columns(0).Width = EPG.lvCategory.Width - 4 - SystemInformation.VerticalScrollBarWidth
                 EPG.lvCategory.Sorting = SortOrder.Ascending
                 EPG.lvCategory.Sort()
@@ -279,7 +278,7 @@ Module Generic
                                 mainForm.lvStream.Items.Add(convertFromFriendly(StreamObject.SelectToken("name"))).Tag = StreamObject.SelectToken("optionid")
                             End If
                         Next
-                        mainForm.lvStream.AutoResizeColumns(1)
+                        mainForm.lvStream.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                         mainForm.lvStream.Columns(0).Width = mainForm.lvStream.Width - 4 - SystemInformation.VerticalScrollBarWidth
                         mainForm.lvStream.Sort()
                     Else
@@ -291,7 +290,7 @@ Module Generic
                                 EPG.lvChannels.Items.Add(convertFromFriendly(StreamObject.SelectToken("name"))).Tag = StreamObject.SelectToken("optionid")
                             End If
                         Next
-                        EPG.lvChannels.AutoResizeColumns(1)
+                        EPG.lvChannels.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                         EPG.lvChannels.Columns(0).Width = EPG.lvChannels.Width - 4 - SystemInformation.VerticalScrollBarWidth
                         EPG.lvChannels.Sort()
                     End If
@@ -306,7 +305,7 @@ Module Generic
                             channelmanager.lvFavourites.Items.Add(convertFromFriendly(StreamObject.SelectToken("name"))).Tag = StreamObject.SelectToken("optionid")
                         End If
                     Next
-                    channelmanager.lvFavourites.AutoResizeColumns(1)
+                    channelmanager.lvFavourites.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                     channelmanager.lvFavourites.Columns(0).Width = channelmanager.lvFavourites.Width - 4 - SystemInformation.VerticalScrollBarWidth
                 Case "ADDMFAV"
                     addmanual.lvChannels.Items.Clear()
@@ -320,7 +319,7 @@ Module Generic
                             addmanual.lvChannels.Items.Add(convertFromFriendly(StreamObject.SelectToken("name"))).Tag = StreamObject.SelectToken("optionid")
                         End If
                     Next
-                    addmanual.lvChannels.AutoResizeColumns(1)
+                    addmanual.lvChannels.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                     addmanual.lvChannels.Columns(0).Width = addmanual.lvChannels.Width - 4 - SystemInformation.VerticalScrollBarWidth
                 Case Else
                     Select Case sender
@@ -331,7 +330,7 @@ Module Generic
                                     mainForm.lvStream.Items.Add(StreamObject.SelectToken("name")).Tag = StreamObject.SelectToken("stream_id")
                                 End If
                             Next
-                            mainForm.lvStream.AutoResizeColumns(1)
+                            mainForm.lvStream.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                             mainForm.lvStream.Columns(0).Width = mainForm.lvStream.Width - 4 - SystemInformation.VerticalScrollBarWidth
                             mainForm.lvStream.Sort()
                             mainForm.lblChannels.Text = "Channels:  " & mainForm.lvStream.Items.Count
@@ -342,7 +341,7 @@ Module Generic
                                     channelmanager.lvChannels.Items.Add(StreamObject.SelectToken("name")).Tag = StreamObject.SelectToken("stream_id")
                                 End If
                             Next
-                            channelmanager.lvChannels.AutoResizeColumns(1)
+                            channelmanager.lvChannels.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                             channelmanager.lvChannels.Columns(0).Width = channelmanager.lvChannels.Width - 4 - SystemInformation.VerticalScrollBarWidth
                             channelmanager.lvChannels.Sort()
                         Case "ADDM"
@@ -352,7 +351,7 @@ Module Generic
                                     addmanual.lvChannels.Items.Add(StreamObject.SelectToken("name")).Tag = StreamObject.SelectToken("stream_id")
                                 End If
                             Next
-                            addmanual.lvChannels.AutoResizeColumns(1)
+                            addmanual.lvChannels.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                             addmanual.lvChannels.Columns(0).Width = addmanual.lvChannels.Width - 4 - SystemInformation.VerticalScrollBarWidth
                             addmanual.lvChannels.Sort()
                         Case "EPG"
@@ -363,7 +362,7 @@ Module Generic
                                     EPG.lvChannels.Items.Add(StreamObject.SelectToken("name")).Tag = StreamObject.SelectToken("stream_id")
                                 End If
                             Next
-                            EPG.lvChannels.AutoResizeColumns(1)
+                            EPG.lvChannels.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
                             EPG.lvChannels.Columns(0).Width = EPG.lvChannels.Width - 4 - SystemInformation.VerticalScrollBarWidth
                             EPG.lvChannels.Sort()
                     End Select
@@ -379,11 +378,11 @@ Module Generic
             SeriesCategoryList = JArray.Parse(strSeriesCat)
             mainForm.lvCategory.Items.Clear()
             Cursor.Current = Cursors.WaitCursor
-            For Each ScobJect In SeriesCategoryList
-                mainForm.lvCategory.Items.Add(ScobJect.SelectToken("category_name")).Tag = ScobJect.SelectToken("category_id")
+            For Each category In SeriesCategoryList
+                mainForm.lvCategory.Items.Add(category.SelectToken("category_name")).Tag = category.SelectToken("category_id")
             Next
             mainForm.lvCategory.Items.Add("** Recently Added **").Tag = "RA"
-            mainForm.lvCategory.AutoResizeColumns(1)
+            mainForm.lvCategory.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
             mainForm.lvCategory.Columns(0).Width = mainForm.lvCategory.Width - 4 - SystemInformation.VerticalScrollBarWidth
             mainForm.lvCategory.Sorting = SortOrder.Ascending
             mainForm.lvCategory.Sort()
@@ -422,7 +421,7 @@ Module Generic
                 Next
             End If
             mainForm.lvStream.Sort()
-            mainForm.lvStream.AutoResizeColumns(1)
+            mainForm.lvStream.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
             mainForm.lvStream.Columns(0).Width = mainForm.lvStream.Width - 4 - SystemInformation.VerticalScrollBarWidth
             mainForm.lblChannels.Text = "Shows: " & mainForm.lvStream.Items.Count
             Cursor.Current = Cursors.Default
@@ -437,11 +436,11 @@ Module Generic
             MovieCategoryList = JArray.Parse(strVODCat)
             mainForm.lvCategory.Items.Clear()
             Cursor.Current = Cursors.WaitCursor
-            For Each ScobJect In MovieCategoryList
-                mainForm.lvCategory.Items.Add(ScobJect.SelectToken("category_name")).Tag = ScobJect.SelectToken("category_id")
+            For Each category In MovieCategoryList
+                mainForm.lvCategory.Items.Add(category.SelectToken("category_name")).Tag = category.SelectToken("category_id")
             Next
             mainForm.lvCategory.Items.Add("** Recently Added **").Tag = "RA"
-            mainForm.lvCategory.AutoResizeColumns(1)
+            mainForm.lvCategory.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
             mainForm.lvCategory.Columns(0).Width = mainForm.lvCategory.Width - 4 - SystemInformation.VerticalScrollBarWidth
             mainForm.lvCategory.Sorting = SortOrder.Ascending
             mainForm.lvCategory.Sort()
@@ -485,7 +484,7 @@ Module Generic
                 Next
             End If
             mainForm.lvStream.Sort()
-            mainForm.lvStream.AutoResizeColumns(1)
+            mainForm.lvStream.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
             mainForm.lvStream.Columns(0).Width = mainForm.lvStream.Width - 4 - SystemInformation.VerticalScrollBarWidth
             mainForm.lblChannels.Text = "Movies: " & mainForm.lvStream.Items.Count
             Cursor.Current = Cursors.Default
@@ -544,7 +543,7 @@ Module Generic
         mainForm.lblTotalTime.Text = $"{span.Hours:00}:{span.Minutes:00}:{span.Seconds:00}"
         mainForm.tbFPS.Text = mainForm.Player.Fps.ToString
         mainForm.Player.Size(0, mainForm.strXRes, mainForm.strYRes)
-        mainForm.tbResolution.Text = CStr(mainForm.strXRes & " x " & mainForm.strYRes)
+        mainForm.tbResolution.Text = mainForm.strXRes & " x " & mainForm.strYRes
     End Sub
 
     Public Function getAspectRatio() As String
@@ -561,9 +560,7 @@ Module Generic
     End Function
 
     Public Function getPIN()
-        Dim strPIN As String
-        strPIN = getWebRequest(mainForm.strSitePath & "/silkworm/php/getuserpin.php?username=" & My.Settings.username)
-        Return strPIN
+        Return getWebRequest(mainForm.strSitePath & "/silkworm/php/getuserpin.php?username=" & My.Settings.username)
     End Function
 
     Public Sub setPIN()
@@ -603,21 +600,14 @@ Module Generic
         NowNextJson = getNowNext(mainForm.strAlphaURL & "player_api.php?username=" & My.Settings.username & "&password=" & My.Settings.password & "&action=get_short_epg&stream_id=" & strStream & "&limit=1")
 
         Dim nowNextEpg = JObject.Parse(NowNextJson)
-        Dim strInfo = nowNextEpg.Children()
-        Dim test = strInfo.ToList()
-        Dim test2
-        Dim strId As String
-        For Each prop As JProperty In test
-            test2 = prop.CreateReader()
-            Dim child = CType(prop, JContainer).Values
-            For Each ch As JObject In child
-                strId = ch("title")
-                If strId <> "" And strId <> "-" Then
-                    Dim data As Byte() = Convert.FromBase64String(strId)
-                    Dim stringDecoded As String = System.Text.Encoding.UTF8.GetString(data)
-                    strId = stringDecoded
+        Dim strTitle As String
+        For Each prop As JProperty In nowNextEpg.Children()
+            For Each ch As JObject In prop.Values
+                strTitle = ch("title")
+                If strTitle <> "" And strTitle <> "-" Then
+                    strTitle = System.Text.Encoding.UTF8.GetString(Convert.FromBase64String(strTitle))
                 End If
-                Return strId
+                Return strTitle
             Next
         Next
         Return ""
@@ -699,13 +689,13 @@ Module Generic
         Dim dteSchedStop As Date
         Dim strCompareHash As String
 
-        Dim ss = recordingmanager.lvSchedule.Items
+        Dim scheduleItems = recordingmanager.lvSchedule.Items
         matchFound = True
         If strStopDateAndTime < strStartDateAndTime Then
             MsgBox("Start Date & Time must be BEFORE Stop Date and Time", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")
             Return False
         End If
-        For Each Item In ss
+        For Each Item In scheduleItems
             dteStart = strStartDateAndTime
             dteStop = strStopDateAndTime
             dteSchedStart = Item.subitems(0).text
@@ -739,21 +729,21 @@ Module Generic
     End Function
 
     Public Sub prepareInsertOrUpdate(strStartDateAndTime, strStopDateAndTime, strStreamId, strChannelName, strProgName, strHashcode, strMode, strPostAction)
-        Dim shtHash As Integer
+        Dim intHash As Integer
         Dim strURL As String
         If strMode = "I" Then
             recordingmanager.lvSchedule.Items.Add(New ListViewItem({strStartDateAndTime, strStopDateAndTime, strChannelName, Environment.MachineName}))
         End If
-        shtHash = String.Concat(My.Settings.username, Now(), strStartDateAndTime, strStartDateAndTime, strChannelName, Environment.MachineName).GetHashCode
-        If shtHash < 0 Then
-            shtHash = shtHash - shtHash - shtHash
+        intHash = String.Concat(My.Settings.username, Now(), strStartDateAndTime, strStartDateAndTime, strChannelName, Environment.MachineName).GetHashCode
+        If intHash < 0 Then
+            intHash = -intHash
         End If
-        If strHashcode > 0 Then shtHash = strHashcode
+        If strHashcode > 0 Then intHash = strHashcode
 
         If strMode = "I" Then
-            strURL = "addschedule.php?scheduleid=" & shtHash & "&username=" & My.Settings.username & "&hostname=" & Environment.MachineName & "&streamid=" & strStreamId & "&channelname=" & convertToFriendly(strChannelName) & "&recstarttime=" & TimeToUnix(strStartDateAndTime) & "&recstoptime=" & TimeToUnix(strStopDateAndTime) & "&progname=" & convertToFriendly(strProgName)
+            strURL = "addschedule.php?scheduleid=" & intHash & "&username=" & My.Settings.username & "&hostname=" & Environment.MachineName & "&streamid=" & strStreamId & "&channelname=" & convertToFriendly(strChannelName) & "&recstarttime=" & TimeToUnix(strStartDateAndTime) & "&recstoptime=" & TimeToUnix(strStopDateAndTime) & "&progname=" & convertToFriendly(strProgName)
         Else
-            strURL = "updateschedulev2.php?scheduleid=" & shtHash & "&username=" & My.Settings.username & "&recstarttime=" & TimeToUnix(strStartDateAndTime) & "&recstoptime=" & TimeToUnix(strStopDateAndTime) & "&postaction=" & strPostAction
+            strURL = "updateschedulev2.php?scheduleid=" & intHash & "&username=" & My.Settings.username & "&recstarttime=" & TimeToUnix(strStartDateAndTime) & "&recstoptime=" & TimeToUnix(strStopDateAndTime) & "&postaction=" & strPostAction
         End If
         recordingmanager.lstInsertUpdateScheduleItems.Add(strURL)
     End Sub
