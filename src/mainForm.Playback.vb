@@ -34,12 +34,12 @@ Partial Public Class mainForm
 
                 strUrl = generateURL(strAlphaURL, strStreamFromEPG, "")
 
-                Dim jsonlve2 As JArray = JArray.Parse(StrLiveStream)
+                Dim jsonLive As JArray = JArray.Parse(StrLiveStream)
 
-                For Each element2 In jsonlve2
+                For Each element In jsonLive
 
-                    If element2.SelectToken("stream_id") = strStreamFromEPG Then
-                        strEPGImgLoc = element2.SelectToken("stream_icon")
+                    If element.SelectToken("stream_id") = strStreamFromEPG Then
+                        strEPGImgLoc = element.SelectToken("stream_icon")
                         Exit For
                     End If
 
@@ -58,9 +58,7 @@ Partial Public Class mainForm
                 tbEPGNow.Text = ""
                 tbEPGNext.Text = ""
 
-                Dim SeriesSpecific As String = getWebRequest(strAlphaURL & "player_api.php?username=" & My.Settings.username & "&password=" & My.Settings.password & "&action=get_series_info&series_id=" & strStreamFromEPG)
-
-                strSeriesSpecificData = SeriesSpecific
+                strSeriesSpecificData = getWebRequest(strAlphaURL & "player_api.php?username=" & My.Settings.username & "&password=" & My.Settings.password & "&action=get_series_info&series_id=" & strStreamFromEPG)
                 seriesexplorer.lblSeriesTitle.Tag = strStreamFromEPG
 
                 seriesexplorer.ShowDialog()
@@ -91,8 +89,6 @@ Partial Public Class mainForm
             Dim counter As SByte = 1
 
             For Each element As JProperty In jsonResult
-
-                element.CreateReader()
 
                 For Each subElement As JObject In element.Values
 
@@ -145,12 +141,11 @@ Partial Public Class mainForm
 
             If timepos = 0 Then
 
-                Dim strJson As JObject = JObject.Parse(strSeriesSpecificData)
+                Dim jsonSeries As JObject = JObject.Parse(strSeriesSpecificData)
 
-                Dim episodes As JToken = strJson("seasons")
-                Dim seriesdet As JToken = strJson("info")
+                Dim seriesInfo As JToken = jsonSeries("info")
 
-                strImgLoc = seriesdet("cover")
+                strImgLoc = seriesInfo("cover")
 
             End If
 
@@ -168,10 +163,10 @@ Partial Public Class mainForm
 
             Dim jsonVod As JArray = JArray.Parse(strVodStream)
 
-            For Each element2 In jsonVod
+            For Each element In jsonVod
 
-                If element2.SelectToken("stream_id") = strStreamIdFromClick Then
-                    strImgLoc = element2.SelectToken("stream_icon")
+                If element.SelectToken("stream_id") = strStreamIdFromClick Then
+                    strImgLoc = element.SelectToken("stream_icon")
                     Exit For
                 End If
 
@@ -188,7 +183,7 @@ Partial Public Class mainForm
 
     End Sub
 
-    Public Sub connectAndPlay(strUrl As String, strImgLoc As String, strExt As String, intPos As String)
+    Public Sub connectAndPlay(strUrl As String, strImgLoc As String, strExt As String, strPos As String)
 
         Dim strNowPlaying As String
 

@@ -11,9 +11,7 @@ Partial Public Class mainForm
 
     Public Sub delWatchlist(ByVal strId As String, strType As String, ByVal strName As String, ByVal blnShowNotification As Boolean)
 
-        Dim strResponse As String
-
-        strResponse = Generic.getWebRequest(strSitePath & "/silkworm/php/delwatchlist.php?username=" & My.Settings.username & "&id=" & strId & "&type=" & strType)
+        Generic.getWebRequest(strSitePath & "/silkworm/php/delwatchlist.php?username=" & My.Settings.username & "&id=" & strId & "&type=" & strType)
 
         If blnShowNotification Then
 
@@ -37,9 +35,7 @@ Partial Public Class mainForm
 
     Public Sub addBookmark(strId As String, strType As String, strName As String, position As String, ext As String, blnShowNotification As Boolean)
 
-        Dim strResponse As String
-
-        strResponse = Generic.getWebRequest(strSitePath & "/silkworm/php/addbookmark.php?username=" & My.Settings.username &
+        Generic.getWebRequest(strSitePath & "/silkworm/php/addbookmark.php?username=" & My.Settings.username &
                                         "&type=" & strType & "&streamId=" & strId & "&name=" & Generic.convertToFriendly(strName) &
                                         "&position=" & position & "&ext=" & ext)
 
@@ -55,9 +51,7 @@ Partial Public Class mainForm
 
     Public Sub delBookmark(Id As String)
 
-        Dim strResponse As String
-
-        strResponse = Generic.getWebRequest(strSitePath & "/silkworm/php/delbookmark.php?id=" & Id)
+        Generic.getWebRequest(strSitePath & "/silkworm/php/delbookmark.php?id=" & Id)
 
     End Sub
 
@@ -72,7 +66,7 @@ Partial Public Class mainForm
 
     Public Sub delBookmarkForUserByType()
 
-        Dim strResponse, strTemp As String
+        Dim strTemp As String
 
         If bytSelectedSource = 2 Then
             strTemp = "S"
@@ -80,7 +74,7 @@ Partial Public Class mainForm
             strTemp = "V"
         End If
 
-        strResponse = Generic.getWebRequest(strSitePath & "/silkworm/php/delbookmarkbytype.php?username=" & My.Settings.username & "&type=" & strTemp)
+        Generic.getWebRequest(strSitePath & "/silkworm/php/delbookmarkbytype.php?username=" & My.Settings.username & "&type=" & strTemp)
 
         If strTemp = "S" Then
             strTemp = "Series"
@@ -115,7 +109,7 @@ Partial Public Class mainForm
 
     Public Sub delWatchlistForUserByType()
 
-        Dim strResponse, strTemp As String
+        Dim strTemp As String
 
         If bytSelectedSource = 2 Then
             strTemp = "S"
@@ -123,7 +117,7 @@ Partial Public Class mainForm
             strTemp = "V"
         End If
 
-        strResponse = Generic.getWebRequest(strSitePath & "/silkworm/php/delallwatchlistbyuser.php?username=" & My.Settings.username & "&type=" & strTemp)
+        Generic.getWebRequest(strSitePath & "/silkworm/php/delallwatchlistbyuser.php?username=" & My.Settings.username & "&type=" & strTemp)
 
         If strTemp = "S" Then
             strTemp = "Series"
@@ -381,7 +375,7 @@ Partial Public Class mainForm
 
         End Select
 
-        MsgBox(strMessage, 0, strAppTitle)
+        MsgBox(strMessage, MsgBoxStyle.OkOnly, strAppTitle)
 
     End Sub
 
@@ -493,20 +487,20 @@ Partial Public Class mainForm
         End If
 
         If My.Settings.recordingfolder = "" Then
-            MsgBox("Please set the Recording Folder in settings and try again.", 0, strAppTitle)
+            MsgBox("Please set the Recording Folder in settings and try again.", MsgBoxStyle.OkOnly, strAppTitle)
             Settings.ShowDialog()
             Exit Sub
         End If
 
-        Dim strActivePrefix As Byte
+        Dim bytActiveCons As Byte
         Dim strResponse As String
         Dim objResponse As JObject
 
         strResponse = Generic.getWebRequest(strAlphaURL & "player_api.php?username=" & My.Settings.username & "&password=" & My.Settings.password)
         objResponse = JObject.Parse(strResponse)
-        strActivePrefix = Convert.ToByte(objResponse("user_info")("active_cons"))
+        bytActiveCons = Convert.ToByte(objResponse("user_info")("active_cons"))
 
-        If strActivePrefix + 1 <= bytSubConnections Then
+        If bytActiveCons + 1 <= bytSubConnections Then
 
             Try
 
@@ -562,16 +556,16 @@ Partial Public Class mainForm
 
             Catch ex As Exception
 
-                MsgBox("Couldn't start Recording, check your Recording Folder!", 0, strAppTitle)
+                MsgBox("Couldn't start Recording, check your Recording Folder!", MsgBoxStyle.OkOnly, strAppTitle)
 
             End Try
 
         Else
 
             MsgBox("Recording uses a connection for itself." & Environment.NewLine & Environment.NewLine &
-                   "You currently have " & strActivePrefix & " active connections out of a maximum of " & bytSubConnections & "." & Environment.NewLine & Environment.NewLine &
+                   "You currently have " & bytActiveCons & " active connections out of a maximum of " & bytSubConnections & "." & Environment.NewLine & Environment.NewLine &
                    "You don't have a free connection to record at this time." & Environment.NewLine & Environment.NewLine &
-                   "Consider using the ""Record without playing"" option by right clicking the Channel.", 0, strAppTitle)
+                   "Consider using the ""Record without playing"" option by right clicking the Channel.", MsgBoxStyle.OkOnly, strAppTitle)
 
         End If
 
@@ -669,15 +663,15 @@ Partial Public Class mainForm
         ' allowed by the subscription. If the current connections is max connections - 1, then we don't
         ' have a spare to record with, therefore the record option is not available
 
-        Dim strActivePrefix As Integer
+        Dim intActiveCons As Integer
         Dim strResponse As String
         Dim objResponse As JObject
 
         strResponse = Generic.getWebRequest(strAlphaURL & "player_api.php?username=" & My.Settings.username & "&password=" & My.Settings.password)
         objResponse = JObject.Parse(strResponse)
-        strActivePrefix = Convert.ToByte(objResponse("user_info")("active_cons"))
+        intActiveCons = Convert.ToByte(objResponse("user_info")("active_cons"))
 
-        If strActivePrefix + 1 <= bytSubConnections Then
+        If intActiveCons + 1 <= bytSubConnections Then
 
             Dim strFilename As String
             Dim recMediaFile As Media
@@ -752,7 +746,7 @@ Partial Public Class mainForm
 
         Catch ex As Exception
 
-            MsgBox("Couldn't start Recording, check your Recording Folder!", 0, strAppTitle)
+            MsgBox("Couldn't start Recording, check your Recording Folder!", MsgBoxStyle.OkOnly, strAppTitle)
 
         End Try
 

@@ -59,16 +59,14 @@ Partial Public Class mainForm
         End If
 
         If Recorder.IsPlaying Then
-            Dim tmpBitrate As String = (Recorder.Media.Statistics.InputBitrate * 8).ToString("N2")
-            recordingmanager.tbRecordingBitrate.Text = tmpBitrate
+            recordingmanager.tbRecordingBitrate.Text = (Recorder.Media.Statistics.InputBitrate * 8).ToString("N2")
         End If
     End Sub
 
     Private Sub tsmRecordStream_Click(sender As Object, e As EventArgs) Handles tsmRecordStream.Click
         Dim intIndex As Integer = lvStream.FocusedItem.Index
-        Dim strStreamId As String = CStr(lvStream.Items(intIndex).Tag)
+        Dim strStreamId As String = lvStream.Items(intIndex).Tag
 
-        Dim jodStream As JArray = JArray.Parse(StrLiveStream)
         Dim strStrmURL As String = generateURL(strAlphaURL, strStreamId, "")
 
         attendedRecording(strStrmURL, lvStream.Items(intIndex).Text, getNowByStreamId(strStreamId), "RWOP")
@@ -503,7 +501,7 @@ Partial Public Class mainForm
         blnPreRecordActive = False
     End Sub
 
-    Private Sub Player_Playing(playsender As Object, esender As EventArgs)
+    Private Sub Player_Playing(sender As Object, e As EventArgs)
         Player.Media?.Dispose()
         btnPlayPause.Image = My.Resources.pause
 
