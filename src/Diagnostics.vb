@@ -115,10 +115,10 @@ Public Class Diagnostics
             alphaHostname = alphaHostname.Replace("http://", "")
             alphaHostname = alphaHostname.Replace("/", "")
 
-            Dim intPort As Short = alphaHostname.IndexOf(":")
+            Dim shtColonPos As Short = alphaHostname.IndexOf(":")
             ' IndexOf gives -1 when there is no port, so the name is only cut when a colon is
             ' found.
-            If intPort > 0 Then alphaHostname = alphaHostname.Remove(intPort)
+            If shtColonPos > 0 Then alphaHostname = alphaHostname.Remove(shtColonPos)
             rtbDiag.Text = rtbDiag.Text & "Alpha Server Ping Response: " & returnPingTime(alphaHostname) & Environment.NewLine
         End If
     End Sub
@@ -208,28 +208,28 @@ Public Class Diagnostics
     End Sub
 
     Private Sub sendEmail(strFile As String)
-        Dim varEMsg As New SmtpClient
+        Dim varSmtpClient As New SmtpClient
         Dim varMsg As New MailMessage
 
-        varEMsg.Port = 587
-        varEMsg.EnableSsl = True
-        varEMsg.Host = "media-support.example"
-        varEMsg.UseDefaultCredentials = False
-        varEMsg.Credentials = New NetworkCredential("diagnostics@media-support.example", "YOUR_SMTP_PASSWORD")
+        varSmtpClient.Port = 587
+        varSmtpClient.EnableSsl = True
+        varSmtpClient.Host = "media-support.example"
+        varSmtpClient.UseDefaultCredentials = False
+        varSmtpClient.Credentials = New NetworkCredential("diagnostics@media-support.example", "YOUR_SMTP_PASSWORD")
 
         ' The timeout is in milliseconds: 500000 is 500 seconds, a little over eight minutes.
-        varEMsg.Timeout = 500000
-        varEMsg.DeliveryMethod = SmtpDeliveryMethod.Network
+        varSmtpClient.Timeout = 500000
+        varSmtpClient.DeliveryMethod = SmtpDeliveryMethod.Network
 
 
         varMsg.From = New MailAddress("diagnostics@media-support.example")
         varMsg.To.Add("diagnostics@media-support.example")
         varMsg.Subject = "Silkworm Diagnostic from " & My.Settings.username
-        varMsg.Body = "Diagnostics file from Silkworm app" & Environment.NewLine & Environment.NewLine & rtbDiag.Text.ToString
+        varMsg.Body = "Diagnostics file from Silkworm app" & Environment.NewLine & Environment.NewLine & rtbDiag.Text
         varMsg.Attachments.Add(New Attachment(strFile))
 
         Try
-            varEMsg.Send(varMsg)
+            varSmtpClient.Send(varMsg)
             ' The bar is filled only on success. On failure the panel is just hidden.
             pbrSendingDiagnostics.Value = pbrSendingDiagnostics.Maximum
             MsgBox("Diagnostics file sent", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")

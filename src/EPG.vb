@@ -80,7 +80,6 @@ Public Class EPG
         Dim jsonChildProperties As List(Of JToken) = JObject.Parse(strFullEPG).Children.ToList
 
         For Each jProp As JProperty In jsonChildProperties
-            jProp.CreateReader()
             For Each child As JObject In jProp.Values
 
                 Dim title As String = child("title")
@@ -111,7 +110,6 @@ Public Class EPG
         Dim jsonChildProperties As List(Of JToken) = JObject.Parse(strFullEPG).Children.ToList
 
         For Each jProp As JProperty In jsonChildProperties
-            jProp.CreateReader()
             For Each child As JObject In jProp.Values
                 If child("id") = strId Then
                     Dim description As String = child("description")

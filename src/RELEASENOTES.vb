@@ -1,7 +1,7 @@
 Public Class releasenotes
     Private Sub releasenotes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         rtbReleaseNotes.Text = ""
-        rtbReleaseNotes.Text = CStr(getWebRequest(mainForm.strSitePath & "/silkworm/r" & "05" & "-3571" & ".txt"))
+        rtbReleaseNotes.Text = getWebRequest(mainForm.strSitePath & "/silkworm/r" & mainForm.strAppVer & "-3571" & ".txt")
     End Sub
     Private Sub btnClose_MouseClick(sender As Object, e As MouseEventArgs) Handles btnClose.MouseClick
         ' Only a left click closes the window.
@@ -10,9 +10,8 @@ Public Class releasenotes
         End If
     End Sub
     Private Sub about_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-        ' 27 is the Escape key; the form receives it first because KeyPreview is set in the
-        ' designer.
-        If e.KeyValue = 27 Then
+        ' The form receives Escape first because KeyPreview is set in the designer.
+        If e.KeyValue = Keys.Escape Then
             Me.Close()
         End If
     End Sub

@@ -34,7 +34,7 @@ Public Class SplashScreen
         writeToLog("INFO", "Checking for new version...", 0)
         If isUpgrade(mainForm.strLatestVersion, GetVersionInfo(Application.ExecutablePath).FileVersion) = True Then
             writeToLog("INFO", "A new version of the app (" & mainForm.strLatestVersion & ") is available", 1)
-            mainForm.imgUpdate.Tag = "05 " & mainForm.strLatestVersion  'S[X]-VERSION_NUMBER
+            mainForm.imgUpdate.Tag = mainForm.strAppVer & " " & mainForm.strLatestVersion  'S[X]-VERSION_NUMBER
             mainForm.imgUpdate.Visible = True
             lblNewVersion.Visible = True
         Else
@@ -180,10 +180,10 @@ Public Class SplashScreen
 
         For Each f As String In filteredFiles
             Dim fi As New FileInfo(f)
-            Dim s As Date = CStr(fi.LastWriteTime)
+            Dim dtLastWrite As Date = fi.LastWriteTime
             ' DateDiff by day counts calendar midnights crossed, not 24 hours, so a log written at
             ' 23:59 is purged at 00:01 the next day.
-            If DateDiff(DateInterval.Day, s, Now) >= 1 Then
+            If DateDiff(DateInterval.Day, dtLastWrite, Now) >= 1 Then
                 My.Computer.FileSystem.DeleteFile(f)
                 shtNumFilesDeleted = shtNumFilesDeleted + 1
             End If
@@ -223,7 +223,7 @@ Public Class SplashScreen
     End Sub
 
     Private Sub tmrAutoClose_Tick(sender As Object, e As EventArgs) Handles tmrAutoClose.Tick
-        lblAutoClose.Text = "Autoclosing in... " & bytAutoClose.ToString & " Seconds"
+        lblAutoClose.Text = "Autoclosing in... " & bytAutoClose & " Seconds"
         If bytAutoClose = 0 Then
             'Shutdown splash screen and let the other forms start.....
             mainForm.Show()

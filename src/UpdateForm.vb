@@ -95,9 +95,9 @@ Public Class UpdateForm
             ' numbers and "cat"/"str" passed to getCategoryAndStreams below. Deleting a missing
             ' file does not throw. Any failure skips the remaining deletes, but the download still
             ' runs.
-            For jj As Byte = 1 To 3
-                System.IO.File.Delete(mainForm.strTmpPath & jj & "-cat")
-                System.IO.File.Delete(mainForm.strTmpPath & jj & "-str")
+            For bytSourceType As Byte = 1 To 3
+                System.IO.File.Delete(mainForm.strTmpPath & bytSourceType & "-cat")
+                System.IO.File.Delete(mainForm.strTmpPath & bytSourceType & "-str")
             Next
         Catch
             MsgBox("Could not delete the Channel Files, they may be locked or in use by another process.", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")

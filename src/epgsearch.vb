@@ -58,14 +58,14 @@ Public Class epgsearch
     Private Sub populatePrograms()
         lvProgramming.Items.Clear()
 
-        Dim o As JArray = JArray.Parse(strSearchResults)
+        Dim oPrograms As JArray = JArray.Parse(strSearchResults)
 
         Dim strEpgid, strStart, strStop, strProg As String
-        For Each list As JToken In o
-            strEpgid = list.SelectToken("id")
-            strStart = UnixToTime(list.SelectToken("startdatetime"))
-            strStop = UnixToTime(list.SelectToken("stopdatetime"))
-            strProg = list.SelectToken("title")
+        For Each programme As JToken In oPrograms
+            strEpgid = programme.SelectToken("id")
+            strStart = UnixToTime(programme.SelectToken("startdatetime"))
+            strStop = UnixToTime(programme.SelectToken("stopdatetime"))
+            strProg = programme.SelectToken("title")
             strProg = replaceChars(strProg)
             ' A ten-character value is a date with no time; appending midnight keeps every cell in
             ' the same date-time form.
@@ -126,13 +126,13 @@ Public Class epgsearch
         Dim retAry(1) As Object
 
         Dim strDesc, strChannelGroup As String
-        Dim o As JArray = JArray.Parse(strSearchResults)
+        Dim oPrograms As JArray = JArray.Parse(strSearchResults)
 
-        For Each list As JToken In o
-            If list.SelectToken("id") = strEpgId Then
-                strDesc = list.SelectToken("progdesc")
+        For Each programme As JToken In oPrograms
+            If programme.SelectToken("id") = strEpgId Then
+                strDesc = programme.SelectToken("progdesc")
                 strDesc = replaceChars(strDesc)
-                strChannelGroup = list.SelectToken("channelgroup")
+                strChannelGroup = programme.SelectToken("channelgroup")
 
                 retAry(0) = strDesc
                 retAry(1) = strChannelGroup
@@ -156,8 +156,8 @@ Public Class epgsearch
             Dim oChannels As JArray = JArray.Parse(chResults)
             Dim strChannel, strstreamid As String
 
-            For Each list As JToken In oChannels
-                strChannel = list.SelectToken("channelname")
+            For Each channel As JToken In oChannels
+                strChannel = channel.SelectToken("channelname")
                 ' Matches on the exact channel name; a miss gives "0".
                 strstreamid = getStreamIdforChannel(strChannel)
                 lvChannels.Items.Add(New ListViewItem(New String() {strChannel})).Tag = strstreamid
@@ -196,11 +196,11 @@ Public Class epgsearch
 
     Public Function getStreamIdforChannel(strChannel As String)
         ' The live stream list is parsed again on every call, once per channel.
-        Dim o As JArray = JArray.Parse(mainForm.StrLiveStream)
+        Dim oStreams As JArray = JArray.Parse(mainForm.StrLiveStream)
 
-        For Each list As JToken In o
-            If list.SelectToken("name") = strChannel Then
-                Return list.SelectToken("stream_id")
+        For Each stream As JToken In oStreams
+            If stream.SelectToken("name") = strChannel Then
+                Return stream.SelectToken("stream_id")
             End If
 
         Next
@@ -219,8 +219,7 @@ Public Class epgsearch
 
     Private Sub gotoChannel()
         Dim selectedIndex As Integer = lvChannels.SelectedIndices(0)
-        Dim itemSelected As Object = lvChannels.Items(selectedIndex).Tag
-        mainForm.channelClicked(itemSelected)
+        mainForm.channelClicked(lvChannels.Items(selectedIndex).Tag)
 
     End Sub
     Private Sub btnGoChannel_MouseClick(sender As Object, e As MouseEventArgs) Handles btnGoChannel.MouseClick
@@ -235,7 +234,6 @@ Public Class epgsearch
 
         ' Both buttons need exactly one channel selected.
         If lvChannels.SelectedItems.Count = 1 Then
-            Dim selectedIndex As Integer = lvChannels.SelectedIndices(0)
             btnGoChannel.Enabled = True
             btnAddSchedule.Enabled = True
         Else
