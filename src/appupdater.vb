@@ -58,7 +58,6 @@ Public Class appupdater
 
             If blnRunAfter = True Then
                 Dim psiP = New ProcessStartInfo()
-                Dim process = New Process()
                 psiP.UseShellExecute = True
                 psiP.FileName = strFolderPath & "\" & strFileName
                 psiP.Arguments = strArguments

@@ -17,7 +17,6 @@ Public Class castdevices
 
         lvCastDevice.Items.Clear()
 
-        lviNew = New ListViewItem
         ' The discoverer adds to the list on its own thread.
         SyncLock _rendererItems
             For Each rendererItem In _rendererItems
@@ -39,8 +38,8 @@ Public Class castdevices
     End Sub
 
     Private Sub castdevices_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
-        ' 27 is Escape; KeyPreview lets the form see it before the child controls.
-        If e.KeyValue = 27 Then cleanupClose()
+        ' KeyPreview lets the form see it before the child controls.
+        If e.KeyValue = Keys.Escape Then cleanupClose()
     End Sub
 
     Public Sub getCastable()
@@ -92,13 +91,13 @@ Public Class castdevices
     End Sub
 
     Private Sub lvCastDevice_MouseClick(sender As Object, e As MouseEventArgs) Handles lvCastDevice.MouseClick
-        Dim intResult As Integer = lvCastDevice.SelectedIndices(0)
+        Dim intIndex As Integer = lvCastDevice.SelectedIndices(0)
 
         ' The Video column holds a Boolean shown as text, compared case-insensitively.
-        If lvCastDevice.Items(intResult).SubItems(1).Text.ToUpper = "TRUE" Then
+        If lvCastDevice.Items(intIndex).SubItems(1).Text.ToUpper = "TRUE" Then
             ' btnClose.Tag carries the chosen device's index back to the caller; -1 means
             ' cancelled.
-            btnClose.Tag = lvCastDevice.Items(intResult).Tag
+            btnClose.Tag = lvCastDevice.Items(intIndex).Tag
             Me.Close()
         Else
             MsgBox("Cannot Cast to this device as it does not support Video", MsgBoxStyle.ApplicationModal, "ValvaTro (Silkworm)")

@@ -50,9 +50,9 @@ Public Class channelmanager
     End Sub
 
     Private Sub selectBookmarksWatchlist()
-        Dim strData As String
+        Dim strExtension As String
         Dim dataToParse As JArray
-        Dim strName, strPosition, strExpires As String
+        Dim strBookmarkID, strPosition, strBookmarkStreamID As String
         Dim dtmExpiry As Date
         Dim blnShowExpiry As Boolean = False
 
@@ -76,13 +76,13 @@ Public Class channelmanager
             dataToParse = JArray.Parse(mainForm.strBookmarks)
             For Each entry As JToken In dataToParse
 
-                strName = entry.SelectToken("id")
+                strBookmarkID = entry.SelectToken("id")
                 strPosition = entry.SelectToken("bmpos")
-                strData = entry.SelectToken("bmext")
-                strExpires = entry.SelectToken("streamid")
+                strExtension = entry.SelectToken("bmext")
+                strBookmarkStreamID = entry.SelectToken("streamid")
                 dtmExpiry = entry.SelectToken("bmexpiry")
 
-                lvBookmarks.Items.Add(New ListViewItem({convertFromFriendly(entry.SelectToken("bmname")), convertPositionToTime(entry.SelectToken("bmpos")), entry.SelectToken("bmexpiry")})).Tag = strName & " " & strPosition & " " & strData & " " & strExpires
+                lvBookmarks.Items.Add(New ListViewItem({convertFromFriendly(entry.SelectToken("bmname")), convertPositionToTime(entry.SelectToken("bmpos")), entry.SelectToken("bmexpiry")})).Tag = strBookmarkID & " " & strPosition & " " & strExtension & " " & strBookmarkStreamID
 
                 If blnShowExpiry = False Then
                     'Only need to check once - No point going through the whole process if it's already been flagged
@@ -139,10 +139,9 @@ Public Class channelmanager
     End Sub
 
     Private Function convertPositionToTime(strPos As String) As String
-        Dim tTest As TimeSpan
-        tTest = TimeSpan.FromMilliseconds(strPos)
-        Dim strPosition As String = tTest.ToString
-        Return strPosition.Substring(0, 8)
+        Dim tsPosition As TimeSpan
+        tsPosition = TimeSpan.FromMilliseconds(strPos)
+        Return tsPosition.ToString.Substring(0, 8)
 
     End Function
 
@@ -174,10 +173,9 @@ Public Class channelmanager
     End Sub
 
     Private Sub setFavourite()
-        Dim oChanll As ListView.SelectedListViewItemCollection = lvChannels.SelectedItems
-        For Each attachmentItem As ListViewItem In oChanll
-            mainForm.addFavourite(attachmentItem.Tag, "F", attachmentItem.SubItems(0).Text, False)
-            lvFavourites.Items.Add(attachmentItem.SubItems(0).Text).Tag = attachmentItem.Tag
+        For Each lviItem As ListViewItem In lvChannels.SelectedItems
+            mainForm.addFavourite(lviItem.Tag, "F", lviItem.SubItems(0).Text, False)
+            lvFavourites.Items.Add(lviItem.SubItems(0).Text).Tag = lviItem.Tag
         Next
     End Sub
 
@@ -194,12 +192,11 @@ Public Class channelmanager
     End Sub
 
     Private Sub setUnlockedOrUnhidden()
-        Dim strResult As String
         If lvLockHide.SelectedItems.Count = lvLockHide.Items.Count Then
             If mainForm.blnPINUsed OrElse PINRequest() = True Then
-                strResult = getWebRequest(mainForm.strSitePath & "/silkworm/php/delallnonfavouritesbyuser.php?username=" & My.Settings.username)
-                For Each attachmentItem As ListViewItem In lvLockHide.Items
-                    lvCategory.Items.Add(attachmentItem.SubItems(0).Text).Tag = attachmentItem.Tag
+                getWebRequest(mainForm.strSitePath & "/silkworm/php/delallnonfavouritesbyuser.php?username=" & My.Settings.username)
+                For Each lviItem As ListViewItem In lvLockHide.Items
+                    lvCategory.Items.Add(lviItem.SubItems(0).Text).Tag = lviItem.Tag
                 Next
                 lvLockHide.Items.Clear()
                 mainForm.blnPINUsed = True
@@ -207,20 +204,20 @@ Public Class channelmanager
             End If
             Exit Sub
         Else
-            Dim oChanll As ListView.SelectedListViewItemCollection = lvLockHide.SelectedItems
-            If oChanll.Count > 0 Then
+            Dim colSelected As ListView.SelectedListViewItemCollection = lvLockHide.SelectedItems
+            If colSelected.Count > 0 Then
                 If mainForm.blnPINUsed Then
-                    For Each attachmentItem As ListViewItem In oChanll
-                        mainForm.delFavourite(attachmentItem.Tag, attachmentItem.SubItems(1).Text, attachmentItem.SubItems(0).Text, False)
-                        lvLockHide.Items.Remove(attachmentItem)
-                        lvCategory.Items.Add(attachmentItem.SubItems(0).Text).Tag = attachmentItem.Tag
+                    For Each lviItem As ListViewItem In colSelected
+                        mainForm.delFavourite(lviItem.Tag, lviItem.SubItems(1).Text, lviItem.SubItems(0).Text, False)
+                        lvLockHide.Items.Remove(lviItem)
+                        lvCategory.Items.Add(lviItem.SubItems(0).Text).Tag = lviItem.Tag
                         mainForm.blnPINUsed = True
                     Next
                 ElseIf PINRequest() = True Then
-                    For Each attachmentItem As ListViewItem In oChanll
-                        mainForm.delFavourite(attachmentItem.Tag, attachmentItem.SubItems(1).Text, attachmentItem.SubItems(0).Text, False)
-                        lvLockHide.Items.Remove(attachmentItem)
-                        lvCategory.Items.Add(attachmentItem.SubItems(0).Text).Tag = attachmentItem.Tag
+                    For Each lviItem As ListViewItem In colSelected
+                        mainForm.delFavourite(lviItem.Tag, lviItem.SubItems(1).Text, lviItem.SubItems(0).Text, False)
+                        lvLockHide.Items.Remove(lviItem)
+                        lvCategory.Items.Add(lviItem.SubItems(0).Text).Tag = lviItem.Tag
                         mainForm.blnPINUsed = True
                     Next
                 End If
@@ -236,27 +233,26 @@ Public Class channelmanager
         End If
     End Sub
     Private Sub Unfavourite()
-        Dim strResult As String
         If lvFavourites.SelectedItems.Count = lvFavourites.Items.Count Then
             If mainForm.blnPINUsed OrElse PINRequest() = True Then
-                strResult = getWebRequest(mainForm.strSitePath & "/silkworm/php/delallfavouritesbyuser.php?username=" & My.Settings.username)
+                getWebRequest(mainForm.strSitePath & "/silkworm/php/delallfavouritesbyuser.php?username=" & My.Settings.username)
                 lvFavourites.Items.Clear()
                 mainForm.blnPINUsed = True
             End If
             Exit Sub
         Else
-            Dim oChanll As ListView.SelectedListViewItemCollection = lvFavourites.SelectedItems
-            If oChanll.Count > 0 Then
+            Dim colSelected As ListView.SelectedListViewItemCollection = lvFavourites.SelectedItems
+            If colSelected.Count > 0 Then
                 If mainForm.blnPINUsed Then
-                    For Each attachmentItem As ListViewItem In oChanll
-                        mainForm.delFavourite(attachmentItem.Tag, "F", "", False)
-                        lvFavourites.Items.Remove(attachmentItem)
+                    For Each lviItem As ListViewItem In colSelected
+                        mainForm.delFavourite(lviItem.Tag, "F", "", False)
+                        lvFavourites.Items.Remove(lviItem)
                         mainForm.blnPINUsed = True
                     Next
                 ElseIf PINRequest() = True Then
-                    For Each attachmentItem As ListViewItem In oChanll
-                        mainForm.delFavourite(attachmentItem.Tag, "F", "", False)
-                        lvFavourites.Items.Remove(attachmentItem)
+                    For Each lviItem As ListViewItem In colSelected
+                        mainForm.delFavourite(lviItem.Tag, "F", "", False)
+                        lvFavourites.Items.Remove(lviItem)
                         mainForm.blnPINUsed = True
                     Next
                 End If
@@ -326,11 +322,10 @@ Public Class channelmanager
 
     Private Sub btnLockSelected_MouseClick(sender As Object, e As MouseEventArgs) Handles btnLockSelected.MouseClick
         If e.Button = MouseButtons.Left Then
-            Dim oChanll As ListView.SelectedListViewItemCollection = lvCategory.SelectedItems
-            For Each attachmentItem As ListViewItem In oChanll
-                mainForm.addFavourite(attachmentItem.Tag, "L", attachmentItem.SubItems(0).Text, False)
-                lvLockHide.Items.Add(New ListViewItem({attachmentItem.SubItems(0).Text, "L"})).Tag = attachmentItem.Tag
-                lvCategory.Items.Remove(attachmentItem)
+            For Each lviItem As ListViewItem In lvCategory.SelectedItems
+                mainForm.addFavourite(lviItem.Tag, "L", lviItem.SubItems(0).Text, False)
+                lvLockHide.Items.Add(New ListViewItem({lviItem.SubItems(0).Text, "L"})).Tag = lviItem.Tag
+                lvCategory.Items.Remove(lviItem)
             Next
             hasHiddenOrUnhidden = True
         End If
@@ -338,11 +333,10 @@ Public Class channelmanager
 
     Private Sub btnHideSelected_MouseClick(sender As Object, e As MouseEventArgs) Handles btnHideSelected.MouseClick
         If e.Button = MouseButtons.Left Then
-            Dim oChanll As ListView.SelectedListViewItemCollection = lvCategory.SelectedItems
-            For Each attachmentItem As ListViewItem In oChanll
-                mainForm.addFavourite(attachmentItem.Tag, "H", attachmentItem.SubItems(0).Text, False)
-                lvLockHide.Items.Add(New ListViewItem({attachmentItem.SubItems(0).Text, "H"})).Tag = attachmentItem.Tag
-                lvCategory.Items.Remove(attachmentItem)
+            For Each lviItem As ListViewItem In lvCategory.SelectedItems
+                mainForm.addFavourite(lviItem.Tag, "H", lviItem.SubItems(0).Text, False)
+                lvLockHide.Items.Add(New ListViewItem({lviItem.SubItems(0).Text, "H"})).Tag = lviItem.Tag
+                lvCategory.Items.Remove(lviItem)
             Next
             hasHiddenOrUnhidden = True
         End If
@@ -515,14 +509,14 @@ Public Class channelmanager
         End If
 
         data = Split(lvWatchlist.Items(intIndex).Tag, " ")
-        Dim val As String
+        Dim strStreamID As String
         If data.Length > 1 Then
-            val = data(1)
+            strStreamID = data(1)
         Else
-            val = lvWatchlist.Items(intIndex).Tag
+            strStreamID = lvWatchlist.Items(intIndex).Tag
         End If
 
-        mainForm.delWatchlist(val, strWatchType, lvWatchlist.Items(intIndex).Text, True)
+        mainForm.delWatchlist(strStreamID, strWatchType, lvWatchlist.Items(intIndex).Text, True)
         lvWatchlist.Items(intIndex).Remove()
         mainForm.getWatchlist()
         btnDeleteWatchlist.Enabled = False
