@@ -20,12 +20,12 @@ Public Class mediabuttons
             ' The seek bar's maximum is the media duration in milliseconds. It is left alone while
             ' connecting.
             If mainForm.blnIsConnecting = False Then
-                Dim lngDuration As Integer = CInt(mainForm.Player.Media.Duration)
+                Dim intDuration As Integer = CInt(mainForm.Player.Media.Duration)
                 ' Only a positive duration is applied, so an unknown or zero duration keeps the
                 ' previous maximum. CInt throws OverflowException above Integer.MaxValue
                 ' milliseconds.
-                If lngDuration > 0 Then
-                    mainForm.pbrVideoSeek.Maximum = lngDuration
+                If intDuration > 0 Then
+                    mainForm.pbrVideoSeek.Maximum = intDuration
                 End If
                 setEnd()
             End If

@@ -2,7 +2,7 @@ Public Class playersettings
 
     Private Sub cbAspectRatio_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbAspectRatio.SelectedIndexChanged
         ' This only changes the setting in memory; it is persisted when the dialog closes.
-        My.Settings.aspectratio = CStr(cbAspectRatio.SelectedItem)
+        My.Settings.aspectratio = cbAspectRatio.SelectedItem
     End Sub
 
     Private Sub cbAspectRatio_KeyUp(sender As Object, e As KeyEventArgs) Handles cbAspectRatio.KeyUp
@@ -24,7 +24,6 @@ Public Class playersettings
             mainForm.Player.Media.Parse()
             Dim tracks As Array = mainForm.Player.Media.Tracks
             Dim subtitles As Array = mainForm.Player.SpuDescription
-            Dim videotrack As Short = mainForm.Player.VideoTrack
             Dim audiotrack As Short = mainForm.Player.AudioTrack
             Dim selectedsub As Short = mainForm.Player.Spu
             Dim intcurrentlvitem As Integer = 0
@@ -51,7 +50,7 @@ Public Class playersettings
             intcurrentlvitem = 0
             For Each Track In tracks
                 ' Only audio tracks are listed; video and text tracks are skipped.
-                If Track.TrackType = 0 Then 'AUDIO=0, VIDEO, TEXT
+                If Track.TrackType = LibVLCSharp.Shared.TrackType.Audio Then 'AUDIO=0, VIDEO, TEXT
                     If Track.Language IsNot Nothing Then
                         lvAudioTracks.Items.Add(Track.Language).Tag = Track.Id
                     Else

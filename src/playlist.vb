@@ -14,9 +14,8 @@ Public Class playlist
     Public Sub addToPlaylist(strPlayType As String, strPlayDesc As String, strStreamId As String, strExt As String)
         Dim jaPlaylist As JArray = JArray.Parse(strPlaylist)
         Dim strDisplayLine As String
-        Dim strDateString As String
-        For Each playlist As JToken In jaPlaylist
-            If playlist.SelectToken("playtype") = strPlayType AndAlso playlist.SelectToken("streamid") = strStreamId Then
+        For Each entry As JToken In jaPlaylist
+            If entry.SelectToken("playtype") = strPlayType AndAlso entry.SelectToken("streamid") = strStreamId Then
                 Return
             End If
         Next
@@ -25,8 +24,7 @@ Public Class playlist
         getPlaylist(False)
 
         strDisplayLine = strExt & " " & strStreamId & " " & intPlayid & " " & strPlayType
-        strDateString = "yyyy-MM-dd HH:mm:ss.fff"
-        Dim newItem = Me.lvPlaylist.Items.Add(New ListViewItem({strPlayDesc, Now.ToString(strDateString)}))
+        Dim newItem = Me.lvPlaylist.Items.Add(New ListViewItem({strPlayDesc, Now.ToString("yyyy-MM-dd HH:mm:ss.fff")}))
         newItem.Tag = strDisplayLine
         mainForm.imgPlaylist.Visible = True
     End Sub
@@ -45,9 +43,9 @@ Public Class playlist
         Dim jaPlaylist As JArray = JArray.Parse(strPlaylist)
         Dim strDisplayLine As String
         Me.lvPlaylist.Items.Clear()
-        For Each playlist As JToken In jaPlaylist
-            strDisplayLine = CType(playlist.SelectToken("streamext"), String) & " " & CType(playlist.SelectToken("streamid"), String) & " " & CType(playlist.SelectToken("playid"), String) & " " & CType(playlist.SelectToken("playtype"), String)
-            Dim newItem = Me.lvPlaylist.Items.Add(New ListViewItem({convertFromFriendly(CType(playlist.SelectToken("playdesc"), String)), CType(playlist.SelectToken("created"), String)}))
+        For Each entry As JToken In jaPlaylist
+            strDisplayLine = CType(entry.SelectToken("streamext"), String) & " " & CType(entry.SelectToken("streamid"), String) & " " & CType(entry.SelectToken("playid"), String) & " " & CType(entry.SelectToken("playtype"), String)
+            Dim newItem = Me.lvPlaylist.Items.Add(New ListViewItem({convertFromFriendly(CType(entry.SelectToken("playdesc"), String)), CType(entry.SelectToken("created"), String)}))
             newItem.Tag = strDisplayLine
         Next
     End Sub
@@ -111,13 +109,13 @@ Public Class playlist
         Else
             Dim arrData() As String
             Dim strItemsToDelete As String
-            Dim thelist As New List(Of String)
+            Dim lstPlayIds As New List(Of String)
             For Each item In slivItems
-                thelist.Add(getId(item.tag))
+                lstPlayIds.Add(getId(item.tag))
                 Me.lvPlaylist.Items.Remove(item)
             Next
 
-            arrData = thelist.ToArray
+            arrData = lstPlayIds.ToArray
             strItemsToDelete = ""
             For Each item In arrData
                 If strItemsToDelete = "" Then

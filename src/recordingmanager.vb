@@ -48,10 +48,9 @@ Public Class recordingmanager
         lvRecordings.Items.Clear()
         ' Only the top level of the folder is searched. Union drops any path that appears in both
         ' lists.
-        Dim di = My.Computer.FileSystem.GetFiles(My.Settings.recordingfolder, FileIO.SearchOption.SearchTopLevelOnly, "*.ts") _
+        Dim foundFiles = My.Computer.FileSystem.GetFiles(My.Settings.recordingfolder, FileIO.SearchOption.SearchTopLevelOnly, "*.ts") _
              .Union(My.Computer.FileSystem.GetFiles(My.Settings.recordingfolder, FileIO.SearchOption.SearchTopLevelOnly, "*.mp4"))
-        Dim lvItem As New ListViewItem
-        For Each foundFile In di
+        For Each foundFile In foundFiles
             Dim strFile As String = Path.GetFileName(foundFile)
             Dim fileDetails = getRecordingFileDetails(foundFile)
             lvRecordings.Items.Add(New ListViewItem({strFile, fileDetails.item1, fileDetails.item2}))
@@ -72,7 +71,7 @@ Public Class recordingmanager
             ' of the folder. A UNC folder such as "\\host\share" never matches and gives UNKNOWN.
             If objDrive.Name = My.Settings.recordingfolder.Substring(0, 3) Then
                 ' For example, 53687091200 bytes / 1024^3 gives "50.00GB".
-                Return "Free Space on drive: " & (objDrive.AvailableFreeSpace / 1024 / 1024 / 1024).ToString("n2").ToString & "GB"
+                Return "Free Space on drive: " & (objDrive.AvailableFreeSpace / 1024 / 1024 / 1024).ToString("n2") & "GB"
             End If
         Next
         Return "Free Space on drive: UNKNOWN"
@@ -81,7 +80,7 @@ Public Class recordingmanager
     Private Function getRecordingFileDetails(strFilename As String)
         ' Format returns a string, which is then stored back into a Double, so trailing zeros are
         ' lost. For example, 1572864 bytes becomes "1.50", then 1.5, and the column shows "1.5".
-        Dim dblFilesizeMB As Double = Format((FileLen(strFilename) / 1048576), "0.00").ToString
+        Dim dblFilesizeMB As Double = Format((FileLen(strFilename) / 1048576), "0.00")
         Dim fileDate As DateTime = IO.File.GetCreationTime(strFilename)
         ' Returns a Tuple(Of String, String) typed as Object. The caller reads item1 and item2
         ' late-bound.
@@ -339,8 +338,7 @@ Public Class recordingmanager
     Private Function isValidScheduleItem(dtStartTime)
         ' UnixToTime gives the start in local time, the time the schedule was entered in, so it is
         ' compared with the local time.
-        Dim currentLocalTime As DateTime = DateTime.Now
-        If CDate(dtStartTime) > currentLocalTime Then
+        If CDate(dtStartTime) > DateTime.Now Then
             Return True
         Else
             Return False

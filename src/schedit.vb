@@ -104,9 +104,9 @@ Public Class schedit
                     End If
                 Case "SHD"
                     ' Only the first space-separated part of the Tag is passed as the item key.
-                    Dim tempHash() As String = Split(tbChannelProg.Tag, " ")
+                    Dim arrTag() As String = Split(tbChannelProg.Tag, " ")
 
-                    If isValidScheduleItem(dtpStartRecordingTime.Value, dtpStopRecordingTime.Value, tempHash(0)) Then
+                    If isValidScheduleItem(dtpStartRecordingTime.Value, dtpStopRecordingTime.Value, arrTag(0)) Then
 
                         'Close schedit once saved
                         If updateNextOrSchedule() Then Me.Close()
@@ -185,20 +185,20 @@ Public Class schedit
                 For i = 1 To numRepeat.Value
                     ' Each copy shifts both ends by numDays times i. For example, a 20:00 start
                     ' with 7 days and 3 repeats gives 20:00 on days +7, +14 and +21.
-                    Dim strNewStartDate As DateTime = CDate(dtpStartRecordingTime.Value).AddDays(CDec(numDays.Value) * i)
-                    Dim strNewEndDate As DateTime = CDate(dtpStopRecordingTime.Value).AddDays(CDec(numDays.Value) * i)
+                    Dim dtNewStartDate As DateTime = dtpStartRecordingTime.Value.AddDays(numDays.Value * i)
+                    Dim dtNewEndDate As DateTime = dtpStopRecordingTime.Value.AddDays(numDays.Value * i)
 
                     ' Each repeat is checked on its own, and one that fails is skipped without a
                     ' message while the rest are still queued.
-                    If isValidScheduleItem(strNewStartDate, strNewEndDate, 0) Then
+                    If isValidScheduleItem(dtNewStartDate, dtNewEndDate, 0) Then
                         If strMode = "NXT" Then
                             ' Repeats of the next item take their post action from
                             ' arrNextSchedule(6), not from the combo box.
-                            prepareInsertOrUpdate(strNewStartDate, strNewEndDate,
+                            prepareInsertOrUpdate(dtNewStartDate, dtNewEndDate,
                                   mainForm.arrNextSchedule(2), mainForm.arrNextSchedule(3), mainForm.arrNextSchedule(5),
                                  0, "I", mainForm.arrNextSchedule(6))
                         Else
-                            prepareInsertOrUpdate(strNewStartDate, strNewEndDate, RptStreamData(0),
+                            prepareInsertOrUpdate(dtNewStartDate, dtNewEndDate, RptStreamData(0),
                                 tbChannelProg.Text,
                                 RptStreamData(1), 0, "I", cbPostAction.SelectedIndex)
                         End If

@@ -5,10 +5,10 @@ Public Class seriesexplorer
         ' See if all the data is there
         If mainForm.strSeriesSpecificData <> Nothing Then
             ' Has the series already been set?
-            Dim bjson = JObject.Parse(mainForm.strSeriesSpecificData)
-            Dim infojson = bjson.SelectToken("info")
-            Dim bSeason As String
-            Dim seasonjson = bjson.SelectToken("seasons")
+            Dim joSeries = JObject.Parse(mainForm.strSeriesSpecificData)
+            Dim infojson = joSeries.SelectToken("info")
+            Dim strSeason As String
+            Dim seasonjson = joSeries.SelectToken("seasons")
             ' The form is rebuilt only when the series data differs from the data it was last built
             ' from. Otherwise the season buttons, episode list and selection stay as they were.
             If tbSeriesDescription.Tag <> mainForm.strSeriesSpecificData Then
@@ -25,14 +25,14 @@ Public Class seriesexplorer
                 Else
                     lblGenre.Visible = False
                 End If
-                For Each bsession As JToken In seasonjson.AsEnumerable()
-                    bSeason = bsession.Item("season_number")
+                For Each season As JToken In seasonjson.AsEnumerable()
+                    strSeason = season.Item("season_number")
                     ' Seasons numbered 0 or below get no button, so their episodes can't be listed
                     ' here.
-                    If bSeason > 0 Then
+                    If strSeason > 0 Then
                         Dim mbutt As New ReaLTaiizor.Controls.MaterialButton
-                        mbutt.Tag = bSeason
-                        mbutt.Text = "Season " & bSeason
+                        mbutt.Tag = strSeason
+                        mbutt.Text = "Season " & strSeason
                         mbutt.Visible = True
                         AddHandler mbutt.Click, AddressOf seasonButtonClicked
                         flpSeasons.Controls.Add(mbutt)
@@ -58,22 +58,22 @@ Public Class seriesexplorer
         Dim mbutt As ReaLTaiizor.Controls.MaterialButton = sender
         Cursor.Current = Cursors.WaitCursor
         lvEpisodes.Items.Clear()
-        Dim bSeason As String = mbutt.Tag
-        rtbEpisodePlot.Tag = bSeason ' We stick the season # in here for now to look up the episode plot
+        Dim strSeason As String = mbutt.Tag
+        rtbEpisodePlot.Tag = strSeason ' We stick the season # in here for now to look up the episode plot
         rtbEpisodePlot.Text = Nothing
-        Dim bjson = JObject.Parse(mainForm.strSeriesSpecificData)
-        Dim seasonjson = bjson.SelectToken("seasons")
-        Dim episodesjson = bjson.SelectToken("episodes")
-        Dim infojson = bjson.SelectToken("info")
-        Dim bExtension As String
+        Dim joSeries = JObject.Parse(mainForm.strSeriesSpecificData)
+        Dim seasonjson = joSeries.SelectToken("seasons")
+        Dim episodesjson = joSeries.SelectToken("episodes")
+        Dim infojson = joSeries.SelectToken("info")
+        Dim strExtension As String
 
 
-        For Each bsession As JToken In seasonjson.AsEnumerable()
-            If bsession.Item("season_number") = bSeason Then
+        For Each season As JToken In seasonjson.AsEnumerable()
+            If season.Item("season_number") = strSeason Then
                 ' A season's own cover is preferred. An empty one falls back to the series cover.
-                If bsession.Item("cover") <> "" Then
+                If season.Item("cover") <> "" Then
                     imgSeriesImage.Visible = True
-                    imgSeriesImage.ImageLocation = bsession.Item("cover")
+                    imgSeriesImage.ImageLocation = season.Item("cover")
                     Exit For
                 Else
                     imgSeriesImage.ImageLocation = infojson.Item("cover")
@@ -85,17 +85,17 @@ Public Class seriesexplorer
         Try
             ' Episodes are keyed by the season number held in the button Tag. Any error here is
             ' swallowed and leaves the list empty or partly filled, which the count then shows.
-            Dim episodeToken As JToken = episodesjson.Item(bSeason)
+            Dim episodeToken As JToken = episodesjson.Item(strSeason)
             If episodeToken IsNot Nothing Then
-                For Each bepisode As JToken In episodeToken.AsEnumerable()
-                    Dim name As JToken = bepisode.Item("title")
-                    Dim id As JToken = bepisode.Item("id")
-                    bExtension = bepisode.Item("container_extension")
+                For Each episode As JToken In episodeToken.AsEnumerable()
+                    Dim name As JToken = episode.Item("title")
+                    Dim id As JToken = episode.Item("id")
+                    strExtension = episode.Item("container_extension")
 
                     ' The tag is "extension id" joined by one space, e.g. "mkv 1234".
                     ' addToPlaylist and updateEpisodePlot split it on the space and use index 0 as
                     ' the extension and index 1 as the id.
-                    lvEpisodes.Items.Add(name).Tag = bExtension.ToString & " " & id.ToString
+                    lvEpisodes.Items.Add(name).Tag = strExtension.ToString & " " & id.ToString
                 Next
             End If
         Catch ex As Exception
@@ -109,7 +109,7 @@ Public Class seriesexplorer
         ' Tag "0" tells btnPlaylist_MouseClick to add the whole season. setButton sets "1" to add
         ' only the selected episodes.
         If lvEpisodes.Items.Count > 0 AndAlso lvEpisodes.SelectedItems.Count = 0 Then
-            btnPlaylist.Text = "Add Season " & bSeason & " to Playlist"
+            btnPlaylist.Text = "Add Season " & strSeason & " to Playlist"
             btnPlaylist.Refresh()
             btnPlaylist.Tag = "0"
             btnPlaylist.Enabled = True
@@ -134,14 +134,14 @@ Public Class seriesexplorer
     End Sub
     Private Sub lvEpisodes_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles lvEpisodes.MouseDoubleClick
         If e.Button = MouseButtons.Left Then
-            Dim bLine As Integer = lvEpisodes.FocusedItem.Index
+            Dim intLine As Integer = lvEpisodes.FocusedItem.Index
             ' Playback is stopped and the guide text cleared before the episode is prepared. The
             ' channel manager and this window then close.
             mediabuttons.stopPressed()
             mainForm.tbEPGNow.Text = ""
             mainForm.tbEPGNext.Text = ""
 
-            mainForm.prepareSeriesOrVod(lvEpisodes.Items(bLine).Tag, 0, lvEpisodes.Items(bLine).Text)
+            mainForm.prepareSeriesOrVod(lvEpisodes.Items(intLine).Tag, 0, lvEpisodes.Items(intLine).Text)
             channelmanager.Close()
             Me.Close()
         End If
@@ -221,11 +221,11 @@ Public Class seriesexplorer
     ''' Adds all selected episodes to playlist
     ''' </summary>
     Private Sub addToPlaylist()
-        Dim bitems As ListView.SelectedListViewItemCollection = lvEpisodes.SelectedItems
-        Dim bstr(1)
-        For bitem As Integer = 0 To bitems.Count - 1 Step +1
-            bstr = Split(bitems(bitem).Tag)
-            playlist.addToPlaylist("S", bitems(bitem).Text, bstr(1), bstr(0))
+        Dim slivItems As ListView.SelectedListViewItemCollection = lvEpisodes.SelectedItems
+        Dim arrTag(1)
+        For intItem As Integer = 0 To slivItems.Count - 1 Step +1
+            arrTag = Split(slivItems(intItem).Tag)
+            playlist.addToPlaylist("S", slivItems(intItem).Text, arrTag(1), arrTag(0))
         Next
         mainForm.imgPlaylist.Visible = True
     End Sub
@@ -237,17 +237,15 @@ Public Class seriesexplorer
     Private Sub updateEpisodePlot()
         ' The plot is shown only when exactly one episode is selected.
         If lvEpisodes.SelectedItems.Count = 1 Then
-            Dim bLine As Integer = lvEpisodes.FocusedItem.Index
+            Dim intLine As Integer = lvEpisodes.FocusedItem.Index
             Dim episodesjson = JObject.Parse(mainForm.strSeriesSpecificData).SelectToken("episodes").Item(rtbEpisodePlot.Tag)
-            Dim infojson As JToken
-            Dim bTag() As String = Split(lvEpisodes.Items(bLine).Tag, " ")
+            Dim arrTag() As String = Split(lvEpisodes.Items(intLine).Tag, " ")
             If episodesjson IsNot Nothing Then
-                For Each bepisode As JToken In episodesjson.AsEnumerable()
+                For Each episode As JToken In episodesjson.AsEnumerable()
                     ' The plot is cleared for each episode passed over. If no id matches, it stays
                     ' empty.
-                    If bepisode.Item("id") = bTag(1) Then
-                        infojson = bepisode.Item("info")
-                        rtbEpisodePlot.Text = infojson.Item("plot")
+                    If episode.Item("id") = arrTag(1) Then
+                        rtbEpisodePlot.Text = episode.Item("info").Item("plot")
                         Exit For
                     Else
                         rtbEpisodePlot.Text = ""
