@@ -102,7 +102,7 @@ Module Generic
         Try
             strSuccess = getWebRequest(strUpdateURL)
             If strSuccess <> Nothing Then
-                Using writer As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(mainForm.strTmpPath & CStr(bytSourceType) & "-" & strFileSuffix, False)
+                Using writer As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(mainForm.strTmpPath & bytSourceType & "-" & strFileSuffix, False)
                     writer.WriteLine(strSuccess)
                 End Using
             Else
