@@ -76,7 +76,7 @@ Public Class StartTests
 
     ''' <summary>
     ''' Starts a program on display :98, with a folder of its own for settings and temporary files
-    ''' where one is given; its output is not redirected (an unread pipe can fill and block).
+    ''' (its home too) where one is given; its output is not redirected (an unread pipe can fill and block).
     ''' </summary>
     Private Shared Function StartOn98(program As String, args As String, Optional folder As String = Nothing) As Process
         Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False}
@@ -84,6 +84,7 @@ Public Class StartTests
         If folder IsNot Nothing Then
             info.EnvironmentVariables("XDG_DATA_HOME") = folder
             info.EnvironmentVariables("TMPDIR") = folder
+            info.EnvironmentVariables("HOME") = folder
         End If
         Return Process.Start(info)
     End Function
@@ -95,10 +96,13 @@ Public Class StartTests
     ''' <summary>
     ''' The program's own start in a process of its own, on a display of its own with a window
     ''' manager, as a new user who answers the start's messages, logs in in Settings, plays a channel
-    ''' and then closes the main window: the process ends (the cast scan has found the stand-in device).
+    ''' and then closes the main window, or downloads and runs the upgrade into its home (Personal):
+    ''' the process ends (the cast scan has found the stand-in device).
     ''' </summary>
-    <Fact>
-    Public Sub TheProgramEndsOnceItsMainWindowHasClosed()
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub TheProgramEndsOnceItsMainWindowHasClosedOrTheUpgradeHasStarted(upgrade As Boolean)
         Dim folder = Path.Combine(Path.GetTempPath(), "valvatro-exit-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         ' A display that a stopped run left keeps its lock and socket files.
@@ -127,6 +131,8 @@ Public Class StartTests
                 End If
             Loop
             Assert.StartsWith("ValvaTro (Silkworm) - Release", active)
+            ' The splash writes its log as it closes, after the main window shows.
+            Assert.True(SpinWait.SpinUntil(Function() Directory.GetFiles(folder, "Silkworm-*.log").Any(), 10000), "no log")
             Assert.Contains("Found 1 Castable Device/s", File.ReadAllText(Directory.GetFiles(folder, "Silkworm-*.log").Single()))
             ' Live TV, UK | News and News One HD clicked where mainForm shows them, once moved into the screen.
             Dim serverLog = Path.Combine(Stubs, "state", "server.log")
@@ -139,8 +145,19 @@ Public Class StartTests
                 Xdotool($"mousemove --window {main} {place} click 1")
             Next
             Thread.Sleep(8000)
-            Xdotool("key alt+F4")
+            If upgrade Then
+                ' The update icon in Notifications, then the upgrade's link in the App Updater and
+                ' Personal and OK in the folder dialog, clicked where they show.
+                Xdotool($"mousemove --window {main} 646 149 click 1")
+                For Each place In {"268 369", "81 70", "175 295"}
+                    Thread.Sleep(2000)
+                    Xdotool($"getactivewindow mousemove --window %1 {place} click 1")
+                Next
+            Else
+                Xdotool("key alt+F4")
+            End If
             Assert.True(program.WaitForExit(15000), "the program did not end")
+            If upgrade Then Assert.Contains("installer" & vbTab & folder & "\silkworm-upgrade.exe", File.ReadAllText(StubLog))
             ' The stand-in logs a stream once it has ended.
             Assert.True(SpinWait.SpinUntil(Function() streams() > streamed, 5000), "the channel did not play")
         Finally
