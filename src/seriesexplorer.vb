@@ -106,16 +106,9 @@ Public Class seriesexplorer
         ' scroll bar, 610 - 4 - 17 = 589.
         lvEpisodes.Columns(0).Width = lvEpisodes.Width - 4 - SystemInformation.VerticalScrollBarWidth
         lblEpisodes.Text = "Episodes: " & lvEpisodes.Items.Count
-        ' Tag "0" tells btnPlaylist_MouseClick to add the whole season. setButton sets "1" to add
+        ' setButton sets Tag "0" for btnPlaylist_MouseClick to add the whole season, "1" to add
         ' only the selected episodes.
-        If lvEpisodes.Items.Count > 0 AndAlso lvEpisodes.SelectedItems.Count = 0 Then
-            btnPlaylist.Text = "Add Season " & strSeason & " to Playlist"
-            btnPlaylist.Refresh()
-            btnPlaylist.Tag = "0"
-            btnPlaylist.Enabled = True
-        Else
-            setButton()
-        End If
+        setButton()
         Cursor.Current = Cursors.Default
     End Sub
 
