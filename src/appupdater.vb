@@ -65,7 +65,8 @@ Public Class appupdater
                 psiP.Verb = "runas"
                 Try
                     Process.Start(psiP)
-                    ' Mono's Environment.Exit waits for LibVLC's thread that raised Player.Playing (Windows' does not): stop it first, as mainForm_FormClosed does.
+                    ' Mono's Environment.Exit waits for LibVLC's thread that raised Player.Playing
+                    ' (Windows' does not): the playback stops first, as in mainForm_FormClosed.
                     mainForm.Player.Stop()
                     Environment.Exit(0)
                 Catch ex As System.ComponentModel.Win32Exception

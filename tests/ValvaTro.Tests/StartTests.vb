@@ -75,8 +75,8 @@ Public Class StartTests
     End Sub
 
     ''' <summary>
-    ''' Starts a program on display :98, with a folder of its own for settings and temporary files
-    ''' (its home too) where one is given; its output is not redirected (an unread pipe can fill and block).
+    ''' Starts a program on display :98, with a folder of its own for settings, temporary files and
+    ''' home where one is given; its output is not redirected (an unread pipe can fill and block).
     ''' </summary>
     Private Shared Function StartOn98(program As String, args As String, Optional folder As String = Nothing) As Process
         Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False}
